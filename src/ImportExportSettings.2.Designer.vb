@@ -1,0 +1,7 @@
+Imports Melralin.Solutions.swWindowControls
+
+
+Partial Public Class ImportExportSettings
+	Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
+
+End Class

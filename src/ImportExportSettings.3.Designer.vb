@@ -1,0 +1,4 @@
+Partial Class ImportExportSettings
+    Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
+
+End Class

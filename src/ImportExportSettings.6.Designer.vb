@@ -1,0 +1,732 @@
+Partial Public Class ImportExportSettings
+	Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
+
+#Region " Component Initialization "
+
+	<System.Diagnostics.DebuggerStepThrough()>
+	Private Sub InitializeComponentPart3()
+		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ImportExportSettings))
+		Me.SwLabel69.Size = New System.Drawing.Size(229, 23)
+		Me.SwLabel69.TabIndex = 14
+		Me.SwLabel69.Text = "HL7/Genius Solutions Settings"
+		Me.SwLabel69.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel69.ZControlId = 0
+		Me.SwTextBox33.EnableSpellChecking = False
+		Me.SwTextBox33.Location = New System.Drawing.Point(160, 64)
+		Me.SwTextBox33.MaxLength = 100
+		Me.SwTextBox33.Name = "SwTextBox33"
+		Me.SwTextBox33.Size = New System.Drawing.Size(448, 24)
+		Me.SwTextBox33.TabIndex = 18
+		Me.SwTextBox33.Z_Val_FieldReference = Nothing
+		Me.SwTextBox33.Z_Val_MaskEdit = ""
+		Me.SwTextBox33.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox33.Z_Val_Required = False
+		Me.SwTextBox33.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox33.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox33.Z_Val_ValidText = Nothing
+		Me.SwTextBox33.ZColumnName = "genius_import_path"
+		Me.SwTextBox33.ZControlId = 0
+		Me.SwTextBox33.ZDataType = Nothing
+		Me.SwTextBox33.ZIsKey = False
+		Me.SwTextBox33.ZNotesMiscKey = False
+		Me.SwTextBox33.ZScreenPartId = 0
+		Me.SwTextBox33.ZTableName = Nothing
+		Me.SwLabel70.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel70.Location = New System.Drawing.Point(32, 64)
+		Me.SwLabel70.Name = "SwLabel70"
+		Me.SwLabel70.Size = New System.Drawing.Size(104, 24)
+		Me.SwLabel70.TabIndex = 17
+		Me.SwLabel70.Text = "Path Location:"
+		Me.SwLabel70.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel70.ZControlId = 0
+		Me.SwFileOpen13.Image = CType(resources.GetObject("SwFileOpen13.Image"), System.Drawing.Image)
+		Me.SwFileOpen13.Location = New System.Drawing.Point(608, 64)
+		Me.SwFileOpen13.MyFieldToUpdate = Me.SwTextBox33
+		Me.SwFileOpen13.Name = "SwFileOpen13"
+		Me.SwFileOpen13.Size = New System.Drawing.Size(32, 25)
+		Me.SwFileOpen13.TabIndex = 19
+		Me.SwFileOpen13.ZFolderOnly = True
+		Me.SwCheckBox16.BackColor = System.Drawing.Color.Transparent
+		Me.SwCheckBox16.Location = New System.Drawing.Point(8, 32)
+		Me.SwCheckBox16.Name = "SwCheckBox16"
+		Me.SwCheckBox16.Size = New System.Drawing.Size(312, 24)
+		Me.SwCheckBox16.TabIndex = 15
+		Me.SwCheckBox16.Text = "Enable HL7/Genius Solutions Integration"
+		Me.SwCheckBox16.UseVisualStyleBackColor = False
+		Me.SwCheckBox16.ZCheckedColor = 0
+		Me.SwCheckBox16.ZColumnName = "enable_genius"
+		Me.SwCheckBox16.ZControlId = 0
+		Me.SwCheckBox16.ZDatabaseValue = Nothing
+		Me.SwCheckBox16.ZIsKey = False
+		Me.SwCheckBox16.ZSaveValue = "Y"
+		Me.SwCheckBox16.ZTableName = Nothing
+		Me.SwTextBox34.EnableSpellChecking = False
+		Me.SwTextBox34.Location = New System.Drawing.Point(160, 96)
+		Me.SwTextBox34.MaxLength = 20
+		Me.SwTextBox34.Name = "SwTextBox34"
+		Me.SwTextBox34.Size = New System.Drawing.Size(144, 24)
+		Me.SwTextBox34.TabIndex = 21
+		Me.SwTextBox34.Z_Val_FieldReference = Nothing
+		Me.SwTextBox34.Z_Val_MaskEdit = ""
+		Me.SwTextBox34.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox34.Z_Val_Required = False
+		Me.SwTextBox34.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox34.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox34.Z_Val_ValidText = Nothing
+		Me.SwTextBox34.ZColumnName = "genius_patient_file"
+		Me.SwTextBox34.ZControlId = 0
+		Me.SwTextBox34.ZDataType = Nothing
+		Me.SwTextBox34.ZIsKey = False
+		Me.SwTextBox34.ZNotesMiscKey = False
+		Me.SwTextBox34.ZScreenPartId = 0
+		Me.SwTextBox34.ZTableName = Nothing
+		Me.SwLabel71.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel71.Location = New System.Drawing.Point(32, 96)
+		Me.SwLabel71.Name = "SwLabel71"
+		Me.SwLabel71.Size = New System.Drawing.Size(120, 24)
+		Me.SwLabel71.TabIndex = 20
+		Me.SwLabel71.Text = "File Name:"
+		Me.SwLabel71.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel71.ZControlId = 0
+		Me.SwFileOpen14.Image = CType(resources.GetObject("SwFileOpen14.Image"), System.Drawing.Image)
+		Me.SwFileOpen14.Location = New System.Drawing.Point(608, 128)
+		Me.SwFileOpen14.MyFieldToUpdate = Me.SwTextBox35
+		Me.SwFileOpen14.Name = "SwFileOpen14"
+		Me.SwFileOpen14.Size = New System.Drawing.Size(32, 25)
+		Me.SwFileOpen14.TabIndex = 24
+		Me.SwFileOpen14.ZFolderOnly = True
+		Me.SwTextBox35.EnableSpellChecking = False
+		Me.SwTextBox35.Location = New System.Drawing.Point(160, 128)
+		Me.SwTextBox35.MaxLength = 100
+		Me.SwTextBox35.Name = "SwTextBox35"
+		Me.SwTextBox35.Size = New System.Drawing.Size(448, 24)
+		Me.SwTextBox35.TabIndex = 23
+		Me.SwTextBox35.Z_Val_FieldReference = Nothing
+		Me.SwTextBox35.Z_Val_MaskEdit = ""
+		Me.SwTextBox35.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox35.Z_Val_Required = False
+		Me.SwTextBox35.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox35.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox35.Z_Val_ValidText = Nothing
+		Me.SwTextBox35.ZColumnName = "genius_export_path"
+		Me.SwTextBox35.ZControlId = 0
+		Me.SwTextBox35.ZDataType = Nothing
+		Me.SwTextBox35.ZIsKey = False
+		Me.SwTextBox35.ZNotesMiscKey = False
+		Me.SwTextBox35.ZScreenPartId = 0
+		Me.SwTextBox35.ZTableName = Nothing
+		Me.SwLabel72.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel72.Location = New System.Drawing.Point(32, 128)
+		Me.SwLabel72.Name = "SwLabel72"
+		Me.SwLabel72.Size = New System.Drawing.Size(120, 24)
+		Me.SwLabel72.TabIndex = 22
+		Me.SwLabel72.Text = "Export Location:"
+		Me.SwLabel72.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel72.ZControlId = 0
+		Me.TabPage3.Controls.Add(Me.SwCheckBox18)
+		Me.TabPage3.Controls.Add(Me.cmbServerType)
+		Me.TabPage3.Controls.Add(Me.SwLabel58)
+		Me.TabPage3.Controls.Add(Me.SwLabel21)
+		Me.TabPage3.Controls.Add(Me.SwTextBox10)
+		Me.TabPage3.Controls.Add(Me.SwLabel20)
+		Me.TabPage3.Controls.Add(Me.SwTextBox9)
+		Me.TabPage3.Controls.Add(Me.SwLabel19)
+		Me.TabPage3.Controls.Add(Me.SwTextBox7)
+		Me.TabPage3.Controls.Add(Me.SwLabel17)
+		Me.TabPage3.Controls.Add(Me.SwFileOpen6)
+		Me.TabPage3.Controls.Add(Me.SwTextBox8)
+		Me.TabPage3.Controls.Add(Me.SwLabel18)
+		Me.TabPage3.Controls.Add(Me.SwTextBox6)
+		Me.TabPage3.Controls.Add(Me.SwLabel16)
+		Me.TabPage3.Controls.Add(Me.SwTextBox5)
+		Me.TabPage3.Controls.Add(Me.SwLabel15)
+		Me.TabPage3.Controls.Add(Me.SwLabel13)
+		Me.TabPage3.Controls.Add(Me.SwCheckBox6)
+		Me.TabPage3.Controls.Add(Me.SwLabel9)
+		Me.TabPage3.Controls.Add(Me.SwTextBox2)
+		Me.TabPage3.Controls.Add(Me.SwLabel10)
+		Me.TabPage3.Controls.Add(Me.SwFileOpen4)
+		Me.TabPage3.Controls.Add(Me.SwCheckBox4)
+		Me.TabPage3.Controls.Add(Me.SwTextBox3)
+		Me.TabPage3.Controls.Add(Me.SwLabel11)
+		Me.TabPage3.Controls.Add(Me.SwFileOpen5)
+		Me.TabPage3.Controls.Add(Me.SwTextBox4)
+		Me.TabPage3.Controls.Add(Me.SwLabel12)
+		Me.TabPage3.Location = New System.Drawing.Point(4, 27)
+		Me.TabPage3.Name = "TabPage3"
+		Me.TabPage3.Size = New System.Drawing.Size(650, 417)
+		Me.TabPage3.TabIndex = 2
+		Me.TabPage3.Text = "MediSoft"
+		Me.SwCheckBox18.BackColor = System.Drawing.Color.Transparent
+		Me.SwCheckBox18.Location = New System.Drawing.Point(282, 32)
+		Me.SwCheckBox18.Name = "SwCheckBox18"
+		Me.SwCheckBox18.Size = New System.Drawing.Size(280, 24)
+		Me.SwCheckBox18.TabIndex = 99
+		Me.SwCheckBox18.Text = "Include Guarantors"
+		Me.SwCheckBox18.UseVisualStyleBackColor = False
+		Me.SwCheckBox18.ZCheckedColor = 0
+		Me.SwCheckBox18.ZColumnName = "include_guarantors_medisoft"
+		Me.SwCheckBox18.ZControlId = 0
+		Me.SwCheckBox18.ZDatabaseValue = Nothing
+		Me.SwCheckBox18.ZIsKey = False
+		Me.SwCheckBox18.ZSaveValue = "Y"
+		Me.SwCheckBox18.ZTableName = Nothing
+		Me.cmbServerType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		Me.cmbServerType.Location = New System.Drawing.Point(432, 152)
+		Me.cmbServerType.Name = "cmbServerType"
+		Me.cmbServerType.Size = New System.Drawing.Size(208, 26)
+		Me.cmbServerType.TabIndex = 11
+		Me.cmbServerType.ZColumnName = "medisoft_connection_type"
+		Me.cmbServerType.ZComboBoxId = -37
+		Me.cmbServerType.ZControlId = 0
+		Me.cmbServerType.ZDataType = ""
+		Me.cmbServerType.ZIsKey = False
+		Me.cmbServerType.ZTableName = Nothing
+		Me.SwLabel58.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel58.Location = New System.Drawing.Point(312, 152)
+		Me.SwLabel58.Name = "SwLabel58"
+		Me.SwLabel58.Size = New System.Drawing.Size(104, 24)
+		Me.SwLabel58.TabIndex = 10
+		Me.SwLabel58.Text = "Server Type:"
+		Me.SwLabel58.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel58.ZControlId = 0
+		Me.SwLabel21.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel21.Location = New System.Drawing.Point(344, 368)
+		Me.SwLabel21.Name = "SwLabel21"
+		Me.SwLabel21.Size = New System.Drawing.Size(120, 24)
+		Me.SwLabel21.TabIndex = 26
+		Me.SwLabel21.Text = "Seconds"
+		Me.SwLabel21.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel21.ZControlId = 0
+		Me.SwTextBox10.EnableSpellChecking = False
+		Me.SwTextBox10.Location = New System.Drawing.Point(160, 368)
+		Me.SwTextBox10.MaxLength = 20
+		Me.SwTextBox10.Name = "SwTextBox10"
+		Me.SwTextBox10.Size = New System.Drawing.Size(176, 24)
+		Me.SwTextBox10.TabIndex = 25
+		Me.SwTextBox10.Z_Val_FieldReference = Nothing
+		Me.SwTextBox10.Z_Val_MaskEdit = ""
+		Me.SwTextBox10.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox10.Z_Val_Required = False
+		Me.SwTextBox10.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox10.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox10.Z_Val_ValidText = Nothing
+		Me.SwTextBox10.ZColumnName = "linkrunner_import_every"
+		Me.SwTextBox10.ZControlId = 0
+		Me.SwTextBox10.ZDataType = Nothing
+		Me.SwTextBox10.ZIsKey = False
+		Me.SwTextBox10.ZNotesMiscKey = False
+		Me.SwTextBox10.ZScreenPartId = 0
+		Me.SwTextBox10.ZTableName = Nothing
+		Me.SwLabel20.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel20.Location = New System.Drawing.Point(32, 368)
+		Me.SwLabel20.Name = "SwLabel20"
+		Me.SwLabel20.Size = New System.Drawing.Size(120, 24)
+		Me.SwLabel20.TabIndex = 24
+		Me.SwLabel20.Text = "Import Every:"
+		Me.SwLabel20.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel20.ZControlId = 0
+		Me.SwTextBox9.EnableSpellChecking = False
+		Me.SwTextBox9.Location = New System.Drawing.Point(160, 336)
+		Me.SwTextBox9.MaxLength = 20
+		Me.SwTextBox9.Name = "SwTextBox9"
+		Me.SwTextBox9.Size = New System.Drawing.Size(176, 24)
+		Me.SwTextBox9.TabIndex = 23
+		Me.SwTextBox9.Z_Val_FieldReference = Nothing
+		Me.SwTextBox9.Z_Val_MaskEdit = ""
+		Me.SwTextBox9.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox9.Z_Val_Required = False
+		Me.SwTextBox9.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox9.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox9.Z_Val_ValidText = Nothing
+		Me.SwTextBox9.ZColumnName = "linkrunner_file"
+		Me.SwTextBox9.ZControlId = 0
+		Me.SwTextBox9.ZDataType = Nothing
+		Me.SwTextBox9.ZIsKey = False
+		Me.SwTextBox9.ZNotesMiscKey = False
+		Me.SwTextBox9.ZScreenPartId = 0
+		Me.SwTextBox9.ZTableName = Nothing
+		Me.SwLabel19.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel19.Location = New System.Drawing.Point(32, 336)
+		Me.SwLabel19.Name = "SwLabel19"
+		Me.SwLabel19.Size = New System.Drawing.Size(120, 24)
+		Me.SwLabel19.TabIndex = 22
+		Me.SwLabel19.Text = "Charges Name:"
+		Me.SwLabel19.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel19.ZControlId = 0
+		Me.SwTextBox7.EnableSpellChecking = False
+		Me.SwTextBox7.Location = New System.Drawing.Point(160, 240)
+		Me.SwTextBox7.MaxLength = 100
+		Me.SwTextBox7.Name = "SwTextBox7"
+		Me.SwTextBox7.Size = New System.Drawing.Size(448, 24)
+		Me.SwTextBox7.TabIndex = 15
+		Me.SwTextBox7.Z_Val_FieldReference = Nothing
+		Me.SwTextBox7.Z_Val_MaskEdit = ""
+		Me.SwTextBox7.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox7.Z_Val_Required = False
+		Me.SwTextBox7.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox7.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox7.Z_Val_ValidText = Nothing
+		Me.SwTextBox7.ZColumnName = "linkrunner_import_path"
+		Me.SwTextBox7.ZControlId = 0
+		Me.SwTextBox7.ZDataType = Nothing
+		Me.SwTextBox7.ZIsKey = False
+		Me.SwTextBox7.ZNotesMiscKey = False
+		Me.SwTextBox7.ZScreenPartId = 0
+		Me.SwTextBox7.ZTableName = Nothing
+		Me.SwLabel17.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel17.Location = New System.Drawing.Point(32, 240)
+		Me.SwLabel17.Name = "SwLabel17"
+		Me.SwLabel17.Size = New System.Drawing.Size(120, 24)
+		Me.SwLabel17.TabIndex = 14
+		Me.SwLabel17.Text = "Import Location:"
+		Me.SwLabel17.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel17.ZControlId = 0
+		Me.SwFileOpen6.Image = CType(resources.GetObject("SwFileOpen6.Image"), System.Drawing.Image)
+		Me.SwFileOpen6.Location = New System.Drawing.Point(608, 240)
+		Me.SwFileOpen6.MyFieldToUpdate = Me.SwTextBox7
+		Me.SwFileOpen6.Name = "SwFileOpen6"
+		Me.SwFileOpen6.Size = New System.Drawing.Size(32, 25)
+		Me.SwFileOpen6.TabIndex = 16
+		Me.SwFileOpen6.ZFolderOnly = True
+		Me.SwTextBox8.EnableSpellChecking = False
+		Me.SwTextBox8.Location = New System.Drawing.Point(160, 272)
+		Me.SwTextBox8.MaxLength = 20
+		Me.SwTextBox8.Name = "SwTextBox8"
+		Me.SwTextBox8.Size = New System.Drawing.Size(176, 24)
+		Me.SwTextBox8.TabIndex = 18
+		Me.SwTextBox8.Z_Val_FieldReference = Nothing
+		Me.SwTextBox8.Z_Val_MaskEdit = ""
+		Me.SwTextBox8.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox8.Z_Val_Required = False
+		Me.SwTextBox8.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox8.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox8.Z_Val_ValidText = Nothing
+		Me.SwTextBox8.ZColumnName = "linkrunner_patient_file"
+		Me.SwTextBox8.ZControlId = 0
+		Me.SwTextBox8.ZDataType = Nothing
+		Me.SwTextBox8.ZIsKey = False
+		Me.SwTextBox8.ZNotesMiscKey = False
+		Me.SwTextBox8.ZScreenPartId = 0
+		Me.SwTextBox8.ZTableName = Nothing
+		Me.SwLabel18.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel18.Location = New System.Drawing.Point(32, 272)
+		Me.SwLabel18.Name = "SwLabel18"
+		Me.SwLabel18.Size = New System.Drawing.Size(104, 24)
+		Me.SwLabel18.TabIndex = 17
+		Me.SwLabel18.Text = "Patient File:"
+		Me.SwLabel18.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel18.ZControlId = 0
+		Me.SwTextBox6.EnableSpellChecking = False
+		Me.SwTextBox6.Location = New System.Drawing.Point(160, 152)
+		Me.SwTextBox6.MaxLength = 15
+		Me.SwTextBox6.Name = "SwTextBox6"
+		Me.SwTextBox6.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+		Me.SwTextBox6.Size = New System.Drawing.Size(144, 24)
+		Me.SwTextBox6.TabIndex = 9
+		Me.SwTextBox6.Z_Val_FieldReference = Nothing
+		Me.SwTextBox6.Z_Val_MaskEdit = ""
+		Me.SwTextBox6.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox6.Z_Val_Required = False
+		Me.SwTextBox6.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox6.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox6.Z_Val_ValidText = Nothing
+		Me.SwTextBox6.ZColumnName = "medisoft_password"
+		Me.SwTextBox6.ZControlId = 0
+		Me.SwTextBox6.ZDataType = Nothing
+		Me.SwTextBox6.ZIsKey = False
+		Me.SwTextBox6.ZNotesMiscKey = False
+		Me.SwTextBox6.ZScreenPartId = 0
+		Me.SwTextBox6.ZTableName = Nothing
+		Me.SwLabel16.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel16.Location = New System.Drawing.Point(32, 152)
+		Me.SwLabel16.Name = "SwLabel16"
+		Me.SwLabel16.Size = New System.Drawing.Size(104, 24)
+		Me.SwLabel16.TabIndex = 8
+		Me.SwLabel16.Text = "Password:"
+		Me.SwLabel16.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel16.ZControlId = 0
+		Me.SwTextBox5.EnableSpellChecking = False
+		Me.SwTextBox5.Location = New System.Drawing.Point(160, 120)
+		Me.SwTextBox5.MaxLength = 15
+		Me.SwTextBox5.Name = "SwTextBox5"
+		Me.SwTextBox5.Size = New System.Drawing.Size(144, 24)
+		Me.SwTextBox5.TabIndex = 7
+		Me.SwTextBox5.Z_Val_FieldReference = Nothing
+		Me.SwTextBox5.Z_Val_MaskEdit = ""
+		Me.SwTextBox5.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox5.Z_Val_Required = False
+		Me.SwTextBox5.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox5.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox5.Z_Val_ValidText = Nothing
+		Me.SwTextBox5.ZColumnName = "medisoft_user_id"
+		Me.SwTextBox5.ZControlId = 0
+		Me.SwTextBox5.ZDataType = Nothing
+		Me.SwTextBox5.ZIsKey = False
+		Me.SwTextBox5.ZNotesMiscKey = False
+		Me.SwTextBox5.ZScreenPartId = 0
+		Me.SwTextBox5.ZTableName = Nothing
+		Me.SwLabel15.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel15.Location = New System.Drawing.Point(32, 120)
+		Me.SwLabel15.Name = "SwLabel15"
+		Me.SwLabel15.Size = New System.Drawing.Size(104, 24)
+		Me.SwLabel15.TabIndex = 6
+		Me.SwLabel15.Text = "User ID:"
+		Me.SwLabel15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel15.ZControlId = 0
+		Me.SwLabel13.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel13.ForeColor = System.Drawing.Color.RoyalBlue
+		Me.SwLabel13.Location = New System.Drawing.Point(0, 192)
+		Me.SwLabel13.Name = "SwLabel13"
+		Me.SwLabel13.Size = New System.Drawing.Size(168, 23)
+		Me.SwLabel13.TabIndex = 12
+		Me.SwLabel13.Text = "LinkRunner Settings"
+		Me.SwLabel13.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel13.ZControlId = 0
+		Me.SwCheckBox6.BackColor = System.Drawing.Color.Transparent
+		Me.SwCheckBox6.Location = New System.Drawing.Point(8, 216)
+		Me.SwCheckBox6.Name = "SwCheckBox6"
+		Me.SwCheckBox6.Size = New System.Drawing.Size(280, 24)
+		Me.SwCheckBox6.TabIndex = 13
+		Me.SwCheckBox6.Text = "Enable LinkRunner Integration"
+		Me.SwCheckBox6.UseVisualStyleBackColor = False
+		Me.SwCheckBox6.ZCheckedColor = 0
+		Me.SwCheckBox6.ZColumnName = "enable_linkrunner"
+		Me.SwCheckBox6.ZControlId = 0
+		Me.SwCheckBox6.ZDatabaseValue = Nothing
+		Me.SwCheckBox6.ZIsKey = False
+		Me.SwCheckBox6.ZSaveValue = "Y"
+		Me.SwCheckBox6.ZTableName = Nothing
+		Me.SwLabel9.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel9.ForeColor = System.Drawing.Color.RoyalBlue
+		Me.SwLabel9.Location = New System.Drawing.Point(0, 8)
+		Me.SwLabel9.Name = "SwLabel9"
+		Me.SwLabel9.Size = New System.Drawing.Size(168, 23)
+		Me.SwLabel9.TabIndex = 0
+		Me.SwLabel9.Text = "MediSoft Settings"
+		Me.SwLabel9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel9.ZControlId = 0
+		Me.SwTextBox2.EnableSpellChecking = False
+		Me.SwTextBox2.Location = New System.Drawing.Point(160, 56)
+		Me.SwTextBox2.MaxLength = 100
+		Me.SwTextBox2.Name = "SwTextBox2"
+		Me.SwTextBox2.Size = New System.Drawing.Size(448, 24)
+		Me.SwTextBox2.TabIndex = 3
+		Me.SwTextBox2.Z_Val_FieldReference = Nothing
+		Me.SwTextBox2.Z_Val_MaskEdit = ""
+		Me.SwTextBox2.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox2.Z_Val_Required = False
+		Me.SwTextBox2.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox2.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox2.Z_Val_ValidText = Nothing
+		Me.SwTextBox2.ZColumnName = "medisoft_path"
+		Me.SwTextBox2.ZControlId = 0
+		Me.SwTextBox2.ZDataType = Nothing
+		Me.SwTextBox2.ZIsKey = False
+		Me.SwTextBox2.ZNotesMiscKey = False
+		Me.SwTextBox2.ZScreenPartId = 0
+		Me.SwTextBox2.ZTableName = Nothing
+		Me.SwLabel10.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel10.Location = New System.Drawing.Point(32, 56)
+		Me.SwLabel10.Name = "SwLabel10"
+		Me.SwLabel10.Size = New System.Drawing.Size(104, 24)
+		Me.SwLabel10.TabIndex = 2
+		Me.SwLabel10.Text = "Path Location:"
+		Me.SwLabel10.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel10.ZControlId = 0
+		Me.SwFileOpen4.Image = CType(resources.GetObject("SwFileOpen4.Image"), System.Drawing.Image)
+		Me.SwFileOpen4.Location = New System.Drawing.Point(608, 56)
+		Me.SwFileOpen4.MyFieldToUpdate = Me.SwTextBox2
+		Me.SwFileOpen4.Name = "SwFileOpen4"
+		Me.SwFileOpen4.Size = New System.Drawing.Size(32, 25)
+		Me.SwFileOpen4.TabIndex = 98
+		Me.SwFileOpen4.ZFolderOnly = True
+		Me.SwCheckBox4.BackColor = System.Drawing.Color.Transparent
+		Me.SwCheckBox4.Location = New System.Drawing.Point(8, 32)
+		Me.SwCheckBox4.Name = "SwCheckBox4"
+		Me.SwCheckBox4.Size = New System.Drawing.Size(280, 24)
+		Me.SwCheckBox4.TabIndex = 1
+		Me.SwCheckBox4.Text = "Enable MediSoft Integration"
+		Me.SwCheckBox4.UseVisualStyleBackColor = False
+		Me.SwCheckBox4.ZCheckedColor = 0
+		Me.SwCheckBox4.ZColumnName = "enable_medisoft"
+		Me.SwCheckBox4.ZControlId = 0
+		Me.SwCheckBox4.ZDatabaseValue = Nothing
+		Me.SwCheckBox4.ZIsKey = False
+		Me.SwCheckBox4.ZSaveValue = "Y"
+		Me.SwCheckBox4.ZTableName = Nothing
+		Me.SwTextBox3.EnableSpellChecking = False
+		Me.SwTextBox3.Location = New System.Drawing.Point(160, 88)
+		Me.SwTextBox3.MaxLength = 20
+		Me.SwTextBox3.Name = "SwTextBox3"
+		Me.SwTextBox3.Size = New System.Drawing.Size(176, 24)
+		Me.SwTextBox3.TabIndex = 5
+		Me.SwTextBox3.Z_Val_FieldReference = Nothing
+		Me.SwTextBox3.Z_Val_MaskEdit = ""
+		Me.SwTextBox3.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox3.Z_Val_Required = False
+		Me.SwTextBox3.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox3.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox3.Z_Val_ValidText = Nothing
+		Me.SwTextBox3.ZColumnName = "medisoft_file"
+		Me.SwTextBox3.ZControlId = 0
+		Me.SwTextBox3.ZDataType = Nothing
+		Me.SwTextBox3.ZIsKey = False
+		Me.SwTextBox3.ZNotesMiscKey = False
+		Me.SwTextBox3.ZScreenPartId = 0
+		Me.SwTextBox3.ZTableName = Nothing
+		Me.SwLabel11.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel11.Location = New System.Drawing.Point(32, 88)
+		Me.SwLabel11.Name = "SwLabel11"
+		Me.SwLabel11.Size = New System.Drawing.Size(104, 24)
+		Me.SwLabel11.TabIndex = 4
+		Me.SwLabel11.Text = "File Name:"
+		Me.SwLabel11.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel11.ZControlId = 0
+		Me.SwFileOpen5.Image = CType(resources.GetObject("SwFileOpen5.Image"), System.Drawing.Image)
+		Me.SwFileOpen5.Location = New System.Drawing.Point(608, 304)
+		Me.SwFileOpen5.MyFieldToUpdate = Me.SwTextBox4
+		Me.SwFileOpen5.Name = "SwFileOpen5"
+		Me.SwFileOpen5.Size = New System.Drawing.Size(32, 25)
+		Me.SwFileOpen5.TabIndex = 21
+		Me.SwFileOpen5.ZFolderOnly = True
+		Me.SwTextBox4.EnableSpellChecking = False
+		Me.SwTextBox4.Location = New System.Drawing.Point(160, 304)
+		Me.SwTextBox4.MaxLength = 100
+		Me.SwTextBox4.Name = "SwTextBox4"
+		Me.SwTextBox4.Size = New System.Drawing.Size(448, 24)
+		Me.SwTextBox4.TabIndex = 20
+		Me.SwTextBox4.Z_Val_FieldReference = Nothing
+		Me.SwTextBox4.Z_Val_MaskEdit = ""
+		Me.SwTextBox4.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox4.Z_Val_Required = False
+		Me.SwTextBox4.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox4.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox4.Z_Val_ValidText = Nothing
+		Me.SwTextBox4.ZColumnName = "linkrunner_export_path"
+		Me.SwTextBox4.ZControlId = 0
+		Me.SwTextBox4.ZDataType = Nothing
+		Me.SwTextBox4.ZIsKey = False
+		Me.SwTextBox4.ZNotesMiscKey = False
+		Me.SwTextBox4.ZScreenPartId = 0
+		Me.SwTextBox4.ZTableName = Nothing
+		Me.SwLabel12.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel12.Location = New System.Drawing.Point(32, 304)
+		Me.SwLabel12.Name = "SwLabel12"
+		Me.SwLabel12.Size = New System.Drawing.Size(120, 24)
+		Me.SwLabel12.TabIndex = 19
+		Me.SwLabel12.Text = "Export Location:"
+		Me.SwLabel12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel12.ZControlId = 0
+		Me.TabPage2.Controls.Add(Me.SwLabel22)
+		Me.TabPage2.Controls.Add(Me.SwTextBox11)
+		Me.TabPage2.Controls.Add(Me.SwLabel23)
+		Me.TabPage2.Controls.Add(Me.SwLabel5)
+		Me.TabPage2.Controls.Add(Me.txtEzbisPath)
+		Me.TabPage2.Controls.Add(Me.SwLabel6)
+		Me.TabPage2.Controls.Add(Me.SwFileOpen1)
+		Me.TabPage2.Controls.Add(Me.SwCheckBox2)
+		Me.TabPage2.Controls.Add(Me.SwCheckBox3)
+		Me.TabPage2.Controls.Add(Me.SwTextBox1)
+		Me.TabPage2.Controls.Add(Me.SwLabel7)
+		Me.TabPage2.Controls.Add(Me.SwFileOpen2)
+		Me.TabPage2.Controls.Add(Me.txtEZBisExportPath)
+		Me.TabPage2.Controls.Add(Me.SwLabel8)
+		Me.TabPage2.Location = New System.Drawing.Point(4, 27)
+		Me.TabPage2.Name = "TabPage2"
+		Me.TabPage2.Size = New System.Drawing.Size(650, 417)
+		Me.TabPage2.TabIndex = 1
+		Me.TabPage2.Text = "EzBis"
+		Me.SwLabel22.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel22.Location = New System.Drawing.Point(320, 192)
+		Me.SwLabel22.Name = "SwLabel22"
+		Me.SwLabel22.Size = New System.Drawing.Size(120, 24)
+		Me.SwLabel22.TabIndex = 13
+		Me.SwLabel22.Text = "Seconds"
+		Me.SwLabel22.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel22.ZControlId = 0
+		Me.SwTextBox11.EnableSpellChecking = False
+		Me.SwTextBox11.Location = New System.Drawing.Point(160, 192)
+		Me.SwTextBox11.MaxLength = 20
+		Me.SwTextBox11.Name = "SwTextBox11"
+		Me.SwTextBox11.Size = New System.Drawing.Size(144, 24)
+		Me.SwTextBox11.TabIndex = 12
+		Me.SwTextBox11.Z_Val_FieldReference = Nothing
+		Me.SwTextBox11.Z_Val_MaskEdit = ""
+		Me.SwTextBox11.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox11.Z_Val_Required = False
+		Me.SwTextBox11.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox11.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox11.Z_Val_ValidText = Nothing
+		Me.SwTextBox11.ZColumnName = "ezbis_import_every"
+		Me.SwTextBox11.ZControlId = 0
+		Me.SwTextBox11.ZDataType = Nothing
+		Me.SwTextBox11.ZIsKey = False
+		Me.SwTextBox11.ZNotesMiscKey = False
+		Me.SwTextBox11.ZScreenPartId = 0
+		Me.SwTextBox11.ZTableName = Nothing
+		Me.SwLabel23.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel23.Location = New System.Drawing.Point(32, 192)
+		Me.SwLabel23.Name = "SwLabel23"
+		Me.SwLabel23.Size = New System.Drawing.Size(120, 24)
+		Me.SwLabel23.TabIndex = 11
+		Me.SwLabel23.Text = "Import Every:"
+		Me.SwLabel23.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel23.ZControlId = 0
+		Me.TabPage8.Controls.Add(Me.SwLabel67)
+		Me.TabPage8.Controls.Add(Me.SwTextBox12)
+		Me.TabPage8.Controls.Add(Me.SwLabel59)
+		Me.TabPage8.Controls.Add(Me.SwTextBox20)
+		Me.TabPage8.Controls.Add(Me.SwLabel61)
+		Me.TabPage8.Controls.Add(Me.SwFileOpen7)
+		Me.TabPage8.Controls.Add(Me.SwTextBox28)
+		Me.TabPage8.Controls.Add(Me.SwFileOpen8)
+		Me.TabPage8.Controls.Add(Me.SwTextBox29)
+		Me.TabPage8.Controls.Add(Me.SwLabel62)
+		Me.TabPage8.Controls.Add(Me.SwTextBox31)
+		Me.TabPage8.Controls.Add(Me.SwLabel63)
+		Me.TabPage8.Controls.Add(Me.SwLabel64)
+		Me.TabPage8.Controls.Add(Me.SwCheckBox14)
+		Me.TabPage8.Controls.Add(Me.SwTextBox32)
+		Me.TabPage8.Controls.Add(Me.SwLabel65)
+		Me.TabPage8.Controls.Add(Me.SwLabel66)
+		Me.TabPage8.Location = New System.Drawing.Point(4, 27)
+		Me.TabPage8.Name = "TabPage8"
+		Me.TabPage8.Size = New System.Drawing.Size(650, 417)
+		Me.TabPage8.TabIndex = 7
+		Me.TabPage8.Text = "Generic"
+		Me.SwLabel67.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel67.ForeColor = System.Drawing.Color.RoyalBlue
+		Me.SwLabel67.Location = New System.Drawing.Point(8, 8)
+		Me.SwLabel67.Name = "SwLabel67"
+		Me.SwLabel67.Size = New System.Drawing.Size(272, 23)
+		Me.SwLabel67.TabIndex = 0
+		Me.SwLabel67.Text = "ChiroWrite Generic Import Settings"
+		Me.SwLabel67.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel67.ZControlId = 0
+		Me.SwTextBox12.EnableSpellChecking = False
+		Me.SwTextBox12.Location = New System.Drawing.Point(160, 128)
+		Me.SwTextBox12.MaxLength = 20
+		Me.SwTextBox12.Name = "SwTextBox12"
+		Me.SwTextBox12.Size = New System.Drawing.Size(144, 24)
+		Me.SwTextBox12.TabIndex = 8
+		Me.SwTextBox12.Z_Val_FieldReference = Nothing
+		Me.SwTextBox12.Z_Val_MaskEdit = ""
+		Me.SwTextBox12.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox12.Z_Val_Required = False
+		Me.SwTextBox12.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox12.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox12.Z_Val_ValidText = Nothing
+		Me.SwTextBox12.ZColumnName = "generic_check_in_out_file"
+		Me.SwTextBox12.ZControlId = 0
+		Me.SwTextBox12.ZDataType = Nothing
+		Me.SwTextBox12.ZIsKey = False
+		Me.SwTextBox12.ZNotesMiscKey = False
+		Me.SwTextBox12.ZScreenPartId = 0
+		Me.SwTextBox12.ZTableName = Nothing
+		Me.SwLabel59.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel59.Location = New System.Drawing.Point(32, 128)
+		Me.SwLabel59.Name = "SwLabel59"
+		Me.SwLabel59.Size = New System.Drawing.Size(136, 24)
+		Me.SwLabel59.TabIndex = 7
+		Me.SwLabel59.Text = "Check In/Out File:"
+		Me.SwLabel59.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel59.ZControlId = 0
+		Me.SwTextBox20.EnableSpellChecking = False
+		Me.SwTextBox20.Location = New System.Drawing.Point(160, 192)
+		Me.SwTextBox20.MaxLength = 20
+		Me.SwTextBox20.Name = "SwTextBox20"
+		Me.SwTextBox20.Size = New System.Drawing.Size(144, 24)
+		Me.SwTextBox20.TabIndex = 13
+		Me.SwTextBox20.Z_Val_FieldReference = Nothing
+		Me.SwTextBox20.Z_Val_MaskEdit = ""
+		Me.SwTextBox20.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox20.Z_Val_Required = False
+		Me.SwTextBox20.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox20.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox20.Z_Val_ValidText = Nothing
+		Me.SwTextBox20.ZColumnName = "generic_export_file"
+		Me.SwTextBox20.ZControlId = 0
+		Me.SwTextBox20.ZDataType = Nothing
+		Me.SwTextBox20.ZIsKey = False
+		Me.SwTextBox20.ZNotesMiscKey = False
+		Me.SwTextBox20.ZScreenPartId = 0
+		Me.SwTextBox20.ZTableName = Nothing
+		Me.SwLabel61.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel61.Location = New System.Drawing.Point(32, 192)
+		Me.SwLabel61.Name = "SwLabel61"
+		Me.SwLabel61.Size = New System.Drawing.Size(120, 24)
+		Me.SwLabel61.TabIndex = 12
+		Me.SwLabel61.Text = "Charges File:"
+		Me.SwLabel61.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel61.ZControlId = 0
+		Me.SwFileOpen7.Image = CType(resources.GetObject("SwFileOpen7.Image"), System.Drawing.Image)
+		Me.SwFileOpen7.Location = New System.Drawing.Point(608, 64)
+		Me.SwFileOpen7.MyFieldToUpdate = Me.SwTextBox28
+		Me.SwFileOpen7.Name = "SwFileOpen7"
+		Me.SwFileOpen7.Size = New System.Drawing.Size(32, 25)
+		Me.SwFileOpen7.TabIndex = 4
+		Me.SwFileOpen7.ZFolderOnly = True
+		Me.SwTextBox28.EnableSpellChecking = False
+		Me.SwTextBox28.Location = New System.Drawing.Point(160, 64)
+		Me.SwTextBox28.MaxLength = 100
+		Me.SwTextBox28.Name = "SwTextBox28"
+		Me.SwTextBox28.Size = New System.Drawing.Size(448, 24)
+		Me.SwTextBox28.TabIndex = 3
+		Me.SwTextBox28.Z_Val_FieldReference = Nothing
+		Me.SwTextBox28.Z_Val_MaskEdit = ""
+		Me.SwTextBox28.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox28.Z_Val_Required = False
+		Me.SwTextBox28.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox28.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox28.Z_Val_ValidText = Nothing
+		Me.SwTextBox28.ZColumnName = "generic_import_path"
+		Me.SwTextBox28.ZControlId = 0
+		Me.SwTextBox28.ZDataType = Nothing
+		Me.SwTextBox28.ZIsKey = False
+		Me.SwTextBox28.ZNotesMiscKey = False
+		Me.SwTextBox28.ZScreenPartId = 0
+		Me.SwTextBox28.ZTableName = Nothing
+		Me.SwFileOpen8.Image = CType(resources.GetObject("SwFileOpen8.Image"), System.Drawing.Image)
+		Me.SwFileOpen8.Location = New System.Drawing.Point(608, 160)
+		Me.SwFileOpen8.MyFieldToUpdate = Me.SwTextBox29
+		Me.SwFileOpen8.Name = "SwFileOpen8"
+		Me.SwFileOpen8.Size = New System.Drawing.Size(32, 25)
+		Me.SwFileOpen8.TabIndex = 11
+		Me.SwFileOpen8.ZFolderOnly = True
+		Me.SwTextBox29.EnableSpellChecking = False
+		Me.SwTextBox29.Location = New System.Drawing.Point(160, 160)
+		Me.SwTextBox29.MaxLength = 100
+		Me.SwTextBox29.Name = "SwTextBox29"
+		Me.SwTextBox29.Size = New System.Drawing.Size(448, 24)
+		Me.SwTextBox29.TabIndex = 10
+		Me.SwTextBox29.Z_Val_FieldReference = Nothing
+		Me.SwTextBox29.Z_Val_MaskEdit = ""
+		Me.SwTextBox29.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+		Me.SwTextBox29.Z_Val_Required = False
+		Me.SwTextBox29.Z_Val_ShowErrorIcon = False
+		Me.SwTextBox29.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+		Me.SwTextBox29.Z_Val_ValidText = Nothing
+		Me.SwTextBox29.ZColumnName = "generic_export_path"
+		Me.SwTextBox29.ZControlId = 0
+		Me.SwTextBox29.ZDataType = Nothing
+		Me.SwTextBox29.ZIsKey = False
+		Me.SwTextBox29.ZNotesMiscKey = False
+		Me.SwTextBox29.ZScreenPartId = 0
+		Me.SwTextBox29.ZTableName = Nothing
+		Me.SwLabel62.BackColor = System.Drawing.Color.Transparent
+		Me.SwLabel62.Location = New System.Drawing.Point(312, 224)
+		Me.SwLabel62.Name = "SwLabel62"
+		Me.SwLabel62.Size = New System.Drawing.Size(88, 24)
+		Me.SwLabel62.TabIndex = 16
+		Me.SwLabel62.Text = "Seconds"
+		Me.SwLabel62.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+		Me.SwLabel62.ZControlId = 0
+		Me.SwTextBox31.EnableSpellChecking = False
+		Me.SwTextBox31.Location = New System.Drawing.Point(160, 224)
+		Me.SwTextBox31.MaxLength = 5
+	End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,53 @@
+Partial Public Class ProviderEdit
+    Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
+
+    Friend WithEvents pbEdit As Melralin.Solutions.swWindowControls.swButtonGeneric
+    Friend WithEvents lblRcopiaPassword As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents pbRemove As Melralin.Solutions.swWindowControls.swButtonGeneric
+    Friend WithEvents SwCheckBox2 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbMainProvider As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents btnPhysiotec As Melralin.Solutions.swWindowControls.swButtonGeneric
+    Friend WithEvents cbAddedToPhysiotec As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents SwButtonGeneric1 As Melralin.Solutions.swWindowControls.swButtonGeneric
+    Friend WithEvents TabPageWorkDays As System.Windows.Forms.TabPage
+    Friend WithEvents SwLabel23 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents cbMonday As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbTuesday As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbWednesday As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbThursday As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbFriday As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSaturday As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSunday As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cmbMondayStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbMondayBreakStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbTuesdayStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbTuesdayBreakStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbWednesdayStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbWednesdayBreakStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbThursdayStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbThursdayBreakStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbFridayStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbFridayBreakStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbSaturdayStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbSaturdayBreakStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbSundayStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbSundayBreakStartTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents Label2 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents Label3 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents cmbMondayBreakEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbMondayEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbTuesdayBreakEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbTuesdayEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbWednesdayBreakEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbWednesdayEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbThursdayBreakEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbThursdayEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbFridayBreakEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbFridayEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbSaturdayBreakEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbSaturdayEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbSundayBreakEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents cmbSundayEndTime As Melralin.Solutions.swWindowControls.swComboBox
+    Friend WithEvents Label7 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents Label6 As Melralin.Solutions.swWindowControls.swLabel
+End Class

@@ -1,0 +1,716 @@
+Imports Melralin.Solutions
+Partial Class SystemDefaults
+  Inherits swfrmStandardSave.swfrmStandardSave
+
+#Region "Windows Form Designer generated code"
+
+  <System.Diagnostics.DebuggerStepThrough()> _
+  Private Sub InitializeComponentPart5()
+    Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(SystemDefaults))
+    Me.txtChargeIdRegion_3_4.Location = New System.Drawing.Point(513, 290)
+    Me.txtChargeIdRegion_3_4.MaxLength = 1000
+    Me.txtChargeIdRegion_3_4.Name = "txtChargeIdRegion_3_4"
+    Me.txtChargeIdRegion_3_4.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+    Me.txtChargeIdRegion_3_4.Size = New System.Drawing.Size(32, 24)
+    Me.txtChargeIdRegion_3_4.TabIndex = 256
+    Me.txtChargeIdRegion_3_4.Z_Val_FieldReference = Nothing
+    Me.txtChargeIdRegion_3_4.Z_Val_MaskEdit = ""
+    Me.txtChargeIdRegion_3_4.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+    Me.txtChargeIdRegion_3_4.Z_Val_Required = False
+    Me.txtChargeIdRegion_3_4.Z_Val_ShowErrorIcon = False
+    Me.txtChargeIdRegion_3_4.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+    Me.txtChargeIdRegion_3_4.Z_Val_ValidText = Nothing
+    Me.txtChargeIdRegion_3_4.ZColumnName = "region_3_4_charge_id"
+    Me.txtChargeIdRegion_3_4.ZControlId = 0
+    Me.txtChargeIdRegion_3_4.ZDataType = "Number"
+    Me.txtChargeIdRegion_3_4.ZIsKey = False
+    Me.txtChargeIdRegion_3_4.ZNotesMiscKey = False
+    Me.txtChargeIdRegion_3_4.ZScreenPartId = 0
+    Me.txtChargeIdRegion_3_4.ZTableName = Nothing
+    Me.txtChargeIdRegion_5.EnableSpellChecking = False
+    Me.txtChargeIdRegion_5.Location = New System.Drawing.Point(513, 321)
+    Me.txtChargeIdRegion_5.MaxLength = 1000
+    Me.txtChargeIdRegion_5.Name = "txtChargeIdRegion_5"
+    Me.txtChargeIdRegion_5.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+    Me.txtChargeIdRegion_5.Size = New System.Drawing.Size(32, 24)
+    Me.txtChargeIdRegion_5.TabIndex = 257
+    Me.txtChargeIdRegion_5.Z_Val_FieldReference = Nothing
+    Me.txtChargeIdRegion_5.Z_Val_MaskEdit = ""
+    Me.txtChargeIdRegion_5.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+    Me.txtChargeIdRegion_5.Z_Val_Required = False
+    Me.txtChargeIdRegion_5.Z_Val_ShowErrorIcon = False
+    Me.txtChargeIdRegion_5.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+    Me.txtChargeIdRegion_5.Z_Val_ValidText = Nothing
+    Me.txtChargeIdRegion_5.ZColumnName = "region_5_charge_id"
+    Me.txtChargeIdRegion_5.ZControlId = 0
+    Me.txtChargeIdRegion_5.ZDataType = "Number"
+    Me.txtChargeIdRegion_5.ZIsKey = False
+    Me.txtChargeIdRegion_5.ZNotesMiscKey = False
+    Me.txtChargeIdRegion_5.ZScreenPartId = 0
+    Me.txtChargeIdRegion_5.ZTableName = Nothing
+    Me.SwLabel65.BackColor = System.Drawing.Color.Transparent
+    Me.SwLabel65.Location = New System.Drawing.Point(12, 548)
+    Me.SwLabel65.Name = "SwLabel65"
+    Me.SwLabel65.Size = New System.Drawing.Size(260, 24)
+    Me.SwLabel65.TabIndex = 26
+    Me.SwLabel65.Text = "Split group charges when exporting:"
+    Me.SwLabel65.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.SwLabel65.ZControlId = 0
+    Me.ptGlobal5.BackColor = System.Drawing.SystemColors.Control
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox155)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox153)
+    Me.ptGlobal5.Controls.Add(Me.txtPdfPassword)
+    Me.ptGlobal5.Controls.Add(Me.SwLabel85)
+    Me.ptGlobal5.Controls.Add(Me.SwFileOpen10)
+    Me.ptGlobal5.Controls.Add(Me.txtPDFExportPath)
+    Me.ptGlobal5.Controls.Add(Me.lblPDFExport)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox133)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox126)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox124)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox123)
+    Me.ptGlobal5.Controls.Add(Me.cmbDefaultTrendsGraph)
+    Me.ptGlobal5.Controls.Add(Me.SwLabel79)
+    Me.ptGlobal5.Controls.Add(Me.SwLabel78)
+    Me.ptGlobal5.Controls.Add(Me.SwPanel22)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox116)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox93)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox92)
+    Me.ptGlobal5.Controls.Add(Me.SwLabel77)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox91)
+    Me.ptGlobal5.Controls.Add(Me.cbNeuroReflexPlus)
+    Me.ptGlobal5.Controls.Add(Me.SwTextBox21)
+    Me.ptGlobal5.Controls.Add(Me.SwLabel67)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox113)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox114)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox115)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox112)
+    Me.ptGlobal5.Controls.Add(Me.SwCheckBox111)
+    Me.ptGlobal5.Controls.Add(Me.txtNotesLockingPassword)
+    Me.ptGlobal5.Controls.Add(Me.SwLabel64)
+    Me.ptGlobal5.Controls.Add(Me.txtNotesLockingNoDays)
+    Me.ptGlobal5.Controls.Add(Me.SwLabel63)
+    Me.ptGlobal5.Controls.Add(Me.cbLockNotes)
+    Me.ptGlobal5.Location = New System.Drawing.Point(4, 27)
+    Me.ptGlobal5.Name = "ptGlobal5"
+    Me.ptGlobal5.Size = New System.Drawing.Size(874, 577)
+    Me.ptGlobal5.TabIndex = 12
+    Me.ptGlobal5.Text = "Global 5"
+    Me.SwCheckBox153.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox153.Location = New System.Drawing.Point(278, 402)
+    Me.SwCheckBox153.Name = "SwCheckBox153"
+    Me.SwCheckBox153.Size = New System.Drawing.Size(351, 24)
+    Me.SwCheckBox153.TabIndex = 23
+    Me.SwCheckBox153.Text = "Show date of birth on patient search"
+    Me.SwCheckBox153.UseVisualStyleBackColor = False
+    Me.SwCheckBox153.ZCheckedColor = 0
+    Me.SwCheckBox153.ZColumnName = "search_by_dob"
+    Me.SwCheckBox153.ZControlId = 0
+    Me.SwCheckBox153.ZDatabaseValue = Nothing
+    Me.SwCheckBox153.ZIsKey = False
+    Me.SwCheckBox153.ZSaveValue = "Y"
+    Me.SwCheckBox153.ZTableName = Nothing
+    Me.txtPdfPassword.EnableSpellChecking = False
+    Me.txtPdfPassword.Location = New System.Drawing.Point(137, 520)
+    Me.txtPdfPassword.MaxLength = 15
+    Me.txtPdfPassword.Name = "txtPdfPassword"
+    Me.txtPdfPassword.Size = New System.Drawing.Size(368, 24)
+    Me.txtPdfPassword.TabIndex = 30
+    Me.txtPdfPassword.Z_Val_FieldReference = Nothing
+    Me.txtPdfPassword.Z_Val_MaskEdit = ""
+    Me.txtPdfPassword.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+    Me.txtPdfPassword.Z_Val_Required = False
+    Me.txtPdfPassword.Z_Val_ShowErrorIcon = False
+    Me.txtPdfPassword.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+    Me.txtPdfPassword.Z_Val_ValidText = ""
+    Me.txtPdfPassword.ZColumnName = "pdf_password"
+    Me.txtPdfPassword.ZControlId = 0
+    Me.txtPdfPassword.ZDataType = ""
+    Me.txtPdfPassword.ZIsKey = False
+    Me.txtPdfPassword.ZNotesMiscKey = False
+    Me.txtPdfPassword.ZScreenPartId = 0
+    Me.txtPdfPassword.ZTableName = Nothing
+    Me.SwLabel85.BackColor = System.Drawing.Color.Transparent
+    Me.SwLabel85.Location = New System.Drawing.Point(11, 520)
+    Me.SwLabel85.Name = "SwLabel85"
+    Me.SwLabel85.Size = New System.Drawing.Size(144, 23)
+    Me.SwLabel85.TabIndex = 29
+    Me.SwLabel85.Text = "PDF Password:"
+    Me.SwLabel85.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.SwLabel85.ZControlId = 0
+    Me.SwFileOpen10.Image = CType(resources.GetObject("SwFileOpen10.Image"), System.Drawing.Image)
+    Me.SwFileOpen10.Location = New System.Drawing.Point(505, 490)
+    Me.SwFileOpen10.MyFieldToUpdate = Me.txtPDFExportPath
+    Me.SwFileOpen10.Name = "SwFileOpen10"
+    Me.SwFileOpen10.Size = New System.Drawing.Size(32, 25)
+    Me.SwFileOpen10.TabIndex = 28
+    Me.SwFileOpen10.ZFolderOnly = True
+    Me.txtPDFExportPath.EnableSpellChecking = False
+    Me.txtPDFExportPath.Location = New System.Drawing.Point(137, 490)
+    Me.txtPDFExportPath.MaxLength = 100
+    Me.txtPDFExportPath.Name = "txtPDFExportPath"
+    Me.txtPDFExportPath.Size = New System.Drawing.Size(368, 24)
+    Me.txtPDFExportPath.TabIndex = 27
+    Me.txtPDFExportPath.Z_Val_FieldReference = Nothing
+    Me.txtPDFExportPath.Z_Val_MaskEdit = ""
+    Me.txtPDFExportPath.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+    Me.txtPDFExportPath.Z_Val_Required = False
+    Me.txtPDFExportPath.Z_Val_ShowErrorIcon = False
+    Me.txtPDFExportPath.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+    Me.txtPDFExportPath.Z_Val_ValidText = Nothing
+    Me.txtPDFExportPath.ZColumnName = "pdf_export_path"
+    Me.txtPDFExportPath.ZControlId = 0
+    Me.txtPDFExportPath.ZDataType = Nothing
+    Me.txtPDFExportPath.ZIsKey = False
+    Me.txtPDFExportPath.ZNotesMiscKey = False
+    Me.txtPDFExportPath.ZScreenPartId = 0
+    Me.txtPDFExportPath.ZTableName = Nothing
+    Me.lblPDFExport.BackColor = System.Drawing.Color.Transparent
+    Me.lblPDFExport.Location = New System.Drawing.Point(11, 491)
+    Me.lblPDFExport.Name = "lblPDFExport"
+    Me.lblPDFExport.Size = New System.Drawing.Size(160, 23)
+    Me.lblPDFExport.TabIndex = 26
+    Me.lblPDFExport.Text = "PDF Export Path:"
+    Me.lblPDFExport.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.lblPDFExport.ZControlId = 0
+    Me.SwCheckBox133.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox133.Location = New System.Drawing.Point(12, 462)
+    Me.SwCheckBox133.Name = "SwCheckBox133"
+    Me.SwCheckBox133.Size = New System.Drawing.Size(584, 24)
+    Me.SwCheckBox133.TabIndex = 25
+    Me.SwCheckBox133.Text = "Enable First Click Dropdowns In Subluxations And Fixations List"
+    Me.SwCheckBox133.UseVisualStyleBackColor = False
+    Me.SwCheckBox133.ZCheckedColor = 0
+    Me.SwCheckBox133.ZColumnName = "one_click_combo_drop"
+    Me.SwCheckBox133.ZControlId = 0
+    Me.SwCheckBox133.ZDatabaseValue = Nothing
+    Me.SwCheckBox133.ZIsKey = False
+    Me.SwCheckBox133.ZSaveValue = "Y"
+    Me.SwCheckBox133.ZTableName = Nothing
+    Me.SwCheckBox126.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox126.Location = New System.Drawing.Point(12, 432)
+    Me.SwCheckBox126.Name = "SwCheckBox126"
+    Me.SwCheckBox126.Size = New System.Drawing.Size(584, 24)
+    Me.SwCheckBox126.TabIndex = 24
+    Me.SwCheckBox126.Text = "Show warning before erasing on worxflow"
+    Me.SwCheckBox126.UseVisualStyleBackColor = False
+    Me.SwCheckBox126.ZCheckedColor = 0
+    Me.SwCheckBox126.ZColumnName = "prompt_erase_warning"
+    Me.SwCheckBox126.ZControlId = 0
+    Me.SwCheckBox126.ZDatabaseValue = Nothing
+    Me.SwCheckBox126.ZIsKey = False
+    Me.SwCheckBox126.ZSaveValue = "Y"
+    Me.SwCheckBox126.ZTableName = Nothing
+    Me.SwCheckBox124.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox124.Location = New System.Drawing.Point(12, 402)
+    Me.SwCheckBox124.Name = "SwCheckBox124"
+    Me.SwCheckBox124.Size = New System.Drawing.Size(248, 24)
+    Me.SwCheckBox124.TabIndex = 22
+    Me.SwCheckBox124.Text = "Allow patient search by phone"
+    Me.SwCheckBox124.UseVisualStyleBackColor = False
+    Me.SwCheckBox124.ZCheckedColor = 0
+    Me.SwCheckBox124.ZColumnName = "search_by_phone"
+    Me.SwCheckBox124.ZControlId = 0
+    Me.SwCheckBox124.ZDatabaseValue = Nothing
+    Me.SwCheckBox124.ZIsKey = False
+    Me.SwCheckBox124.ZSaveValue = "Y"
+    Me.SwCheckBox124.ZTableName = Nothing
+    Me.SwCheckBox123.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox123.Location = New System.Drawing.Point(12, 372)
+    Me.SwCheckBox123.Name = "SwCheckBox123"
+    Me.SwCheckBox123.Size = New System.Drawing.Size(584, 24)
+    Me.SwCheckBox123.TabIndex = 21
+    Me.SwCheckBox123.Text = "Enable prior fixations to be saved"
+    Me.SwCheckBox123.UseVisualStyleBackColor = False
+    Me.SwCheckBox123.ZCheckedColor = 0
+    Me.SwCheckBox123.ZColumnName = "enable_prior_fixation"
+    Me.SwCheckBox123.ZControlId = 0
+    Me.SwCheckBox123.ZDatabaseValue = Nothing
+    Me.SwCheckBox123.ZIsKey = False
+    Me.SwCheckBox123.ZSaveValue = "Y"
+    Me.SwCheckBox123.ZTableName = Nothing
+    Me.cmbDefaultTrendsGraph.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+    Me.cmbDefaultTrendsGraph.Location = New System.Drawing.Point(653, 342)
+    Me.cmbDefaultTrendsGraph.Name = "cmbDefaultTrendsGraph"
+    Me.cmbDefaultTrendsGraph.Size = New System.Drawing.Size(163, 26)
+    Me.cmbDefaultTrendsGraph.TabIndex = 20
+    Me.cmbDefaultTrendsGraph.ZColumnName = "default_trends_graph"
+    Me.cmbDefaultTrendsGraph.ZComboBoxId = -126
+    Me.cmbDefaultTrendsGraph.ZControlId = 0
+    Me.cmbDefaultTrendsGraph.ZDataType = "String"
+    Me.cmbDefaultTrendsGraph.ZIsKey = False
+    Me.cmbDefaultTrendsGraph.ZTableName = Nothing
+    Me.SwLabel79.BackColor = System.Drawing.Color.Transparent
+    Me.SwLabel79.Location = New System.Drawing.Point(556, 342)
+    Me.SwLabel79.Name = "SwLabel79"
+    Me.SwLabel79.Size = New System.Drawing.Size(101, 24)
+    Me.SwLabel79.TabIndex = 19
+    Me.SwLabel79.Text = "Graph From:"
+    Me.SwLabel79.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.SwLabel79.ZControlId = 0
+    Me.SwLabel78.BackColor = System.Drawing.Color.Transparent
+    Me.SwLabel78.Location = New System.Drawing.Point(275, 342)
+    Me.SwLabel78.Name = "SwLabel78"
+    Me.SwLabel78.Size = New System.Drawing.Size(78, 23)
+    Me.SwLabel78.TabIndex = 18
+    Me.SwLabel78.Text = "Default to:"
+    Me.SwLabel78.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.SwLabel78.ZControlId = 0
+    Me.SwPanel22.BackColor = System.Drawing.Color.Transparent
+    Me.SwPanel22.Controls.Add(Me.SwRadioButton53)
+    Me.SwPanel22.Controls.Add(Me.SwRadioButton54)
+    Me.SwPanel22.Location = New System.Drawing.Point(372, 342)
+    Me.SwPanel22.Name = "SwPanel22"
+    Me.SwPanel22.Size = New System.Drawing.Size(216, 24)
+    Me.SwPanel22.TabIndex = 260
+    Me.SwPanel22.ZColumnName = ""
+    Me.SwPanel22.ZPanelType = 1
+    Me.SwRadioButton53.BackColor = System.Drawing.Color.Transparent
+    Me.SwRadioButton53.Location = New System.Drawing.Point(0, 0)
+    Me.SwRadioButton53.Name = "SwRadioButton53"
+    Me.SwRadioButton53.Size = New System.Drawing.Size(112, 24)
+    Me.SwRadioButton53.TabIndex = 0
+    Me.SwRadioButton53.Text = "Symptoms"
+    Me.SwRadioButton53.UseVisualStyleBackColor = False
+    Me.SwRadioButton53.ZCheckedColor = 0
+    Me.SwRadioButton53.ZColumnName = "default_trends_to"
+    Me.SwRadioButton53.ZControlId = 0
+    Me.SwRadioButton53.ZDatabaseValue = Nothing
+    Me.SwRadioButton53.ZFamily = 1
+    Me.SwRadioButton53.ZIsKey = False
+    Me.SwRadioButton53.ZSaveValue = ""
+    Me.SwRadioButton53.ZTableName = Nothing
+    Me.SwRadioButton54.BackColor = System.Drawing.Color.Transparent
+    Me.SwRadioButton54.Location = New System.Drawing.Point(112, 0)
+    Me.SwRadioButton54.Name = "SwRadioButton54"
+    Me.SwRadioButton54.Size = New System.Drawing.Size(104, 24)
+    Me.SwRadioButton54.TabIndex = 1
+    Me.SwRadioButton54.Text = "Pain"
+    Me.SwRadioButton54.UseVisualStyleBackColor = False
+    Me.SwRadioButton54.ZCheckedColor = 0
+    Me.SwRadioButton54.ZColumnName = "default_trends_to"
+    Me.SwRadioButton54.ZControlId = 0
+    Me.SwRadioButton54.ZDatabaseValue = Nothing
+    Me.SwRadioButton54.ZFamily = 0
+    Me.SwRadioButton54.ZIsKey = False
+    Me.SwRadioButton54.ZSaveValue = ""
+    Me.SwRadioButton54.ZTableName = Nothing
+    Me.SwCheckBox116.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox116.Location = New System.Drawing.Point(12, 342)
+    Me.SwCheckBox116.Name = "SwCheckBox116"
+    Me.SwCheckBox116.Size = New System.Drawing.Size(242, 24)
+    Me.SwCheckBox116.TabIndex = 17
+    Me.SwCheckBox116.Text = "Open travel card to trends tab"
+    Me.SwCheckBox116.UseVisualStyleBackColor = False
+    Me.SwCheckBox116.ZCheckedColor = 0
+    Me.SwCheckBox116.ZColumnName = "default_travel_card_trends"
+    Me.SwCheckBox116.ZControlId = 0
+    Me.SwCheckBox116.ZDatabaseValue = Nothing
+    Me.SwCheckBox116.ZIsKey = False
+    Me.SwCheckBox116.ZSaveValue = "Y"
+    Me.SwCheckBox116.ZTableName = Nothing
+    Me.SwCheckBox93.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox93.Location = New System.Drawing.Point(12, 312)
+    Me.SwCheckBox93.Name = "SwCheckBox93"
+    Me.SwCheckBox93.Size = New System.Drawing.Size(400, 24)
+    Me.SwCheckBox93.TabIndex = 16
+    Me.SwCheckBox93.Text = "Expand notes and comments boxes on click"
+    Me.SwCheckBox93.UseVisualStyleBackColor = False
+    Me.SwCheckBox93.ZCheckedColor = 0
+    Me.SwCheckBox93.ZColumnName = "expand_notes_text"
+    Me.SwCheckBox93.ZControlId = 0
+    Me.SwCheckBox93.ZDatabaseValue = Nothing
+    Me.SwCheckBox93.ZIsKey = False
+    Me.SwCheckBox93.ZSaveValue = "Y"
+    Me.SwCheckBox93.ZTableName = Nothing
+    Me.SwCheckBox92.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox92.Location = New System.Drawing.Point(372, 282)
+    Me.SwCheckBox92.Name = "SwCheckBox92"
+    Me.SwCheckBox92.Size = New System.Drawing.Size(400, 24)
+    Me.SwCheckBox92.TabIndex = 15
+    Me.SwCheckBox92.Text = "Print Plan visit counters on notes"
+    Me.SwCheckBox92.UseVisualStyleBackColor = False
+    Me.SwCheckBox92.ZCheckedColor = 0
+    Me.SwCheckBox92.ZColumnName = "print_plan_counter"
+    Me.SwCheckBox92.ZControlId = 0
+    Me.SwCheckBox92.ZDatabaseValue = Nothing
+    Me.SwCheckBox92.ZIsKey = False
+    Me.SwCheckBox92.ZSaveValue = "Y"
+    Me.SwCheckBox92.ZTableName = Nothing
+    Me.SwLabel77.BackColor = System.Drawing.Color.Transparent
+    Me.SwLabel77.Location = New System.Drawing.Point(428, 252)
+    Me.SwLabel77.Name = "SwLabel77"
+    Me.SwLabel77.Size = New System.Drawing.Size(77, 23)
+    Me.SwLabel77.TabIndex = 13
+    Me.SwLabel77.Text = "seconds"
+    Me.SwLabel77.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.SwLabel77.ZControlId = 0
+    Me.SwCheckBox91.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox91.Location = New System.Drawing.Point(12, 282)
+    Me.SwCheckBox91.Name = "SwCheckBox91"
+    Me.SwCheckBox91.Size = New System.Drawing.Size(242, 24)
+    Me.SwCheckBox91.TabIndex = 14
+    Me.SwCheckBox91.Text = "Enable Plan visit counters"
+    Me.SwCheckBox91.UseVisualStyleBackColor = False
+    Me.SwCheckBox91.ZCheckedColor = 0
+    Me.SwCheckBox91.ZColumnName = "enable_plan_counter"
+    Me.SwCheckBox91.ZControlId = 0
+    Me.SwCheckBox91.ZDatabaseValue = Nothing
+    Me.SwCheckBox91.ZIsKey = False
+    Me.SwCheckBox91.ZSaveValue = "Y"
+    Me.SwCheckBox91.ZTableName = Nothing
+    Me.cbNeuroReflexPlus.BackColor = System.Drawing.Color.Transparent
+    Me.cbNeuroReflexPlus.Location = New System.Drawing.Point(12, 72)
+    Me.cbNeuroReflexPlus.Name = "cbNeuroReflexPlus"
+    Me.cbNeuroReflexPlus.Size = New System.Drawing.Size(833, 24)
+    Me.cbNeuroReflexPlus.TabIndex = 5
+    Me.cbNeuroReflexPlus.Text = "Neuro Reflexes defaults to 2+"
+    Me.cbNeuroReflexPlus.UseVisualStyleBackColor = False
+    Me.cbNeuroReflexPlus.ZCheckedColor = 0
+    Me.cbNeuroReflexPlus.ZColumnName = "neuro_reflex_plus"
+    Me.cbNeuroReflexPlus.ZControlId = 0
+    Me.cbNeuroReflexPlus.ZDatabaseValue = Nothing
+    Me.cbNeuroReflexPlus.ZIsKey = False
+    Me.cbNeuroReflexPlus.ZSaveValue = "Y"
+    Me.cbNeuroReflexPlus.ZTableName = Nothing
+    Me.SwTextBox21.EnableSpellChecking = False
+    Me.SwTextBox21.Location = New System.Drawing.Point(374, 252)
+    Me.SwTextBox21.MaxLength = 15
+    Me.SwTextBox21.Name = "SwTextBox21"
+    Me.SwTextBox21.Size = New System.Drawing.Size(44, 24)
+    Me.SwTextBox21.TabIndex = 12
+    Me.SwTextBox21.Z_Val_FieldReference = Nothing
+    Me.SwTextBox21.Z_Val_MaskEdit = ""
+    Me.SwTextBox21.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+    Me.SwTextBox21.Z_Val_Required = False
+    Me.SwTextBox21.Z_Val_ShowErrorIcon = False
+    Me.SwTextBox21.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+    Me.SwTextBox21.Z_Val_ValidText = ""
+    Me.SwTextBox21.ZColumnName = "custom_highlight_time"
+    Me.SwTextBox21.ZControlId = 0
+    Me.SwTextBox21.ZDataType = ""
+    Me.SwTextBox21.ZIsKey = False
+    Me.SwTextBox21.ZNotesMiscKey = False
+    Me.SwTextBox21.ZScreenPartId = 0
+    Me.SwTextBox21.ZTableName = Nothing
+    Me.SwLabel67.BackColor = System.Drawing.Color.Transparent
+    Me.SwLabel67.Location = New System.Drawing.Point(11, 252)
+    Me.SwLabel67.Name = "SwLabel67"
+    Me.SwLabel67.Size = New System.Drawing.Size(376, 23)
+    Me.SwLabel67.TabIndex = 11
+    Me.SwLabel67.Text = "Custom buttons  - Time for hover-over to stay visible:"
+    Me.SwLabel67.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.SwLabel67.ZControlId = 0
+    Me.SwCheckBox113.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox113.Location = New System.Drawing.Point(12, 222)
+    Me.SwCheckBox113.Name = "SwCheckBox113"
+    Me.SwCheckBox113.Size = New System.Drawing.Size(400, 24)
+    Me.SwCheckBox113.TabIndex = 10
+    Me.SwCheckBox113.Text = "Auto Select ""Include Plan"" on Travel Card"
+    Me.SwCheckBox113.UseVisualStyleBackColor = False
+    Me.SwCheckBox113.ZCheckedColor = 0
+    Me.SwCheckBox113.ZColumnName = "auto_select_include_plan"
+    Me.SwCheckBox113.ZControlId = 0
+    Me.SwCheckBox113.ZDatabaseValue = Nothing
+    Me.SwCheckBox113.ZIsKey = False
+    Me.SwCheckBox113.ZSaveValue = "Y"
+    Me.SwCheckBox113.ZTableName = Nothing
+    Me.SwCheckBox114.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox114.Location = New System.Drawing.Point(12, 192)
+    Me.SwCheckBox114.Name = "SwCheckBox114"
+    Me.SwCheckBox114.Size = New System.Drawing.Size(400, 24)
+    Me.SwCheckBox114.TabIndex = 9
+    Me.SwCheckBox114.Text = "Auto Select ""Include Assessment"" on Travel Card"
+    Me.SwCheckBox114.UseVisualStyleBackColor = False
+    Me.SwCheckBox114.ZCheckedColor = 0
+    Me.SwCheckBox114.ZColumnName = "auto_select_include_assessment"
+    Me.SwCheckBox114.ZControlId = 0
+    Me.SwCheckBox114.ZDatabaseValue = Nothing
+    Me.SwCheckBox114.ZIsKey = False
+    Me.SwCheckBox114.ZSaveValue = "Y"
+    Me.SwCheckBox114.ZTableName = Nothing
+    Me.SwCheckBox115.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox115.Location = New System.Drawing.Point(12, 162)
+    Me.SwCheckBox115.Name = "SwCheckBox115"
+    Me.SwCheckBox115.Size = New System.Drawing.Size(400, 24)
+    Me.SwCheckBox115.TabIndex = 8
+    Me.SwCheckBox115.Text = "Auto Select ""Include Objective"" on Travel Card"
+    Me.SwCheckBox115.UseVisualStyleBackColor = False
+    Me.SwCheckBox115.ZCheckedColor = 0
+    Me.SwCheckBox115.ZColumnName = "auto_select_include_objective"
+    Me.SwCheckBox115.ZControlId = 0
+    Me.SwCheckBox115.ZDatabaseValue = Nothing
+    Me.SwCheckBox115.ZIsKey = False
+    Me.SwCheckBox115.ZSaveValue = "Y"
+    Me.SwCheckBox115.ZTableName = Nothing
+    Me.SwCheckBox112.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox112.Location = New System.Drawing.Point(12, 102)
+    Me.SwCheckBox112.Name = "SwCheckBox112"
+    Me.SwCheckBox112.Size = New System.Drawing.Size(833, 24)
+    Me.SwCheckBox112.TabIndex = 6
+    Me.SwCheckBox112.Text = "Enable Multiple Patient Launching."
+    Me.SwCheckBox112.UseVisualStyleBackColor = False
+    Me.SwCheckBox112.ZCheckedColor = 0
+    Me.SwCheckBox112.ZColumnName = "multiple_patient_launching"
+    Me.SwCheckBox112.ZControlId = 0
+    Me.SwCheckBox112.ZDatabaseValue = Nothing
+    Me.SwCheckBox112.ZIsKey = False
+    Me.SwCheckBox112.ZSaveValue = "Y"
+    Me.SwCheckBox112.ZTableName = Nothing
+    Me.SwCheckBox111.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox111.Location = New System.Drawing.Point(12, 132)
+    Me.SwCheckBox111.Name = "SwCheckBox111"
+    Me.SwCheckBox111.Size = New System.Drawing.Size(833, 24)
+    Me.SwCheckBox111.TabIndex = 7
+    Me.SwCheckBox111.Text = "Show Edit Comment Screen on Report Marked Sent."
+    Me.SwCheckBox111.UseVisualStyleBackColor = False
+    Me.SwCheckBox111.ZCheckedColor = 0
+    Me.SwCheckBox111.ZColumnName = "show_edit_comments_on_marked"
+    Me.SwCheckBox111.ZControlId = 0
+    Me.SwCheckBox111.ZDatabaseValue = Nothing
+    Me.SwCheckBox111.ZIsKey = False
+    Me.SwCheckBox111.ZSaveValue = "Y"
+    Me.SwCheckBox111.ZTableName = Nothing
+    Me.txtNotesLockingPassword.EnableSpellChecking = False
+    Me.txtNotesLockingPassword.Location = New System.Drawing.Point(563, 41)
+    Me.txtNotesLockingPassword.MaxLength = 15
+    Me.txtNotesLockingPassword.Name = "txtNotesLockingPassword"
+    Me.txtNotesLockingPassword.Size = New System.Drawing.Size(144, 24)
+    Me.txtNotesLockingPassword.TabIndex = 4
+    Me.txtNotesLockingPassword.Z_Val_FieldReference = Nothing
+    Me.txtNotesLockingPassword.Z_Val_MaskEdit = ""
+    Me.txtNotesLockingPassword.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+    Me.txtNotesLockingPassword.Z_Val_Required = False
+    Me.txtNotesLockingPassword.Z_Val_ShowErrorIcon = False
+    Me.txtNotesLockingPassword.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+    Me.txtNotesLockingPassword.Z_Val_ValidText = ""
+    Me.txtNotesLockingPassword.ZColumnName = "notes_locking_password"
+    Me.txtNotesLockingPassword.ZControlId = 0
+    Me.txtNotesLockingPassword.ZDataType = ""
+    Me.txtNotesLockingPassword.ZIsKey = False
+    Me.txtNotesLockingPassword.ZNotesMiscKey = False
+    Me.txtNotesLockingPassword.ZScreenPartId = 0
+    Me.txtNotesLockingPassword.ZTableName = Nothing
+    Me.SwLabel64.BackColor = System.Drawing.Color.Transparent
+    Me.SwLabel64.Location = New System.Drawing.Point(428, 42)
+    Me.SwLabel64.Name = "SwLabel64"
+    Me.SwLabel64.Size = New System.Drawing.Size(147, 23)
+    Me.SwLabel64.TabIndex = 3
+    Me.SwLabel64.Text = "Password override:"
+    Me.SwLabel64.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.SwLabel64.ZControlId = 0
+    Me.txtNotesLockingNoDays.EnableSpellChecking = False
+    Me.txtNotesLockingNoDays.Location = New System.Drawing.Point(360, 41)
+    Me.txtNotesLockingNoDays.MaxLength = 2
+    Me.txtNotesLockingNoDays.Name = "txtNotesLockingNoDays"
+    Me.txtNotesLockingNoDays.Size = New System.Drawing.Size(52, 24)
+    Me.txtNotesLockingNoDays.TabIndex = 2
+    Me.txtNotesLockingNoDays.Z_Val_FieldReference = Nothing
+    Me.txtNotesLockingNoDays.Z_Val_MaskEdit = ""
+    Me.txtNotesLockingNoDays.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+    Me.txtNotesLockingNoDays.Z_Val_Required = False
+    Me.txtNotesLockingNoDays.Z_Val_ShowErrorIcon = False
+    Me.txtNotesLockingNoDays.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+    Me.txtNotesLockingNoDays.Z_Val_ValidText = ""
+    Me.txtNotesLockingNoDays.ZColumnName = "notes_locking_no_days"
+    Me.txtNotesLockingNoDays.ZControlId = 0
+    Me.txtNotesLockingNoDays.ZDataType = ""
+    Me.txtNotesLockingNoDays.ZIsKey = False
+    Me.txtNotesLockingNoDays.ZNotesMiscKey = False
+    Me.txtNotesLockingNoDays.ZScreenPartId = 0
+    Me.txtNotesLockingNoDays.ZTableName = Nothing
+    Me.SwLabel63.BackColor = System.Drawing.Color.Transparent
+    Me.SwLabel63.Location = New System.Drawing.Point(9, 42)
+    Me.SwLabel63.Name = "SwLabel63"
+    Me.SwLabel63.Size = New System.Drawing.Size(367, 23)
+    Me.SwLabel63.TabIndex = 1
+    Me.SwLabel63.Text = "Number of days before note is automatically locked:"
+    Me.SwLabel63.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.SwLabel63.ZControlId = 0
+    Me.cbLockNotes.BackColor = System.Drawing.Color.Transparent
+    Me.cbLockNotes.Location = New System.Drawing.Point(12, 12)
+    Me.cbLockNotes.Name = "cbLockNotes"
+    Me.cbLockNotes.Size = New System.Drawing.Size(833, 24)
+    Me.cbLockNotes.TabIndex = 0
+    Me.cbLockNotes.Text = "Enable Visit/Notes locking (WARNING: Cannot be turned off once enabled)"
+    Me.cbLockNotes.UseVisualStyleBackColor = False
+    Me.cbLockNotes.ZCheckedColor = 0
+    Me.cbLockNotes.ZColumnName = "enable_notes_locking"
+    Me.cbLockNotes.ZControlId = 0
+    Me.cbLockNotes.ZDatabaseValue = Nothing
+    Me.cbLockNotes.ZIsKey = False
+    Me.cbLockNotes.ZSaveValue = "Y"
+    Me.cbLockNotes.ZTableName = Nothing
+    Me.tpSOAP.Controls.Add(Me.SwCheckBox89)
+    Me.tpSOAP.Controls.Add(Me.SwCheckBox78)
+    Me.tpSOAP.Controls.Add(Me.cmbBreakAtOther)
+    Me.tpSOAP.Controls.Add(Me.SwLabel34)
+    Me.tpSOAP.Controls.Add(Me.cmbBreakAtExtrem)
+    Me.tpSOAP.Controls.Add(Me.SwLabel33)
+    Me.tpSOAP.Controls.Add(Me.cmbBreakAtSpine)
+    Me.tpSOAP.Controls.Add(Me.SwLabel32)
+    Me.tpSOAP.Controls.Add(Me.SwCheckBox32)
+    Me.tpSOAP.Controls.Add(Me.SwCheckBox22)
+    Me.tpSOAP.Controls.Add(Me.SwCheckBox20)
+    Me.tpSOAP.Controls.Add(Me.SwCheckBox19)
+    Me.tpSOAP.Controls.Add(Me.SwCheckBox18)
+    Me.tpSOAP.Controls.Add(Me.SwCheckBox16)
+    Me.tpSOAP.Controls.Add(Me.SwCheckBox13)
+    Me.tpSOAP.Controls.Add(Me.SwPanel1)
+    Me.tpSOAP.Controls.Add(Me.SwLabel10)
+    Me.tpSOAP.Controls.Add(Me.SwCheckBox2)
+    Me.tpSOAP.Controls.Add(Me.SwCheckBox1)
+    Me.tpSOAP.Controls.Add(Me.SwLabel1)
+    Me.tpSOAP.Location = New System.Drawing.Point(4, 27)
+    Me.tpSOAP.Name = "tpSOAP"
+    Me.tpSOAP.Size = New System.Drawing.Size(874, 577)
+    Me.tpSOAP.TabIndex = 1
+    Me.tpSOAP.Text = "SOAP"
+    Me.SwCheckBox89.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox89.Location = New System.Drawing.Point(482, 304)
+    Me.SwCheckBox89.Name = "SwCheckBox89"
+    Me.SwCheckBox89.Size = New System.Drawing.Size(295, 24)
+    Me.SwCheckBox89.TabIndex = 63
+    Me.SwCheckBox89.Text = "Only Highlight (in Yellow) do not select"
+    Me.SwCheckBox89.UseVisualStyleBackColor = False
+    Me.SwCheckBox89.ZCheckedColor = 0
+    Me.SwCheckBox89.ZColumnName = "only_highlight_sublux"
+    Me.SwCheckBox89.ZControlId = 0
+    Me.SwCheckBox89.ZDatabaseValue = Nothing
+    Me.SwCheckBox89.ZIsKey = False
+    Me.SwCheckBox89.ZSaveValue = "Y"
+    Me.SwCheckBox89.ZTableName = Nothing
+    Me.SwCheckBox78.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox78.Location = New System.Drawing.Point(16, 512)
+    Me.SwCheckBox78.Name = "SwCheckBox78"
+    Me.SwCheckBox78.Size = New System.Drawing.Size(392, 24)
+    Me.SwCheckBox78.TabIndex = 62
+    Me.SwCheckBox78.Text = "add today's treatements on top"
+    Me.SwCheckBox78.UseVisualStyleBackColor = False
+    Me.SwCheckBox78.ZCheckedColor = 0
+    Me.SwCheckBox78.ZColumnName = "add_TodaysTreatments_OnTop"
+    Me.SwCheckBox78.ZControlId = 0
+    Me.SwCheckBox78.ZDatabaseValue = Nothing
+    Me.SwCheckBox78.ZIsKey = False
+    Me.SwCheckBox78.ZSaveValue = "Y"
+    Me.SwCheckBox78.ZTableName = Nothing
+    Me.cmbBreakAtOther.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+    Me.cmbBreakAtOther.Location = New System.Drawing.Point(232, 480)
+    Me.cmbBreakAtOther.Name = "cmbBreakAtOther"
+    Me.cmbBreakAtOther.Size = New System.Drawing.Size(352, 26)
+    Me.cmbBreakAtOther.TabIndex = 61
+    Me.cmbBreakAtOther.ZColumnName = "dual_areas_break_at_other"
+    Me.cmbBreakAtOther.ZComboBoxId = 29
+    Me.cmbBreakAtOther.ZControlId = 0
+    Me.cmbBreakAtOther.ZDataType = "Number"
+    Me.cmbBreakAtOther.ZIsKey = False
+    Me.cmbBreakAtOther.ZTableName = Nothing
+    Me.SwLabel34.BackColor = System.Drawing.Color.Transparent
+    Me.SwLabel34.Location = New System.Drawing.Point(48, 480)
+    Me.SwLabel34.Name = "SwLabel34"
+    Me.SwLabel34.Size = New System.Drawing.Size(168, 23)
+    Me.SwLabel34.TabIndex = 60
+    Me.SwLabel34.Text = "Start Other 2nd List At:"
+    Me.SwLabel34.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.SwLabel34.ZControlId = 0
+    Me.cmbBreakAtExtrem.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+    Me.cmbBreakAtExtrem.Location = New System.Drawing.Point(232, 448)
+    Me.cmbBreakAtExtrem.Name = "cmbBreakAtExtrem"
+    Me.cmbBreakAtExtrem.Size = New System.Drawing.Size(352, 26)
+    Me.cmbBreakAtExtrem.TabIndex = 59
+    Me.cmbBreakAtExtrem.ZColumnName = "dual_areas_break_at_extrem"
+    Me.cmbBreakAtExtrem.ZComboBoxId = 28
+    Me.cmbBreakAtExtrem.ZControlId = 0
+    Me.cmbBreakAtExtrem.ZDataType = "Number"
+    Me.cmbBreakAtExtrem.ZIsKey = False
+    Me.cmbBreakAtExtrem.ZTableName = Nothing
+    Me.SwLabel33.BackColor = System.Drawing.Color.Transparent
+    Me.SwLabel33.Location = New System.Drawing.Point(48, 448)
+    Me.SwLabel33.Name = "SwLabel33"
+    Me.SwLabel33.Size = New System.Drawing.Size(192, 23)
+    Me.SwLabel33.TabIndex = 58
+    Me.SwLabel33.Text = "Start Extremity 2nd List At:"
+    Me.SwLabel33.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.SwLabel33.ZControlId = 0
+    Me.cmbBreakAtSpine.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+    Me.cmbBreakAtSpine.Location = New System.Drawing.Point(232, 416)
+    Me.cmbBreakAtSpine.Name = "cmbBreakAtSpine"
+    Me.cmbBreakAtSpine.Size = New System.Drawing.Size(352, 26)
+    Me.cmbBreakAtSpine.TabIndex = 57
+    Me.cmbBreakAtSpine.ZColumnName = "dual_areas_break_at_spine"
+    Me.cmbBreakAtSpine.ZComboBoxId = 27
+    Me.cmbBreakAtSpine.ZControlId = 0
+    Me.cmbBreakAtSpine.ZDataType = "Number"
+    Me.cmbBreakAtSpine.ZIsKey = False
+    Me.cmbBreakAtSpine.ZTableName = Nothing
+    Me.SwLabel32.BackColor = System.Drawing.Color.Transparent
+    Me.SwLabel32.Location = New System.Drawing.Point(48, 416)
+    Me.SwLabel32.Name = "SwLabel32"
+    Me.SwLabel32.Size = New System.Drawing.Size(168, 23)
+    Me.SwLabel32.TabIndex = 56
+    Me.SwLabel32.Text = "Start Spine 2nd List At:"
+    Me.SwLabel32.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+    Me.SwLabel32.ZControlId = 0
+    Me.SwCheckBox32.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox32.Location = New System.Drawing.Point(16, 392)
+    Me.SwCheckBox32.Name = "SwCheckBox32"
+    Me.SwCheckBox32.Size = New System.Drawing.Size(392, 24)
+    Me.SwCheckBox32.TabIndex = 55
+    Me.SwCheckBox32.Text = "Enable Dual Treatment areas on Today's Treatments"
+    Me.SwCheckBox32.UseVisualStyleBackColor = False
+    Me.SwCheckBox32.ZCheckedColor = 0
+    Me.SwCheckBox32.ZColumnName = "enable_dual_treatment_areas"
+    Me.SwCheckBox32.ZControlId = 0
+    Me.SwCheckBox32.ZDatabaseValue = Nothing
+    Me.SwCheckBox32.ZIsKey = False
+    Me.SwCheckBox32.ZSaveValue = "Y"
+    Me.SwCheckBox32.ZTableName = Nothing
+    Me.SwCheckBox22.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox22.Location = New System.Drawing.Point(16, 368)
+    Me.SwCheckBox22.Name = "SwCheckBox22"
+    Me.SwCheckBox22.Size = New System.Drawing.Size(384, 24)
+    Me.SwCheckBox22.TabIndex = 54
+    Me.SwCheckBox22.Text = "Show Listings only in Today's Treatments in 'To' list"
+    Me.SwCheckBox22.UseVisualStyleBackColor = False
+    Me.SwCheckBox22.ZCheckedColor = 0
+    Me.SwCheckBox22.ZColumnName = "show_listings_only"
+    Me.SwCheckBox22.ZControlId = 0
+    Me.SwCheckBox22.ZDatabaseValue = Nothing
+    Me.SwCheckBox22.ZIsKey = False
+    Me.SwCheckBox22.ZSaveValue = "Y"
+    Me.SwCheckBox22.ZTableName = Nothing
+    Me.SwCheckBox20.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox20.Location = New System.Drawing.Point(16, 328)
+    Me.SwCheckBox20.Name = "SwCheckBox20"
+    Me.SwCheckBox20.Size = New System.Drawing.Size(448, 40)
+    Me.SwCheckBox20.TabIndex = 53
+    Me.SwCheckBox20.Text = "Treatment Areas: Do not allow long names to carry over into 'To' column so that Li" & _
+        "stings drop down box will show"
+    Me.SwCheckBox20.UseVisualStyleBackColor = False
+    Me.SwCheckBox20.ZCheckedColor = 0
+    Me.SwCheckBox20.ZColumnName = "treatment_area_no_spill"
+    Me.SwCheckBox20.ZControlId = 0
+    Me.SwCheckBox20.ZDatabaseValue = Nothing
+    Me.SwCheckBox20.ZIsKey = False
+    Me.SwCheckBox20.ZSaveValue = "Y"
+    Me.SwCheckBox20.ZTableName = Nothing
+    Me.SwCheckBox19.BackColor = System.Drawing.Color.Transparent
+    Me.SwCheckBox19.Location = New System.Drawing.Point(16, 304)
+    Me.SwCheckBox19.Name = "SwCheckBox19"
+    Me.SwCheckBox19.Size = New System.Drawing.Size(456, 24)
+    Me.SwCheckBox19.TabIndex = 52
+    Me.SwCheckBox19.Text = "Auto select all subluxation areas on Today's Treatment screen"
+    Me.SwCheckBox19.UseVisualStyleBackColor = False
+    Me.SwCheckBox19.ZCheckedColor = 0
+    Me.SwCheckBox19.ZColumnName = "auto_highlight_sublux_on_treatment"
+    Me.SwCheckBox19.ZControlId = 0
+    Me.SwCheckBox19.ZDatabaseValue = Nothing
+    Me.SwCheckBox19.ZIsKey = False
+    Me.SwCheckBox19.ZSaveValue = "Y"
+    Me.SwCheckBox19.ZTableName = Nothing
+    Me.SwCheckBox18.BackColor = System.Drawing.Color.Transparent
+
+  End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,2 @@
+Namespace Placeholder
+End Namespace

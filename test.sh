@@ -12,7 +12,7 @@ services=$!
 trap 'kill $sql $services 2>/dev/null' EXIT
 for i in $(seq 1 50); do (echo > /dev/tcp/127.0.0.1/1433) 2>/dev/null && break; sleep 0.2; done
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
-MONO_IOMAP=all xvfb-run -a mono "$runner" tests/bin/Debug/net48/Admin.Tests.dll -noappdomain -parallel none "$@" | tee "$data/tests.log"
+MONO_IOMAP=all xvfb-run -a mono "$runner" tests/bin/Debug/net48/Admin.Tests.dll -parallel none "$@" | tee "$data/tests.log"
 status=${PIPESTATUS[0]}
 # The plain closing line: "N passed, N failed".
 grep -E '^\s+=== TEST EXECUTION SUMMARY|Total: ' "$data/tests.log" | sed -nE 's/.*Total: ([0-9]+), Errors: ([0-9]+), Failed: ([0-9]+), Skipped: ([0-9]+).*/\1 \2 \3 \4/p' |

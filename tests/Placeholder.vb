@@ -1,5 +1,5 @@
 Public Class Placeholder
     <Fact> Public Sub Runs()
-        Assert.True(True)
+        Assert.Equal("1", System.Configuration.ConfigurationManager.AppSettings("EmployeeId"))
     End Sub
 End Class

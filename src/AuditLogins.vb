@@ -2,7 +2,7 @@ Imports melralin.solutions.globals
 Imports melralin.solutions.swdbhelper.dbHelper
 Imports melralin.solutions.SwFrmStandard.swfrmStandard
 
-Public Class AuditLogins
+Partial Public Class AuditLogins
 
     Public Sub New()
         MyBase.New()

@@ -1,7 +1,7 @@
 Imports melralin.solutions.swdbhelper.dbHelper
 Imports melralin.solutions.globals.swglobals
 
-Public Class ChangeImageServerPath
+Partial Public Class ChangeImageServerPath
 
 #Region " Windows Form Designer generated code "
 

@@ -7,7 +7,7 @@ Imports melralin.solutions.swdbhelper
 ''' Lists the employees mapped to one office beside those not yet mapped to it, and writes each add,
 ''' remove or reorder straight to office_employee_mapping.
 ''' </summary>
-Public Class EmployeeMapping
+Partial Public Class EmployeeMapping
     Private _officeId As Integer
     Private _mainTable As String
 

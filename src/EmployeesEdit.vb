@@ -1,6 +1,6 @@
 Imports melralin.solutions.globals
 
-Public Class EmployeesEdit
+Partial Public Class EmployeesEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
     Public Event Populate()

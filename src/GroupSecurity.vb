@@ -1,6 +1,6 @@
 Imports Melralin.Solutions
 Imports Melralin.Solutions.Globals
-Public Class GroupSecurity
+Partial Public Class GroupSecurity
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
 
     Public Sub New()

@@ -1,4 +1,4 @@
-Public Class Logs
+Partial Public Class Logs
 
     Sub New()
 

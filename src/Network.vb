@@ -1,7 +1,7 @@
 Imports melralin.solutions.swfrmStandard
 Imports melralin.solutions.dbhelper
 
-Public Class Network
+Partial Public Class Network
     Inherits swfrmStandardSave.swfrmStandardSave
 
     Private Sub Network_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

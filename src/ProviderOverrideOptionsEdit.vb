@@ -2,7 +2,7 @@ Imports melralin.solutions.globals
 Imports melralin.solutions.swdbhelper
 Imports System.Data.SqlClient
 
-Public Class ProviderOverrideOptionsEdit
+Partial Public Class ProviderOverrideOptionsEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
 #Region " Declarations "

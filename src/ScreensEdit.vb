@@ -1,4 +1,4 @@
-Public Class ScreensEdit
+Partial Public Class ScreensEdit
 
     Public Event Populate()
 

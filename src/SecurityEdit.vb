@@ -4,7 +4,7 @@ Imports Melralin.Solutions.swfrmStandard
 Imports Melralin.Solutions.swfrmStandardSave
 Imports System.Drawing.Drawing2D
 
-Public Class SecurityEdit
+Partial Public Class SecurityEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
     Public Event Populate()

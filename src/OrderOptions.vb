@@ -1,6 +1,6 @@
 Imports melralin.solutions.globals.swglobals
 Imports melralin.solutions.swdbhelper
-Public Class OrderOptions
+Partial Public Class OrderOptions
     Inherits melralin.solutions.swfrmStandard.swfrmStandard
 
 #Region " Windows Form Designer generated code "

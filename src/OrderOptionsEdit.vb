@@ -1,6 +1,6 @@
 Imports Melralin.Solutions
 
-Public Class OrderOptionsEdit
+Partial Public Class OrderOptionsEdit
     Inherits swfrmStandardSave.swfrmStandardSave
 
     Public Event Populate()

@@ -1,0 +1,85 @@
+' Stand-in for the maker's window controls library (melralin.solutions.swWindowControls.swTextBox):
+' a text box that names the column it is bound to; the base forms load and save it.
+Namespace melralin.solutions.swWindowControls
+    Public Class swTextBox
+        Inherits TextBox
+        Implements IBoundControl
+
+        ' Every spelling that the designers use.
+        Public Enum RegularExpressionModes As Short
+            None = 0
+            NoMask = 0
+            NoMode = 0
+            NoPattern = 0
+            NoCheck = 0
+            NoRestrictions = 0
+            NotSet = 0
+            Unspecified = 0
+            ucNone = 0
+            _NONE_ = 0
+            Standard = 1
+            TEXTMODE_ANYCHAR = 2
+            AlphaNumeric = 3
+        End Enum
+
+        Public Enum ValidationModes As Short
+            None = 0
+            NoValidation = 0
+            NotSet = 0
+            Unspecified = 0
+            ucNone = 0
+            [Default] = 0
+            _DEFAULT_ = 0
+            Standard = 1
+            StandardModeNoPrompt = 1
+            FullValidation = 2
+            OnFocusChange = 3
+            NotBlank = 4
+            PhoneNumber = 5
+            PhoneAndFax = 6
+            [Date] = 7
+            TEXTMODE_ALPHANUMERIC = 8
+        End Enum
+
+        Public Property ZColumnName As String
+        Public Property ZTableName As String
+        Public Property ZDataType As String
+        Public Property ZIsKey As Boolean
+        Public Property ZNotesMiscKey As Boolean
+        Public Property ZControlId As Integer
+        Public Property ZScreenPartId As Integer
+        Public Property Z_Val_FieldReference As Object
+        Public Property Z_Val_MaskEdit As String
+        Public Property Z_Val_RegExPattern As RegularExpressionModes
+        Public Property Z_Val_Required As Boolean
+        Public Property Z_Val_ShowErrorIcon As Boolean
+        Public Property Z_Val_ValidationMode As ValidationModes
+        Public Property Z_Val_ValidText As String
+        Public Property EnableSpellChecking As Boolean
+
+        Private ReadOnly Property ColumnName As String Implements IBoundControl.ColumnName
+            Get
+                Return ZColumnName
+            End Get
+        End Property
+
+        Private ReadOnly Property IsKey As Boolean Implements IBoundControl.IsKey
+            Get
+                Return ZIsKey
+            End Get
+        End Property
+
+        Private Function ReadValue(ByRef value As Object) As Boolean Implements IBoundControl.ReadValue
+            value = Text
+            Return True
+        End Function
+
+        Private Sub WriteValue(ByVal value As Object) Implements IBoundControl.WriteValue
+            If TypeOf value Is Date AndAlso CDate(value).TimeOfDay = TimeSpan.Zero Then
+                Text = CDate(value).ToShortDateString()
+            Else
+                Text = If(IsDBNull(value) OrElse value Is Nothing, "", value.ToString())
+            End If
+        End Sub
+    End Class
+End Namespace

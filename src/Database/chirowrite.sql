@@ -113,7 +113,7 @@ CREATE TABLE categories (
     category_id int NOT NULL PRIMARY KEY,
     cat_type nvarchar(14),
     description nvarchar(40),
-    sequence_no nvarchar(14)
+    sequence_no int
 );
 
 CREATE TABLE categories_mapping (
@@ -207,17 +207,17 @@ CREATE TABLE education (
 
 CREATE TABLE employees (
     employee_id int NOT NULL PRIMARY KEY,
-    Active varchar(1),
+    Active varchar(6),
     emergency_security_id int,
     Expiration_dt datetime,
-    first_name nvarchar(max),
+    first_name nvarchar(50),
     force_password_change varchar(1),
-    last_name nvarchar(max),
+    last_name nvarchar(50),
     listen_for_alerts varchar(1),
     listen_for_kiosk_checkin_alerts varchar(1),
-    logon_id nvarchar(max),
-    middle_initial nvarchar(max),
-    password nvarchar(max),
+    logon_id nvarchar(50),
+    middle_initial nvarchar(30),
+    password nvarchar(100),
     pin_number nvarchar(4),
     pref_lang int,
     provider_id int,
@@ -226,7 +226,7 @@ CREATE TABLE employees (
     sends_reminders varchar(1),
     suspended varchar(1),
     Suspense_clear_dt datetime,
-    Title nvarchar(max),
+    Title nvarchar(50),
     verify_pin nvarchar(4)
 );
 
@@ -331,7 +331,7 @@ CREATE TABLE image_type (
     image_type_id int NOT NULL PRIMARY KEY,
     copy_image varchar(1),
     description nvarchar(50),
-    file_type nvarchar(50),
+    file_type nvarchar(20),
     slider_default smallint,
     start_path nvarchar(100),
     use_default_program varchar(1)
@@ -347,24 +347,24 @@ CREATE TABLE insurance (
     box11_b_claim_no varchar(1),
     box31_file_sig varchar(1),
     box_12_two_digit_year varchar(1),
-    box_15 nvarchar(50),
-    box_17_a nvarchar(50),
-    box_17_b nvarchar(50),
-    box_24_e nvarchar(50),
-    box_24_i nvarchar(50),
-    box_24_j nvarchar(50),
+    box_15 nvarchar(30),
+    box_17_a nvarchar(20),
+    box_17_b nvarchar(20),
+    box_24_e nvarchar(20),
+    box_24_i nvarchar(20),
+    box_24_j nvarchar(20),
     box_24i_blank_qualifier varchar(1),
-    box_25 nvarchar(50),
-    box_29 nvarchar(50),
-    box_31 nvarchar(50),
-    box_32 nvarchar(50),
-    box_32_a nvarchar(50),
-    box_32_b nvarchar(50),
-    box_33 nvarchar(50),
-    box_33_a nvarchar(50),
-    box_33_b nvarchar(50),
+    box_25 nvarchar(20),
+    box_29 nvarchar(20),
+    box_31 nvarchar(30),
+    box_32 nvarchar(30),
+    box_32_a nvarchar(20),
+    box_32_b nvarchar(30),
+    box_33 nvarchar(30),
+    box_33_a nvarchar(20),
+    box_33_b nvarchar(30),
     city nvarchar(40),
-    claims_sent nvarchar(50),
+    claims_sent nvarchar(20),
     clearinghouse_id int,
     comments nvarchar(500),
     create_dt datetime,
@@ -383,7 +383,7 @@ CREATE TABLE insurance (
     efile_nm1_82_as_facility varchar(1),
     efile_supervising_provider varchar(1),
     efile_taxonomy varchar(1),
-    efile_taxonomy_type nvarchar(50),
+    efile_taxonomy_type nvarchar(20),
     ext_1 nvarchar(10),
     ext_2 nvarchar(10),
     facility_taxonomy nvarchar(15),
@@ -394,17 +394,17 @@ CREATE TABLE insurance (
     name nvarchar(60),
     no_dmg_2010ba_when_non_self varchar(1),
     no_place_service_sv1 varchar(1),
-    non_primary_claims_sent nvarchar(50),
+    non_primary_claims_sent nvarchar(20),
     payer_id nvarchar(60),
     payer_sub_id nvarchar(60),
-    payer_type nvarchar(50),
+    payer_type nvarchar(20),
     phone1 nvarchar(30),
     phone2 nvarchar(30),
     phys_sig_first_name_first varchar(1),
     remove_addr2_blank varchar(1),
     row_version int,
-    sop_id nvarchar(50),
-    state nvarchar(50),
+    sop_id nvarchar(20),
+    state nvarchar(2),
     status nvarchar(10),
     use_dk_rendering_provider varchar(1),
     use_rendering_for_refer_prov varchar(1),
@@ -443,7 +443,7 @@ CREATE TABLE kiosk_custom_answers (
 
 CREATE TABLE kiosk_custom_questions (
     question_id int NOT NULL PRIMARY KEY,
-    answer_type nvarchar(50),
+    answer_type nvarchar(20),
     multi_select varchar(1),
     question_txt nvarchar(200),
     required varchar(1),
@@ -616,7 +616,7 @@ CREATE TABLE order_options (
 CREATE TABLE orders (
     order_id int NOT NULL PRIMARY KEY,
     code nvarchar(50),
-    coding_system nvarchar(50),
+    coding_system nvarchar(20),
     description nvarchar(50),
     order_type nvarchar(20),
     result_type varchar(1),
@@ -638,8 +638,8 @@ CREATE TABLE patient (
     clia_no nvarchar(15),
     commercial_no nvarchar(15),
     company_name nvarchar(60),
-    company_referral varchar(1),
-    contact_type varchar(1),
+    company_referral varchar(16),
+    contact_type varchar(6),
     create_dt datetime,
     create_employee_id int,
     credentials nvarchar(30),
@@ -666,11 +666,11 @@ CREATE TABLE patient (
     row_version int,
     sex nvarchar(10),
     ssn nvarchar(11),
-    state nvarchar(50),
+    state nvarchar(2),
     status nvarchar(10),
     tax_ein_no nvarchar(30),
     taxonomy_code nvarchar(15),
-    title nvarchar(50),
+    title nvarchar(20),
     upin nvarchar(30),
     zip nvarchar(10)
 );
@@ -718,9 +718,9 @@ CREATE TABLE phys_exam_diagnosis (
 CREATE TABLE provider_override_settings (
     provider_id int NOT NULL,
     override_settings_id int NOT NULL,
-    bill_with nvarchar(50),
+    bill_with nvarchar(20),
     insurance_id int,
-    tax_id nvarchar(50),
+    tax_id nvarchar(20),
     PRIMARY KEY (provider_id, override_settings_id)
 );
 
@@ -738,10 +738,10 @@ CREATE TABLE providers (
     fax nvarchar(30),
     first_name nvarchar(30),
     friday varchar(1),
-    friday_break_end_time nvarchar(50),
-    friday_break_start_time nvarchar(50),
-    friday_end_time nvarchar(50),
-    friday_start_time nvarchar(50),
+    friday_break_end_time nvarchar(10),
+    friday_break_start_time nvarchar(10),
+    friday_end_time nvarchar(10),
+    friday_start_time nvarchar(10),
     industrial_acc_no nvarchar(15),
     initial nvarchar(30),
     last_name nvarchar(30),
@@ -749,11 +749,11 @@ CREATE TABLE providers (
     main_provider varchar(1),
     misc nvarchar(200),
     monday varchar(1),
-    monday_break_end_time nvarchar(50),
-    monday_break_start_time nvarchar(50),
-    monday_end_time nvarchar(50),
-    monday_start_time nvarchar(50),
-    MUStage nvarchar(50),
+    monday_break_end_time nvarchar(10),
+    monday_break_start_time nvarchar(10),
+    monday_end_time nvarchar(10),
+    monday_start_time nvarchar(10),
+    MUStage nvarchar(20),
     note_signer varchar(1),
     npi nvarchar(10),
     pay_to_address_in_efile varchar(1),
@@ -765,43 +765,43 @@ CREATE TABLE providers (
     revenue_code nvarchar(10),
     row_version int,
     saturday varchar(1),
-    saturday_break_end_time nvarchar(50),
-    saturday_break_start_time nvarchar(50),
-    saturday_end_time nvarchar(50),
-    saturday_start_time nvarchar(50),
+    saturday_break_end_time nvarchar(10),
+    saturday_break_start_time nvarchar(10),
+    saturday_end_time nvarchar(10),
+    saturday_start_time nvarchar(10),
     seq_no int,
     signature varbinary(max),
     signature_file nvarchar(100),
     signature_image image,
     signature_text nvarchar(500),
     ssn nvarchar(11),
-    state nvarchar(50),
+    state nvarchar(2),
     status nvarchar(10),
     sunday varchar(1),
-    sunday_break_end_time nvarchar(50),
-    sunday_break_start_time nvarchar(50),
-    sunday_end_time nvarchar(50),
-    sunday_start_time nvarchar(50),
+    sunday_break_end_time nvarchar(10),
+    sunday_break_start_time nvarchar(10),
+    sunday_end_time nvarchar(10),
+    sunday_start_time nvarchar(10),
     tax_ein_no nvarchar(30),
     taxonomy_code nvarchar(15),
     thursday varchar(1),
-    thursday_break_end_time nvarchar(50),
-    thursday_break_start_time nvarchar(50),
-    thursday_end_time nvarchar(50),
-    thursday_start_time nvarchar(50),
+    thursday_break_end_time nvarchar(10),
+    thursday_break_start_time nvarchar(10),
+    thursday_end_time nvarchar(10),
+    thursday_start_time nvarchar(10),
     tuesday varchar(1),
-    tuesday_break_end_time nvarchar(50),
-    tuesday_break_start_time nvarchar(50),
-    tuesday_end_time nvarchar(50),
-    tuesday_start_time nvarchar(50),
+    tuesday_break_end_time nvarchar(10),
+    tuesday_break_start_time nvarchar(10),
+    tuesday_end_time nvarchar(10),
+    tuesday_start_time nvarchar(10),
     type_of_bill_2 nvarchar(3),
     upin nvarchar(30),
     use_default_provider_address varchar(1),
     wednesday varchar(1),
-    wednesday_break_end_time nvarchar(50),
-    wednesday_break_start_time nvarchar(50),
-    wednesday_end_time nvarchar(50),
-    wednesday_start_time nvarchar(50),
+    wednesday_break_end_time nvarchar(10),
+    wednesday_break_start_time nvarchar(10),
+    wednesday_end_time nvarchar(10),
+    wednesday_start_time nvarchar(10),
     zip nvarchar(10)
 );
 
@@ -860,7 +860,7 @@ CREATE TABLE states (
 );
 
 CREATE TABLE system_settings (
-    system_id nvarchar(max) NOT NULL PRIMARY KEY,
+    system_id int NOT NULL PRIMARY KEY,
     accident_collision_label nvarchar(20),
     add_TodaysTreatments_OnTop varchar(1),
     adjunctive_treatment_id int,
@@ -915,7 +915,7 @@ CREATE TABLE system_settings (
     default_pen_width nvarchar(5),
     default_travel_card_trends varchar(1),
     default_treatment_image_lat varchar(1),
-    default_trends_graph nvarchar(50),
+    default_trends_graph nvarchar(20),
     default_trends_to nvarchar(20),
     diagnosis_category_id int,
     display_images_on_summary varchar(1),
@@ -1034,7 +1034,7 @@ CREATE TABLE system_settings (
     mail_server nvarchar(50),
     mail_username nvarchar(50),
     medical_assist_into_closing varchar(3),
-    medisoft_connection_type nvarchar(50),
+    medisoft_connection_type nvarchar(20),
     medisoft_file nvarchar(20),
     medisoft_password nvarchar(15),
     medisoft_path nvarchar(100),
@@ -1079,8 +1079,8 @@ CREATE TABLE system_settings (
     notes_locking_password nvarchar(15),
     one_click_combo_drop varchar(1),
     only_highlight_sublux varchar(1),
-    overall_health varchar(1),
-    overall_pain varchar(1),
+    overall_health varchar(14),
+    overall_pain varchar(12),
     Override_Kiosk_Signing_Visit_Dt varchar(1),
     pay_period_start_dt datetime,
     pdf_export_path nvarchar(100),
@@ -1147,11 +1147,11 @@ CREATE TABLE system_settings (
     remember_last_search varchar(1),
     rom_cmb_default varchar(1),
     rom_type_default nvarchar(20),
-    scan_compression nvarchar(50),
+    scan_compression nvarchar(20),
     scan_device nvarchar(100),
     scan_logging varchar(1),
     scan_path nvarchar(100),
-    scan_protocol nvarchar(50),
+    scan_protocol nvarchar(20),
     scanning_open_to varchar(4),
     scanning_prefix nvarchar(5),
     scanning_suffix nvarchar(5),
@@ -1171,7 +1171,7 @@ CREATE TABLE system_settings (
     sort_custom_complaints varchar(1),
     sort_visit_types varchar(1),
     start_sublux_on_soap varchar(1),
-    subluxations_font_size nvarchar(50),
+    subluxations_font_size nvarchar(20),
     subluxations_full_length varchar(1),
     subluxations_show_selected_first varchar(1),
     substitute_export_path nvarchar(100),
@@ -1181,7 +1181,7 @@ CREATE TABLE system_settings (
     system_path nvarchar(100),
     tab_interface_close_box_at_end varchar(1),
     tax_rate nvarchar(5),
-    time_offset nvarchar(50),
+    time_offset nvarchar(20),
     treatment_area_no_spill varchar(1),
     treatment_lat_image_path nvarchar(100),
     treatment_row_move varchar(1),
@@ -1193,7 +1193,7 @@ CREATE TABLE system_settings (
     xray_auto_import varchar(1),
     xray_export_path nvarchar(100),
     xray_image_type_id int,
-    xray_import_export_company nvarchar(50),
+    xray_import_export_company nvarchar(20),
     xray_import_path nvarchar(100),
     xray_patient_file nvarchar(20)
 );
@@ -1201,7 +1201,7 @@ CREATE TABLE system_settings (
 CREATE TABLE treatment_area (
     treatment_area_id int NOT NULL PRIMARY KEY,
     area nvarchar(60),
-    major_group nvarchar(50),
+    major_group nvarchar(20),
     print_as_entered varchar(1),
     region int,
     seq_no int,
@@ -1232,7 +1232,7 @@ CREATE TABLE visit_type (
     skip_vortex varchar(1),
     status nvarchar(10),
     visit_duration int,
-    visit_stage nvarchar(50),
+    visit_stage nvarchar(20),
     visit_type nvarchar(20),
     visit_type_color nvarchar(14),
     wf_id int
@@ -1264,7 +1264,7 @@ CREATE TABLE workflow_items (
 
 CREATE TABLE workflows (
     wf_id int NOT NULL PRIMARY KEY,
-    name nvarchar(max),
+    name nvarchar(50),
     sequence int
 );
 
@@ -1323,9 +1323,23 @@ INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (60, 'Sou
 INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (81, 'Payer types (claim filing indicator)', 'select ''09'', ''Self-pay'' union all select ''11'', ''Other Non-Federal Programs'' union all select ''12'', ''Preferred Provider Organization (PPO)'' union all select ''13'', ''Point of Service (POS)'' union all select ''14'', ''Exclusive Provider Organization (EPO)'' union all select ''15'', ''Indemnity Insurance'' union all select ''16'', ''Health Maintenance Organization (HMO) Medicare Risk'' union all select ''17'', ''Dental Maintenance Organization'' union all select ''AM'', ''Automobile Medical'' union all select ''BL'', ''Blue Cross/Blue Shield'' union all select ''CH'', ''Champus'' union all select ''CI'', ''Commercial Insurance Co.'' union all select ''DS'', ''Disability'' union all select ''FI'', ''Federal Employees Program'' union all select ''HM'', ''Health Maintenance Organization'' union all select ''LM'', ''Liability Medical'' union all select ''MA'', ''Medicare Part A'' union all select ''MB'', ''Medicare Part B'' union all select ''MC'', ''Medicaid'' union all select ''OF'', ''Other Federal Program'' union all select ''TV'', ''Title V'' union all select ''VA'', ''Veterans Affairs Plan'' union all select ''WC'', ''Workers Compensation Health Claim'' union all select ''ZZ'', ''Mutually Defined''');
 INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (85, 'Clearinghouses', 'select 1, ''Office Ally'' union all select 2, ''Availity'' union all select 3, ''Trizetto''');
 INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (86, 'Allowed profiles', 'select allowed_profile_id, description from allowed_profiles where status = ''Active'' or status is null order by description');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (1, 1, 'Head', NULL, 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (2, 1, 'Neck', 'B', 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (3, 1, 'Shoulder', NULL, 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (4, 1, 'Upper Back', 'B', 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (5, 1, 'Mid Back', 'B', 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (6, 1, 'Low Back', 'B', 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (7, 1, 'Chest', 'F', 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (8, 1, 'Abdomen', 'F', 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (9, 1, 'Elbow', NULL, 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (10, 1, 'Wrist/Hand', NULL, 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (11, 1, 'Hip', NULL, 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (12, 1, 'Knee', NULL, 'Active');
+INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (13, 1, 'Ankle/Foot', NULL, 'Active');
 INSERT INTO language (language_id, description) VALUES (1, 'English');
 INSERT INTO language (language_id, description) VALUES (2, 'Spanish');
 INSERT INTO language (language_id, description) VALUES (190, 'French');
+INSERT INTO offices (office_id, name) VALUES (1, 'Main Office');
 INSERT INTO screen_parts (screen_part_id, description) VALUES (1, 'Subjective');
 INSERT INTO screen_parts (screen_part_id, description) VALUES (2, 'Objective');
 INSERT INTO screen_parts (screen_part_id, description) VALUES (3, 'Assessment');

@@ -176,6 +176,7 @@ CREATE TABLE diagnostic_codes (
     create_dt datetime,
     create_employee_id int,
     description nvarchar(200),
+    external_diagnostic_id nvarchar(20),
     is_icd10 varchar(1),
     row_version int,
     snomed_ct_id bigint,

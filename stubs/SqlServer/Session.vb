@@ -221,7 +221,9 @@ Public Class Session
                     kinds.Add(r(i).GetType())
                     If TypeOf r(i) Is Long AndAlso (CLng(r(i)) > Integer.MaxValue OrElse CLng(r(i)) < Integer.MinValue) Then big = True
                 Next
-                If kinds.Contains(GetType(String)) OrElse kinds.Count = 0 Then
+                If kinds.Count = 1 AndAlso kinds.Contains(GetType(String)) AndAlso rows.All(Function(r) Not TypeOf r(i) Is String OrElse IsDateText(CStr(r(i)))) Then
+                    c.Kind = ColKind.DateTime   ' GETDATE(), offsetdate(), CONVERT(datetime, ...)
+                ElseIf kinds.Contains(GetType(String)) OrElse kinds.Count = 0 Then
                     c.Kind = ColKind.NVarChar
                 ElseIf kinds.Contains(GetType(Byte())) Then
                     c.Kind = ColKind.VarBinary
@@ -283,6 +285,10 @@ Public Class Session
         Catch ex As Exception
             Return DBNull.Value
         End Try
+    End Function
+
+    Private Shared Function IsDateText(s As String) As Boolean
+        Return s.Length = DateFormat.Length AndAlso System.Text.RegularExpressions.Regex.IsMatch(s, "^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$")
     End Function
 
     Private Shared ReadOnly Us As CultureInfo = CultureInfo.GetCultureInfo("en-US")

@@ -31,9 +31,9 @@ Partial Public Class AuditLogins
             ' A nonzero create_employee_id marks a login made on someone else's behalf, flagged
             ' with "***".
             If intNullToEmpty(lcntReader.Item("create_employee_id")) <> 0 Then
-                lcntItem = New ListViewItem("*** " & CStr(lcntReader.Item("name")))
+                lcntItem = New ListViewItem("*** " & sNullToEmpty(lcntReader.Item("name")))
             Else
-                lcntItem = New ListViewItem(CStr(lcntReader.Item("name")))
+                lcntItem = New ListViewItem(sNullToEmpty(lcntReader.Item("name")))
             End If
             lcntItem.SubItems.Add(CStr(lcntReader.Item("login_time")))
             Me.lvAuditLogins.AddRow(lcntItem)

@@ -34,6 +34,12 @@ Partial Public Class Logs
     End Sub
 
     Private Sub SwButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SwButton1.Click
+        ' Shows the chosen log file with the system's viewer for its type.
+        Try
+            If SwLogFile.Text <> "" Then Process.Start(SwLogFile.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 End Class

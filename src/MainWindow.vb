@@ -43,13 +43,32 @@ Partial Public Class MainWindow
     End Sub
 
     Private Sub AddSettingsEntries(pArea As ToolStripMenuItem)
+        Entry(pArea, "Change Image Server Path", Function() New ChangeImageServerPath())
+        Entry(pArea, "Network", Function() New Network())
+        Entry(pArea, "Logs", Function() New Logs())
     End Sub
 
     Private Sub AddKioskEntries(pArea As ToolStripMenuItem)
     End Sub
 
     Private Sub AddStaffEntries(pArea As ToolStripMenuItem)
+        ListEntry(pArea, "Providers", "select provider_id, last_name + ', ' + first_name from providers order by 2", Function(id) New ProviderEdit(id))
+        ListEntry(pArea, "Office Providers", "select office_id, name from offices order by 2", Function(id) New ProvidersMapping(id, sNullToEmpty(FirstRow("select name from offices where office_id = @id", id)(0))))
+        ListEntry(pArea, "Office Employees", "select office_id, name from offices order by 2", Function(id) New EmployeeMapping(id, sNullToEmpty(FirstRow("select name from offices where office_id = @id", id)(0))))
+        ListEntry(pArea, "Employees", "select employee_id, last_name + ', ' + first_name from employees order by 2", Function(id) New EmployeesEdit(id))
+        Entry(pArea, "Security Groups", Function() New GroupSecurity())
+        Entry(pArea, "Login Audit", Function() New AuditLogins())
+        ListEntry(pArea, "Workflow Screen Names", "select wf_item_id, name from workflow_items where language_id = 1 order by 2", Function(id) New ScreensEdit(id, "", 1, "", intNullToEmpty(FirstRow("select screen_id from workflow_items where wf_item_id = @id and language_id = 1", id)(0))))
     End Sub
+
+    ' The first row's values of psSql, its parameter @id set to pnId (none found: Nothing each).
+    Private Function FirstRow(psSql As String, pnId As Integer) As Object()
+        Dim rdr As SqlClient.SqlDataReader = melralin.solutions.swdbhelper.dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, psSql, {New SqlClient.SqlParameter("@id", pnId)})
+        Dim values(rdr.FieldCount - 1) As Object
+        If rdr.Read() Then rdr.GetValues(values)
+        rdr.Close()
+        Return values
+    End Function
 
     Private Sub AddBillingEntries(pArea As ToolStripMenuItem)
     End Sub

@@ -40,6 +40,14 @@ Partial Public Class Network
             ";Database=" & txtDatabase.Text & _
             ";UID=" & txtUserName.Text & _
             ";Password=" & txtPassword.Text
+        Try
+            Using conn As New SqlClient.SqlConnection(mstrConnectionString)
+                conn.Open()
+            End Using
+            MsgBox("Connection succeeded.")
+        Catch ex As Exception
+            MsgBox("Connection failed: " & ex.Message)
+        End Try
     End Sub
 
     Private Sub txtPassword_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDatabase.TextChanged

@@ -44,8 +44,6 @@ Partial Public Class ProviderEdit
     Dim drTemp As SqlClient.SqlDataReader
     Dim bIsMainProvider As Boolean = False
 
-    lvOverrideOptions.Items.Clear()
-
     sSql = "SELECT provider_id FROM"
     sSql &= " providers WHERE"
     sSql &= " main_provider = 'Y' AND"
@@ -66,6 +64,7 @@ Partial Public Class ProviderEdit
   Public Overrides Function SaveComplete() As Boolean
     ' Populate is raised before the signature is written, so any handler that reloads provider
     ' data runs ahead of the image update.
+    ProviderId = CInt(Me.BindingContext(myDataset, Me.ZTableName).Current("provider_id"))
     RaiseEvent Populate()
     Dim sSQL As String
     ' On a tablet the panel's own Ink holds the strokes; otherwise they live in _inkOverlay. In

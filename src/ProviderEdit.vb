@@ -10,7 +10,7 @@ Partial Public Class ProviderEdit
     Friend WithEvents SwTextBox15 As Melralin.Solutions.swWindowControls.swTextBox
     Friend WithEvents SwLabel28 As Melralin.Solutions.swWindowControls.swLabel
     ''' <summary>
-    ''' Holds the constructor argument, so it is 0 while adding a new provider.
+    ''' Holds the constructor argument (0 while adding a new provider), then the new key once saved.
     ''' </summary>
     Private ProviderId As Integer
 

@@ -48,6 +48,12 @@ Namespace melralin.solutions.swWindowControls
 
     Public Class swTabControl
         Inherits TabControl
+
+        ' The designers make it owner-drawn: each tab shows its caption.
+        Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
+            TextRenderer.DrawText(e.Graphics, TabPages(e.Index).Text, Font, e.Bounds, ForeColor)
+            MyBase.OnDrawItem(e)
+        End Sub
     End Class
 
     Public Class swGroupBox

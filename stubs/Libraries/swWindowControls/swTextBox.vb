@@ -69,8 +69,15 @@ Namespace melralin.solutions.swWindowControls
             End Get
         End Property
 
+        ' A masked box shows its mask with blanks ("__/__/____") when it holds no value.
+        Private ReadOnly Property EmptyMask As String
+            Get
+                Return If(Z_Val_MaskEdit, "").Replace("#"c, "_"c)
+            End Get
+        End Property
+
         Private Function ReadValue(ByRef value As Object) As Boolean Implements IBoundControl.ReadValue
-            value = Text
+            value = If(Text = EmptyMask, "", Text)
             Return True
         End Function
 
@@ -78,7 +85,7 @@ Namespace melralin.solutions.swWindowControls
             If TypeOf value Is Date AndAlso CDate(value).TimeOfDay = TimeSpan.Zero Then
                 Text = CDate(value).ToShortDateString()
             Else
-                Text = If(IsDBNull(value) OrElse value Is Nothing, "", value.ToString())
+                Text = If(IsDBNull(value) OrElse value Is Nothing OrElse value.ToString() = "", EmptyMask, value.ToString())
             End If
         End Sub
     End Class

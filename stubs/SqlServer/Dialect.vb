@@ -429,11 +429,11 @@ Public Module Dialect
             End If
             If tok = ")" Then depth -= 1
             If depth = 1 AndAlso tok = "," Then
-                If textColumn Then r.Add("collate nocase")
+                If textColumn Then r.Add("collate tsql_ci")
                 textColumn = False
                 r.Add(tok) : i += 1 : atColumnStart = True : Continue While
             End If
-            If depth = 0 AndAlso tok = ")" AndAlso textColumn Then r.Add("collate nocase") : textColumn = False
+            If depth = 0 AndAlso tok = ")" AndAlso textColumn Then r.Add("collate tsql_ci") : textColumn = False
             If atColumnStart AndAlso depth = 1 Then
                 atColumnStart = False
                 If Not (Is_(tok, "constraint") OrElse Is_(tok, "primary") OrElse Is_(tok, "unique") OrElse Is_(tok, "foreign") OrElse Is_(tok, "check")) Then

@@ -58,7 +58,13 @@ Module Program
                         Dim headers As Integer = BitConverter.ToInt32(data, 0)
                         w = session.Execute(Encoding.Unicode.GetString(data, headers, data.Length - headers), Nothing, False)
                     Case &H3
-                        w = Rpc(session, data)
+                        Try
+                            w = Rpc(session, data)
+                        Catch ex As Exception
+                            Console.Error.WriteLine("FAILED RPC: " & ex.Message)
+                            w.ErrorToken(50000, ex.Message)
+                            w.Done(&HFE, 2, 0, 0)
+                        End Try
                     Case &H6
                         w.Done(&HFD, &H20, 0, 0)
                     Case Else

@@ -22,6 +22,7 @@ Public Class Session
         Dim isNew As Boolean = Not IO.File.Exists(file)
         db = New SqliteConnection("Data Source=" & file & ";Default Timeout=30;Pooling=False")
         db.Open()
+                db.CreateCollation("tsql_ci", AddressOf CompareText)
         If isNew Then NonQuery("pragma journal_mode=wal")
         For Each other In Directory.GetFiles(DataFolder, "*.db")
             Dim otherName As String = Path.GetFileNameWithoutExtension(other)
@@ -310,6 +311,14 @@ Public Class Session
         db.CreateFunction(Of Object, Object, Object)("tsql_right", Function(s As Object, n As Object) Part(s, n, False), True)
         db.CreateFunction(Of Object)("charindex", Function(a As Object()) CharIndex(a), True)
     End Sub
+
+    ' Text columns compare as SQL Server's default collation does: case-insensitive, trailing spaces ignored,
+    ' hyphens and the like weighed only when the letters are equal.
+    Private Shared Function CompareText(x As String, y As String) As Integer
+        x = x.TrimEnd(" "c) : y = y.TrimEnd(" "c)
+        Dim r As Integer = String.Compare(x, y, Inv, CompareOptions.IgnoreCase Or CompareOptions.IgnoreSymbols)
+        Return If(r <> 0, r, String.Compare(x, y, Inv, CompareOptions.IgnoreCase))
+    End Function
 
     Private Shared Function IsText(v As Object) As Boolean
         Return TypeOf v Is String

@@ -243,9 +243,9 @@ Public Module Dialect
     Private Sub Names(t As List(Of String), currentDb As String)
         Dim i As Integer = 0
         While i < t.Count
-            If i + 2 < t.Count AndAlso t(i + 1) = "." AndAlso (Is_(t(i + 2), "dbo") OrElse t(i + 2) = ".") AndAlso IsWord(t(i)) Then
+            If i + 2 < t.Count AndAlso t(i + 1) = "." AndAlso (Is_(t(i + 2).Trim(""""c), "dbo") OrElse t(i + 2) = ".") AndAlso IsWord(t(i)) Then
                 If Is_(t(i).Trim(""""c), currentDb) Then t(i) = "main"
-                If Is_(t(i + 2), "dbo") Then t.RemoveAt(i + 2) Else t.RemoveAt(i + 2)
+                t.RemoveAt(i + 2)
                 If i + 2 < t.Count AndAlso t(i + 2) = "." AndAlso t(i + 1) = "." Then t.RemoveAt(i + 2)
                 i += 2
                 Continue While

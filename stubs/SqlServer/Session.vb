@@ -17,6 +17,8 @@ Public Class Session
     Private current As String
 
     Public Sub New(name As String)
+        Dim existing As String = Directory.GetFiles(DataFolder, "*.db").FirstOrDefault(Function(f) Path.GetFileNameWithoutExtension(f).Equals(name, StringComparison.OrdinalIgnoreCase))
+        If existing IsNot Nothing Then name = Path.GetFileNameWithoutExtension(existing)
         dbName = name
         Dim file As String = Path.Combine(DataFolder, name & ".db")
         Dim isNew As Boolean = Not IO.File.Exists(file)
@@ -174,7 +176,8 @@ Public Class Session
             Dim cols As New List(Of TdsColumn)
             For i As Integer = 0 To n - 1
                 Dim name As String = rdr.GetName(i)
-                If name.IndexOfAny("( )+-*/'|,".ToCharArray()) >= 0 Then name = ""
+                ' An expression without an alias has no name in SQL Server.
+                If name.IndexOfAny("()+*/'|,=<>".ToCharArray()) >= 0 OrElse name.Contains(" - ") OrElse Double.TryParse(name, NumberStyles.Float, Inv, Nothing) OrElse name.Length > 128 Then name = ""
                 cols.Add(Column(name, decl(i), rows, i))
             Next
             out.ColMetadata(cols)

@@ -243,9 +243,9 @@ Public Module Dialect
     Private Sub Names(t As List(Of String), currentDb As String)
         Dim i As Integer = 0
         While i < t.Count
-            If i + 2 < t.Count AndAlso t(i + 1) = "." AndAlso (Is_(t(i + 2), "dbo") OrElse t(i + 2) = ".") AndAlso IsWord(t(i)) Then
+            If i + 2 < t.Count AndAlso t(i + 1) = "." AndAlso (Is_(t(i + 2).Trim(""""c), "dbo") OrElse t(i + 2) = ".") AndAlso IsWord(t(i)) Then
                 If Is_(t(i).Trim(""""c), currentDb) Then t(i) = "main"
-                If Is_(t(i + 2), "dbo") Then t.RemoveAt(i + 2) Else t.RemoveAt(i + 2)
+                t.RemoveAt(i + 2)
                 If i + 2 < t.Count AndAlso t(i + 2) = "." AndAlso t(i + 1) = "." Then t.RemoveAt(i + 2)
                 i += 2
                 Continue While
@@ -429,11 +429,11 @@ Public Module Dialect
             End If
             If tok = ")" Then depth -= 1
             If depth = 1 AndAlso tok = "," Then
-                If textColumn Then r.Add("collate nocase")
+                If textColumn Then r.Add("collate tsql_ci")
                 textColumn = False
                 r.Add(tok) : i += 1 : atColumnStart = True : Continue While
             End If
-            If depth = 0 AndAlso tok = ")" AndAlso textColumn Then r.Add("collate nocase") : textColumn = False
+            If depth = 0 AndAlso tok = ")" AndAlso textColumn Then r.Add("collate tsql_ci") : textColumn = False
             If atColumnStart AndAlso depth = 1 Then
                 atColumnStart = False
                 If Not (Is_(tok, "constraint") OrElse Is_(tok, "primary") OrElse Is_(tok, "unique") OrElse Is_(tok, "foreign") OrElse Is_(tok, "check")) Then

@@ -17,11 +17,14 @@ Public Class Session
     Private current As String
 
     Public Sub New(name As String)
+        Dim existing As String = Directory.GetFiles(DataFolder, "*.db").FirstOrDefault(Function(f) Path.GetFileNameWithoutExtension(f).Equals(name, StringComparison.OrdinalIgnoreCase))
+        If existing IsNot Nothing Then name = Path.GetFileNameWithoutExtension(existing)
         dbName = name
         Dim file As String = Path.Combine(DataFolder, name & ".db")
         Dim isNew As Boolean = Not IO.File.Exists(file)
         db = New SqliteConnection("Data Source=" & file & ";Default Timeout=30;Pooling=False")
         db.Open()
+                db.CreateCollation("tsql_ci", AddressOf CompareText)
         If isNew Then NonQuery("pragma journal_mode=wal")
         For Each other In Directory.GetFiles(DataFolder, "*.db")
             Dim otherName As String = Path.GetFileNameWithoutExtension(other)
@@ -173,7 +176,8 @@ Public Class Session
             Dim cols As New List(Of TdsColumn)
             For i As Integer = 0 To n - 1
                 Dim name As String = rdr.GetName(i)
-                If name.IndexOfAny("( )+-*/'|,".ToCharArray()) >= 0 Then name = ""
+                ' An expression without an alias has no name in SQL Server.
+                If name.IndexOfAny("()+*/'|,=<>".ToCharArray()) >= 0 OrElse name.Contains(" - ") OrElse Double.TryParse(name, NumberStyles.Float, Inv, Nothing) OrElse name.Length > 128 Then name = ""
                 cols.Add(Column(name, decl(i), rows, i))
             Next
             out.ColMetadata(cols)
@@ -310,6 +314,14 @@ Public Class Session
         db.CreateFunction(Of Object, Object, Object)("tsql_right", Function(s As Object, n As Object) Part(s, n, False), True)
         db.CreateFunction(Of Object)("charindex", Function(a As Object()) CharIndex(a), True)
     End Sub
+
+    ' Text columns compare as SQL Server's default collation does: case-insensitive, trailing spaces ignored,
+    ' hyphens and the like weighed only when the letters are equal.
+    Private Shared Function CompareText(x As String, y As String) As Integer
+        x = x.TrimEnd(" "c) : y = y.TrimEnd(" "c)
+        Dim r As Integer = String.Compare(x, y, Inv, CompareOptions.IgnoreCase Or CompareOptions.IgnoreSymbols)
+        Return If(r <> 0, r, String.Compare(x, y, Inv, CompareOptions.IgnoreCase))
+    End Function
 
     Private Shared Function IsText(v As Object) As Boolean
         Return TypeOf v Is String

@@ -1,4 +1,4 @@
-Public Class ExamOfSystems
+Partial Public Class ExamOfSystems
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
     Public Sub New()
         MyBase.New()

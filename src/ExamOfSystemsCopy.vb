@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports melralin.solutions.globals
 Imports melralin.solutions.swdbhelper
 
-Public Class ExamOfSystemsCopy
+Partial Public Class ExamOfSystemsCopy
     Inherits melralin.solutions.swfrmStandard.swfrmStandard
     Private _ExamOfSystemsId As Integer
     Private _ExamOfSystemsTitle As String

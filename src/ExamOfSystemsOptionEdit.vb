@@ -1,6 +1,6 @@
 Imports melralin.solutions.globals.swglobals
 Imports melralin.solutions.swdbhelper.dbHelper
-Public Class ExamOfSystemsOptionEdit
+Partial Public Class ExamOfSystemsOptionEdit
 
     Public Event Populate()
 

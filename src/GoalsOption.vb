@@ -1,7 +1,7 @@
 Imports Melralin.Solutions.globals.swglobals
 Imports Melralin.Solutions.swdbhelper.dbHelper
 Imports System.Data.SqlClient
-Public Class GoalsOption
+Partial Public Class GoalsOption
 
     Private _OptionTypeId As Integer
 

@@ -2,7 +2,7 @@ Imports Melralin.Solutions.swWindowControls
 Imports Melralin.Solutions.swCWGlobals
 Imports melralin.solutions.globals
 
-Public Class GoalsOptionEdit
+Partial Public Class GoalsOptionEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
     Public Event Populate()

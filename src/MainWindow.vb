@@ -78,6 +78,14 @@ Partial Public Class MainWindow
 
     Private Sub AddClinicalEntries(pArea As ToolStripMenuItem)
         Entry(pArea, "Order Options", Function() New OrderOptions())
+        Entry(pArea, "Examination of Systems", Function() New ExamOfSystems())
+        Entry(pArea, "Review of Systems", Function() New ReviewOfSystems())
+        Entry(pArea, "Goal Options", Function() New GoalsOption(CInt(Val(InputBox("Goal option type (a number):", "Goal Options", "1")))))
+        Entry(pArea, "Orders", Function() New Orders())
+        ListEntry(pArea, "Order Indications", "select order_indication_id, description from order_indications order by 2", Function(id) New OrderIndicationsEdit(id))
+        Entry(pArea, "Note Types", Function() New NoteTypes())
+        ListEntry(pArea, "Phrases", "select phrase_id, isnull(phrase_code, '') + ': ' + phrase_text from phrases order by 2", Function(id) New PhrasesEdit(id, 0))
+        Entry(pArea, "Shared Phrases", Function() New PhrasesShared())
     End Sub
 
     Private Sub AddConfigurationEntries(pArea As ToolStripMenuItem)

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports Melralin.Solutions.swdbhelper.dbHelper
 Imports Melralin.Solutions.globals.swglobals
 
-Public Class NoteTypes
+Partial Public Class NoteTypes
 
     Sub New()
      

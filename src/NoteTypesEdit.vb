@@ -1,7 +1,7 @@
 Imports Melralin.Solutions.chirowrite.globals
 Imports Melralin.Solutions.globals
 
-Public Class NoteTypesEdit
+Partial Public Class NoteTypesEdit
 
     Public Event Populate()
 

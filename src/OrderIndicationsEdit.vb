@@ -1,4 +1,4 @@
-Public Class OrderIndicationsEdit
+Partial Public Class OrderIndicationsEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
     Public Event Populate()
 

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports melralin.solutions.swdbhelper.dbHelper
 Imports melralin.solutions.globals.swglobals
 
-Public Class Orders
+Partial Public Class Orders
 
 #Region "Window Declarations"
 #End Region

@@ -1,6 +1,6 @@
 Imports Melralin.Solutions.globals.swglobals
 
-Public Class PhrasesEdit
+Partial Public Class PhrasesEdit
 
     Private _ScreenPartId As Integer
     Private _PhraseCode As String

@@ -1,7 +1,7 @@
 Imports melralin.solutions.swdbhelper
 Imports melralin.solutions.globals
 
-Public Class PhrasesShared : Inherits swfrmStandard.swfrmStandard
+Partial Public Class PhrasesShared : Inherits swfrmStandard.swfrmStandard
 
     Public Event RePopulate()
 
@@ -19,7 +19,7 @@ Public Class PhrasesShared : Inherits swfrmStandard.swfrmStandard
         rbViewAllContributions.Checked = True
         cmbScreenPart.Text = ""
 
-        ObdatorService.Url = "https://www.vendor-services.example/worxservice1.asmx"
+        ObdatorService.Url = If(Configuration.ConfigurationManager.AppSettings("ObdatorServiceUrl"), "https://www.vendor-services.example/worxservice1.asmx")
 
         Populate()
 
@@ -124,7 +124,7 @@ Public Class PhrasesShared : Inherits swfrmStandard.swfrmStandard
                     sSQL = "declare @nMaxId as int "
                     ' The new id is computed in the same batch as the insert, as the highest local
                     ' phrase id plus one, e.g. 41 becomes 42.
-                    sSQL &= "select @nMaxId = max(phrase_id) + 1 from phrases "
+                    sSQL &= "select @nMaxId = isnull(max(phrase_id), 0) + 1 from phrases "
                     sSQL &= "insert into phrases (phrase_id, screen_part_id, phrase_code, phrase_text, row_version, create_dt) values (@nMaxId"
                     ' Converting through CInt puts only a number into the SQL text.
                     sSQL &= "," & CInt(lvSharedPhrases.Items(lvSharedPhrases.SelectedIndices(0)).SubItems(5).Text).ToString

@@ -1,7 +1,7 @@
 Imports melralin.solutions.swdbhelper.dbHelper
 Imports melralin.solutions.globals.swglobals
 
-Public Class ReviewOfSystems
+Partial Public Class ReviewOfSystems
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
 
 

@@ -15,7 +15,7 @@ Imports Melralin.Solutions.swWindowControls
 
 #Region " Class ReviewOfSystemsOptionEdit "
 
-Public Class ReviewOfSystemsOptionEdit
+Partial Public Class ReviewOfSystemsOptionEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
     Public Event Populate()

@@ -569,7 +569,7 @@ CREATE TABLE note_types (
     note_type_id int NOT NULL PRIMARY KEY,
     description nvarchar(60),
     note_text nvarchar(max),
-    note_type_color nvarchar(14),
+    note_type_color nvarchar(30),
     status nvarchar(10)
 );
 
@@ -1324,6 +1324,20 @@ INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (60, 'Sou
 INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (81, 'Payer types (claim filing indicator)', 'select ''09'', ''Self-pay'' union all select ''11'', ''Other Non-Federal Programs'' union all select ''12'', ''Preferred Provider Organization (PPO)'' union all select ''13'', ''Point of Service (POS)'' union all select ''14'', ''Exclusive Provider Organization (EPO)'' union all select ''15'', ''Indemnity Insurance'' union all select ''16'', ''Health Maintenance Organization (HMO) Medicare Risk'' union all select ''17'', ''Dental Maintenance Organization'' union all select ''AM'', ''Automobile Medical'' union all select ''BL'', ''Blue Cross/Blue Shield'' union all select ''CH'', ''Champus'' union all select ''CI'', ''Commercial Insurance Co.'' union all select ''DS'', ''Disability'' union all select ''FI'', ''Federal Employees Program'' union all select ''HM'', ''Health Maintenance Organization'' union all select ''LM'', ''Liability Medical'' union all select ''MA'', ''Medicare Part A'' union all select ''MB'', ''Medicare Part B'' union all select ''MC'', ''Medicaid'' union all select ''OF'', ''Other Federal Program'' union all select ''TV'', ''Title V'' union all select ''VA'', ''Veterans Affairs Plan'' union all select ''WC'', ''Workers Compensation Health Claim'' union all select ''ZZ'', ''Mutually Defined''');
 INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (85, 'Clearinghouses', 'select 1, ''Office Ally'' union all select 2, ''Availity'' union all select 3, ''Trizetto''');
 INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (86, 'Allowed profiles', 'select allowed_profile_id, description from allowed_profiles where status = ''Active'' or status is null order by description');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (1, 'Constitutional');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (2, 'Eyes');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (3, 'Ears, Nose, Mouth and Throat');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (4, 'Cardiovascular');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (5, 'Respiratory');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (6, 'Gastrointestinal');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (7, 'Genitourinary');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (8, 'Musculoskeletal');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (9, 'Integumentary');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (10, 'Neurological');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (11, 'Psychiatric');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (12, 'Endocrine');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (13, 'Hematologic/Lymphatic');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (14, 'Allergic/Immunologic');
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (1, 1, 'Head', NULL, 'Active');
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (2, 1, 'Neck', 'B', 'Active');
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (3, 1, 'Shoulder', NULL, 'Active');
@@ -1341,6 +1355,20 @@ INSERT INTO language (language_id, description) VALUES (1, 'English');
 INSERT INTO language (language_id, description) VALUES (2, 'Spanish');
 INSERT INTO language (language_id, description) VALUES (190, 'French');
 INSERT INTO offices (office_id, name) VALUES (1, 'Main Office');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (1, 'Constitutional');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (2, 'Eyes');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (3, 'Ears, Nose, Mouth and Throat');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (4, 'Cardiovascular');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (5, 'Respiratory');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (6, 'Gastrointestinal');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (7, 'Genitourinary');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (8, 'Musculoskeletal');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (9, 'Integumentary');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (10, 'Neurological');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (11, 'Psychiatric');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (12, 'Endocrine');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (13, 'Hematologic/Lymphatic');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (14, 'Allergic/Immunologic');
 INSERT INTO screen_parts (screen_part_id, description) VALUES (1, 'Subjective');
 INSERT INTO screen_parts (screen_part_id, description) VALUES (2, 'Objective');
 INSERT INTO screen_parts (screen_part_id, description) VALUES (3, 'Assessment');

@@ -288,4 +288,13 @@ Namespace ObdatorService1
         End Property
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub Phrases_GetListCompletedEventHandler(ByVal sender As Object, ByVal e As Phrases_GetListCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub Phrases_AddCompletedEventHandler(ByVal sender As Object, ByVal e As Phrases_AddCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.1")>  _
+    Public Delegate Sub Phrases_RemoveCompletedEventHandler(ByVal sender As Object, ByVal e As Phrases_RemoveCompletedEventArgs)
+    
 End Namespace

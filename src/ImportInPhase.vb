@@ -15,7 +15,7 @@ Imports C1.Win.C1Preview
 ''' SQL Server tables. The loaders delete the target tables before refilling them, so importing
 ''' twice replaces the data rather than adding to it.
 ''' </summary>
-Public Class ImportInPhase
+Partial Public Class ImportInPhase
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
 
     ''' <summary>

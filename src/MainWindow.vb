@@ -43,6 +43,8 @@ Partial Public Class MainWindow
     End Sub
 
     Private Sub AddSettingsEntries(pArea As ToolStripMenuItem)
+        Entry(pArea, "System Settings", Function() New SystemDefaults())
+        Entry(pArea, "Import/Export Settings", Function() New ImportExportSettings())
     End Sub
 
     Private Sub AddKioskEntries(pArea As ToolStripMenuItem)

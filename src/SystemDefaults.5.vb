@@ -189,7 +189,7 @@ Partial Public Class SystemDefaults
 
 	End Sub
 
-	Private Sub cmbScanDevices_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbScanDevices.SelectedIndexChanged
+	Private Sub cmbScanDevices_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbScanDevices.SelectedIndexChanged, cmbScanDevices.TextChanged
 		txtScanDevice.Text = cmbScanDevices.Text
 		' Writes straight to the bound row, so the choice is saved without a separate copy in
 		' SaveBegin.
@@ -321,7 +321,7 @@ Partial Public Class SystemDefaults
 		alListOfTabs.Add("tpMisc")
 		alListOfTabs.Add("tpScanning")
 		' Only the Misc and Scanning tabs remain in stand-alone scheduler mode.
-		For Each tabCurrent In SwTabControl1.TabPages
+		For Each tabCurrent In New ArrayList(SwTabControl1.TabPages)
 			If alListOfTabs.Contains(tabCurrent.Name) Then
 			Else
 				SwTabControl1.TabPages.Remove(tabCurrent)

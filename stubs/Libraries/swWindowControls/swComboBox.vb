@@ -68,7 +68,7 @@ Namespace melralin.solutions.swWindowControls
             If value Is Nothing OrElse IsDBNull(value) Then Return -1
             For i As Integer = 0 To Items.Count - 1
                 Dim item As ComboItem = TryCast(Items(i), ComboItem)
-                Dim v As Object = If(item Is Nothing, Items(i), item.Value)
+                Dim v As Object = If(item Is Nothing, FilterItemOnProperty(Items(i), ValueMember), item.Value)
                 If v IsNot Nothing AndAlso v.ToString() = value.ToString() Then Return i
             Next
             Return -1

@@ -18,7 +18,7 @@ Partial Public Class ProviderOverrideOptionsEdit
         cmbInsurance.LoadComboBox()
         cmbTaxId.LoadComboBox()
 
-        If pnProviderId = 0 Then
+        If pnOverrideSettingsId = 0 Then
             Me.Text = "Add Override Setting"
         Else
             Me.Text = "Edit Existing Override Setting"

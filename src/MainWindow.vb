@@ -43,6 +43,8 @@ Partial Public Class MainWindow
     End Sub
 
     Private Sub AddSettingsEntries(pArea As ToolStripMenuItem)
+        Entry(pArea, "System Settings", Function() New SystemDefaults())
+        Entry(pArea, "Import/Export Settings", Function() New ImportExportSettings())
         Entry(pArea, "Change Image Server Path", Function() New ChangeImageServerPath())
         Entry(pArea, "Network", Function() New Network())
         Entry(pArea, "Logs", Function() New Logs())

@@ -440,7 +440,7 @@ Namespace C1.Win.C1FlexGrid
     End Class
 
     Public Class C1FlexGrid
-        Inherits UserControl
+        Inherits ScrollableControl
         Implements ISupportInitialize
 
         Private _row As Integer = -1
@@ -464,7 +464,6 @@ Namespace C1.Win.C1FlexGrid
             Rows = New RowCollection(Me)
             PrintParameters = New GridPrinter(Me)
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.Selectable, True)
-            BorderStyle = BorderStyle.FixedSingle
             AutoScroll = True
         End Sub
 
@@ -805,6 +804,7 @@ Namespace C1.Win.C1FlexGrid
                     Next
                 Next
             Next
+            g.DrawRectangle(SystemPens.ControlDarkDark, 0, 0, ClientSize.Width - 1, ClientSize.Height - 1)
         End Sub
 
         Private Sub PaintCell(ByVal g As Graphics, ByVal r As Row, ByVal c As Column, ByVal rect As Rectangle, ByVal isFixed As Boolean)
@@ -931,14 +931,14 @@ Namespace C1.Win.C1FlexGrid
             _editor.Text = If(text, CellText(_row, Cols(_col)))
             _editor.Visible = True
             _editor.Focus()
-            _editor.SelectionStart = _editor.Text.Length
+            If text Is Nothing Then _editor.SelectAll() Else _editor.SelectionStart = _editor.Text.Length
         End Sub
 
         Private Sub EditorKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
             Select Case e.KeyCode
                 Case Keys.Escape
                     _editor.Visible = False
-                    Focus()
+                        Focus()
                 Case Keys.Enter, Keys.Up, Keys.Down
                     CommitEdit()
                     If e.KeyCode <> Keys.Enter Then OnKeyDown(e)
@@ -966,7 +966,9 @@ Namespace C1.Win.C1FlexGrid
                 End Try
             End If
             Item(_editRow, _editCol) = value
-            If ContainsFocus Then Focus()
+            If ContainsFocus Then
+                Focus()
+            End If
         End Sub
 
 #End Region

@@ -76,6 +76,7 @@ Partial Public Class MainWindow
     End Sub
 
     Private Sub AddCodesEntries(pArea As ToolStripMenuItem)
+        Entry(pArea, "Referral Sources", Function() New Sources())
     End Sub
 
     Private Sub AddClinicalEntries(pArea As ToolStripMenuItem)

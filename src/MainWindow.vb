@@ -8,6 +8,7 @@ Partial Public Class MainWindow
     Public Sub New()
         Text = "Administration"
         IsMdiContainer = True
+        Size = New Size(1200, 850)
         WindowState = FormWindowState.Maximized
         MainMenuStrip = New MenuStrip()
         Controls.Add(MainMenuStrip)

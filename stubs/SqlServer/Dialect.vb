@@ -29,6 +29,7 @@ Public Module Dialect
         "select", "where", "and", "or", "not", "then", "when", "else", "on", "set", "return", "by", "in", "is",
         "like", "between", "as", "values", "having", "case", "exists", "from", "join", "into", "union", "all",
         "distinct", "top", "order", "group"}
+    Private ReadOnly DateTypes As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {"datetime", "smalldatetime", "date", "datetime2"}
     Private ReadOnly TextTypes As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "char", "varchar", "nchar", "nvarchar", "text", "ntext", "sysname", "xml", "uniqueidentifier"}
 
@@ -415,12 +416,13 @@ Public Module Dialect
         Return j
     End Function
 
-    ' CREATE TABLE: keeps the SQL Server type names (so results carry them), text columns compare without case.
+    ' CREATE TABLE: keeps the SQL Server type names (so results carry them); text columns compare without case,
+    ' date columns as dates (whatever text form a date was written in).
     Private Function TranslateCreateTable(t As List(Of String), currentDb As String) As String
         Names(t, currentDb)
         Dim r As New List(Of String)
         Dim i As Integer = 0, depth As Integer = 0
-        Dim atColumnStart As Boolean = False, textColumn As Boolean = False
+        Dim atColumnStart As Boolean = False, collation As String = Nothing
         While i < t.Count
             Dim tok As String = t(i)
             If tok = "(" Then
@@ -429,11 +431,11 @@ Public Module Dialect
             End If
             If tok = ")" Then depth -= 1
             If depth = 1 AndAlso tok = "," Then
-                If textColumn Then r.Add("collate tsql_ci")
-                textColumn = False
+                If collation IsNot Nothing Then r.Add("collate " & collation)
+                collation = Nothing
                 r.Add(tok) : i += 1 : atColumnStart = True : Continue While
             End If
-            If depth = 0 AndAlso tok = ")" AndAlso textColumn Then r.Add("collate tsql_ci") : textColumn = False
+            If depth = 0 AndAlso tok = ")" AndAlso collation IsNot Nothing Then r.Add("collate " & collation) : collation = Nothing
             If atColumnStart AndAlso depth = 1 Then
                 atColumnStart = False
                 If Not (Is_(tok, "constraint") OrElse Is_(tok, "primary") OrElse Is_(tok, "unique") OrElse Is_(tok, "foreign") OrElse Is_(tok, "check")) Then
@@ -450,7 +452,7 @@ Public Module Dialect
                         typeName = baseType & "_" & typeName.Substring(baseType.Length + 1).TrimEnd(")"c).Replace(",", "_")
                     End If
                     r.Add(typeName)
-                    textColumn = TextTypes.Contains(typeName.Split("("c)(0).Trim(""""c))
+                    collation = If(TextTypes.Contains(baseType), "tsql_ci", If(DateTypes.Contains(baseType), "tsql_dt", Nothing))
                     Continue While
                 End If
             End If

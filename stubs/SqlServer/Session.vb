@@ -25,6 +25,7 @@ Public Class Session
         db = New SqliteConnection("Data Source=" & file & ";Default Timeout=30;Pooling=False")
         db.Open()
                 db.CreateCollation("tsql_ci", AddressOf CompareText)
+        db.CreateCollation("tsql_dt", AddressOf CompareDates)
         If isNew Then NonQuery("pragma journal_mode=wal")
         For Each other In Directory.GetFiles(DataFolder, "*.db")
             Dim otherName As String = Path.GetFileNameWithoutExtension(other)
@@ -321,6 +322,12 @@ Public Class Session
         x = x.TrimEnd(" "c) : y = y.TrimEnd(" "c)
         Dim r As Integer = String.Compare(x, y, Inv, CompareOptions.IgnoreCase Or CompareOptions.IgnoreSymbols)
         Return If(r <> 0, r, String.Compare(x, y, Inv, CompareOptions.IgnoreCase))
+    End Function
+
+    Private Shared Function CompareDates(x As String, y As String) As Integer
+        Dim a, b As Date
+        If TryDate(x, a) AndAlso TryDate(y, b) Then Return Date.Compare(a, b)
+        Return String.CompareOrdinal(x, y)
     End Function
 
     Private Shared Function IsText(v As Object) As Boolean

@@ -188,8 +188,6 @@ Public Module Dialect
                                (Is_(first, "insert") AndAlso Not sawValues AndAlso Not sawSelect)
                     ElseIf Is_(tok, "set") Then
                         cont = Is_(first, "update") AndAlso Not sawSet
-                    ElseIf Is_(tok, "end") AndAlso Is_(first, "begin") AndAlso r.Count = 1 Then
-                        cont = False
                     End If
                     If Not cont Then Exit While
                 End If

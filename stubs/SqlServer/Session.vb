@@ -330,13 +330,16 @@ Public Class Session
         Return String.CompareOrdinal(x, y)
     End Function
 
-    Private Shared Function IsText(v As Object) As Boolean
-        Return TypeOf v Is String
-    End Function
-
+    ' +: two strings join; a string and a number add when the string holds a number, as in SQL Server.
     Private Shared Function TsqlAdd(a As Object, b As Object) As Object
         If TypeOf a Is DBNull OrElse TypeOf b Is DBNull OrElse a Is Nothing OrElse b Is Nothing Then Return DBNull.Value
-        If IsText(a) OrElse IsText(b) Then Return Convert.ToString(a, Inv) & Convert.ToString(b, Inv)
+        Dim n As Double
+        If TypeOf a Is String AndAlso TypeOf b Is String Then Return CStr(a) & CStr(b)
+        If TypeOf a Is String OrElse TypeOf b Is String Then
+            Dim text As String = CStr(If(TypeOf a Is String, a, b))
+            If Not Double.TryParse(text, NumberStyles.Float, Inv, n) Then Return Convert.ToString(a, Inv) & Convert.ToString(b, Inv)
+            If TypeOf a Is String Then a = If(Math.Floor(n) = n AndAlso Not text.Contains("."), CObj(CLng(n)), n) Else b = If(Math.Floor(n) = n AndAlso Not text.Contains("."), CObj(CLng(n)), n)
+        End If
         If TypeOf a Is Long AndAlso TypeOf b Is Long Then Return CLng(a) + CLng(b)
         Return Convert.ToDouble(a, Inv) + Convert.ToDouble(b, Inv)
     End Function

@@ -35,7 +35,6 @@ Public Module Tds
     Public ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}   ' Latin1 general, case-insensitive
     Public ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
     Public Const DateFormat As String = "yyyy-MM-dd HH:mm:ss.fff"
-    Private ReadOnly Epoch As New Date(1900, 1, 1)
 
     ' Reads one whole message (its packets up to end-of-message); Nothing when the client has gone.
     Public Function ReadMessage(s As Stream, ByRef type As Byte) As Byte()

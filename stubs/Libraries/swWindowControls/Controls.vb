@@ -16,6 +16,12 @@ Namespace melralin.solutions.swWindowControls
     Public Class swButtonGeneric
         Inherits Button
         Public Property ZControlId As Integer
+        ' The designers leave out the size of the screens' 64 x 64 panel buttons: it is the default.
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(64, 64)
+            End Get
+        End Property
     End Class
 
     Public Class swListView

@@ -6,7 +6,7 @@ Imports C1.Win.C1FlexGrid
 Imports melralin.solutions.swdbhelper
 Imports melralin.solutions.swfrmStandardSave
 
-Public Class EditMedications
+Partial Public Class EditMedications
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
 #Region "Local Variables"
@@ -165,7 +165,7 @@ Public Class EditMedications
                     If fgEditTests(li_rows.Index, "kiosk_allergy_status") = True Then
                         kiosk_allergy_status_value = "Active"
                     Else
-                        kiosk_allergy_status_value = False
+                        kiosk_allergy_status_value = "InActive"
                     End If
 
                     '************************************************************

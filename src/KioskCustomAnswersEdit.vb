@@ -1,6 +1,6 @@
 Imports Melralin.Solutions.globals.swglobals
 
-Public Class KioskCustomAnswersEdit
+Partial Public Class KioskCustomAnswersEdit
     Inherits Melralin.Solutions.swfrmStandardSave.swfrmStandardSave
 
 #Region " Windows Form Designer generated code "

@@ -4,7 +4,7 @@ Imports melralin.solutions.globals.swglobals
 Imports C1.Win.C1FlexGrid
 Imports System.Data.SqlClient
 
-Public Class KioskCustomQuestions
+Partial Public Class KioskCustomQuestions
     Inherits swfrmStandard.swfrmStandard
 
 

@@ -2,7 +2,7 @@ Imports melralin.solutions.globals
 Imports melralin.solutions.globals.swglobals
 Imports melralin.solutions.swdbhelper
 
-Public Class KioskCustomQuestionsEdit
+Partial Public Class KioskCustomQuestionsEdit
 
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 

@@ -64,7 +64,7 @@ Partial Class KioskSettings
 
     Private ImageAreaId As New System.Collections.ArrayList
     Private _CameraChoice As New Camera_NET.CameraChoice
-    Private onlineKioskSyncURL As String = "http://203.0.113.10:81/ChiroIntakeSync/kiosk.asmx/ChiroIntakeSync"
+    Friend Shared onlineKioskSyncURL As String = "http://203.0.113.10:81/ChiroIntakeSync/kiosk.asmx/ChiroIntakeSync"
     Private client As New melralin.solutions.globals.swglobals.structClient
 
     Public Sub New(ByVal languageId As Integer, ByVal langDesc As String)

@@ -6,7 +6,7 @@ Imports melralin.solutions.globals.swglobals
 ''' <summary>
 ''' Lists the kiosk languages and whether kiosk_settings has a row for each.
 ''' </summary>
-Public Class KioskTranslations
+Partial Public Class KioskTranslations
     Inherits melralin.solutions.swfrmStandard.swfrmStandard
 
 #Region "Methods"

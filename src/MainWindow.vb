@@ -52,6 +52,9 @@ Partial Public Class MainWindow
     End Sub
 
     Private Sub AddKioskEntries(pArea As ToolStripMenuItem)
+        Entry(pArea, "Kiosk Settings", Function() New KioskSettings(1, "English"))
+        Entry(pArea, "Kiosk Translations", Function() New KioskTranslations())
+        Entry(pArea, "Kiosk Custom Questions", Function() New KioskCustomQuestions())
     End Sub
 
     Private Sub AddStaffEntries(pArea As ToolStripMenuItem)

@@ -1351,6 +1351,18 @@ INSERT INTO image_areas (image_areas_id, image_id, description, body_side, statu
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (11, 1, 'Hip', NULL, 'Active');
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (12, 1, 'Knee', NULL, 'Active');
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (13, 1, 'Ankle/Foot', NULL, 'Active');
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (1, 1);
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (2, 2);
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (3, 3);
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (4, 4);
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (5, 5);
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (6, 6);
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (7, 7);
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (8, 8);
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (9, 9);
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (10, 10);
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (11, 11);
+INSERT INTO kiosk_custom_questions (question_id, sequence_no) VALUES (12, 12);
 INSERT INTO language (language_id, description) VALUES (1, 'English');
 INSERT INTO language (language_id, description) VALUES (2, 'Spanish');
 INSERT INTO language (language_id, description) VALUES (190, 'French');

@@ -6,7 +6,7 @@ Imports Melralin.Solutions.dbhelper
 Imports melralin.solutions.chirowrite.patient
 #End Region
 
-Public Class CaseTypeEdit
+Partial Public Class CaseTypeEdit
     Inherits swfrmStandardSave.swfrmStandardSave
 
 #Region " Events "

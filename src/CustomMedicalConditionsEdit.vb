@@ -1,6 +1,6 @@
 Imports melralin.solutions.globals
 
-Public Class CustomMedicalConditionsEdit
+Partial Public Class CustomMedicalConditionsEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
     Public Event Populate()

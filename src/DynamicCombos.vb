@@ -3,7 +3,7 @@ Imports melralin.solutions.swDMSconstants
 Imports melralin.solutions.globals.swglobals
 Imports System.Windows.Forms
 
-Public Class DynamicCombos
+Partial Public Class DynamicCombos
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
 
     ''' <summary>

@@ -2,7 +2,7 @@ Imports Melralin.Solutions.Globals
 Imports Melralin.Solutions.swdbhelper
 Imports Melralin.Solutions.swfrmBase
 
-Public Class DynamicCombosOptionsEdit
+Partial Public Class DynamicCombosOptionsEdit
     Inherits swfrmStandardSave.swfrmStandardSave
 
     Public Event Populate()

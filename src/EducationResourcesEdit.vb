@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Imports melralin.solutions.globals
 Imports melralin.solutions.swdbhelper
 
-Public Class EducationResourcesEdit
+Partial Public Class EducationResourcesEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
 #Region "Vars and Properties"

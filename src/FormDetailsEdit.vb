@@ -3,7 +3,7 @@ Imports melralin.solutions.globals
 Imports melralin.solutions.globals.swglobals
 Imports System.Data.SqlClient
 
-Public Class FormDetailsEdit
+Partial Public Class FormDetailsEdit
     Inherits swfrmStandardSave.swfrmStandardSave
 
     Public Event Populate()

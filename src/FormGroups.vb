@@ -1,7 +1,7 @@
 Imports melralin.solutions.swdbhelper.dbHelper
 Imports melralin.solutions.globals.swglobals
 
-Public Class FormGroups
+Partial Public Class FormGroups
     Inherits melralin.solutions.swfrmStandard.swfrmStandard
     Public Sub New()
         InitializeComponent()

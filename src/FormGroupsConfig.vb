@@ -2,7 +2,7 @@ Imports melralin.solutions.swdbhelper
 Imports melralin.solutions.chirowrite.patient
 Imports melralin.solutions.globals
 
-Public Class FormGroupsConfig
+Partial Public Class FormGroupsConfig
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
     Dim _GroupId As Integer

@@ -1,7 +1,7 @@
 Imports melralin.solutions.globals
 Imports melralin.solutions.swdbhelper.dbHelper
 
-Public Class FormGroupsEdit
+Partial Public Class FormGroupsEdit
 
 #Region "Properties"
     Public Event Populate()

@@ -3,7 +3,7 @@ Imports System.Data
 Imports melralin.solutions.globals
 Imports melralin.solutions.globals.swglobals
 
-Public Class ImageType
+Partial Public Class ImageType
 
     Public Sub New()
 

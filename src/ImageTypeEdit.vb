@@ -1,6 +1,6 @@
 Imports melralin.solutions.swWindowControls
 
-Public Class ImageTypeEdit
+Partial Public Class ImageTypeEdit
     Inherits swfrmStandardSave.swfrmStandardSave
 
     Public Event Populate()

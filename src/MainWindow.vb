@@ -62,6 +62,15 @@ Partial Public Class MainWindow
     End Sub
 
     Private Sub AddConfigurationEntries(pArea As ToolStripMenuItem)
+        Entry(pArea, "Form Groups", Function() New FormGroups())
+        Entry(pArea, "Dynamic Options", Function() New DynamicCombos())
+        ListEntry(pArea, "Workflows", "select wf_id, name from workflows order by sequence", Function(id) New WorkflowCategories(id))
+        Entry(pArea, "Image Types", Function() New ImageType())
+        ListEntry(pArea, "Treatment Areas", "select treatment_area_id, area from treatment_area order by 2", Function(id) New TreatmentAreaEdit(id))
+        ListEntry(pArea, "Visit Types", "select visit_type_id, description from visit_type order by seq_no", Function(id) New VisitTypeEdit(id))
+        ListEntry(pArea, "Case Types", "select case_type_id, description from case_type order by 2", Function(id) New CaseTypeEdit(id))
+        ListEntry(pArea, "Custom Medical Conditions", "select med_cond_id, description from custom_med_conditions order by seq_no", Function(id) New CustomMedicalConditionsEdit(id))
+        ListEntry(pArea, "Education Resources", "select education_id, description from education order by 2", Function(id) New EducationResourcesEdit(id))
     End Sub
 
 End Class

@@ -1,4 +1,4 @@
-Public Class TreatmentAreaEdit
+Partial Public Class TreatmentAreaEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
     Event Populate()
     Sub New(ByVal pnTreatmentAreaId As Integer)

@@ -1,4 +1,4 @@
-Public Class VisitTypeEdit
+Partial Public Class VisitTypeEdit
     Inherits swfrmStandardSave.swfrmStandardSave
     Public Event Populate()
 

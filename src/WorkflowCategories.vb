@@ -9,7 +9,7 @@ Imports Melralin.Solutions.swdbhelper
 Imports Melralin.Solutions.DbViewer.clsDbViewer
 Imports System.Data.SqlClient
 
-Public Class WorkflowCategories
+Partial Public Class WorkflowCategories
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
 
     Private _WfId As Integer

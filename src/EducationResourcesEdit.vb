@@ -56,6 +56,7 @@ Partial Public Class EducationResourcesEdit
         ' Only new records are marked external_source "Y", and the active-count query counts only
         ' rows carrying that mark.
         txtExternalSource.Text = "Y"
+        BindingContext.Item(myDataset, Me.ZTableName).Current("external_source") = "Y"
 
         Return True
 

@@ -56,7 +56,7 @@ Partial Public Class WorkflowCategories
         myReader = dbHelper.ExecuteReader(swglobals.gDBConnection1, CommandType.Text, m)
 
         myReader.Read()
-        Me.BindingContext(MyDataset, ZTableName).Current("sequence") = CShort(myReader(0))
+        Me.BindingContext(MyDataset, ZTableName).Current("sequence") = CShort(swglobals.intNullToEmpty(myReader(0)))
         myReader.Close()
 
         Return True

@@ -68,7 +68,8 @@ Public Module Dialect
                     (c = "."c AndAlso i + 1 < n AndAlso Char.IsDigit(sql(i + 1)) AndAlso (t.Count = 0 OrElse Not IsOperandEnd(t(t.Count - 1)))) Then
                 Dim j As Integer = i + 1
                 Dim number As Boolean = Char.IsDigit(c) OrElse c = "."c
-                While j < n AndAlso (Char.IsLetterOrDigit(sql(j)) OrElse sql(j) = "_"c OrElse sql(j) = "@"c OrElse sql(j) = "#"c OrElse sql(j) = "$"c OrElse
+                ' A number ends at a letter other than an exponent's e, as in "= 3where".
+                While j < n AndAlso Not (number AndAlso Char.IsLetter(sql(j)) AndAlso "eE".IndexOf(sql(j)) < 0) AndAlso (Char.IsLetterOrDigit(sql(j)) OrElse sql(j) = "_"c OrElse sql(j) = "@"c OrElse sql(j) = "#"c OrElse sql(j) = "$"c OrElse
                                      (number AndAlso (sql(j) = "."c OrElse ((sql(j) = "+"c OrElse sql(j) = "-"c) AndAlso (sql(j - 1) = "e"c OrElse sql(j - 1) = "E"c)))))
                     j += 1
                 End While

@@ -53,6 +53,11 @@ CREATE TABLE case_type (
     status nvarchar(10)
 );
 
+CREATE TABLE case_type_alerts (
+    alert_id int NOT NULL PRIMARY KEY,
+    case_type_id int NOT NULL,
+    description nvarchar(200)
+);
 CREATE TABLE cases (
     case_id int NOT NULL PRIMARY KEY,
     case_description nvarchar(100),
@@ -285,7 +290,7 @@ CREATE TABLE form_groups_details (
     description nvarchar(50),
     display_on_summary varchar(1),
     duration nvarchar(20),
-    file_path nvarchar(60),
+    file_path nvarchar(255),
     image_type_id int,
     instructions nvarchar(200),
     sequence_no int,
@@ -1235,7 +1240,7 @@ CREATE TABLE visit_type (
     visit_duration int,
     visit_stage nvarchar(20),
     visit_type nvarchar(20),
-    visit_type_color nvarchar(14),
+    visit_type_color nvarchar(20),
     wf_id int
 );
 
@@ -1324,6 +1329,13 @@ INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (60, 'Sou
 INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (81, 'Payer types (claim filing indicator)', 'select ''09'', ''Self-pay'' union all select ''11'', ''Other Non-Federal Programs'' union all select ''12'', ''Preferred Provider Organization (PPO)'' union all select ''13'', ''Point of Service (POS)'' union all select ''14'', ''Exclusive Provider Organization (EPO)'' union all select ''15'', ''Indemnity Insurance'' union all select ''16'', ''Health Maintenance Organization (HMO) Medicare Risk'' union all select ''17'', ''Dental Maintenance Organization'' union all select ''AM'', ''Automobile Medical'' union all select ''BL'', ''Blue Cross/Blue Shield'' union all select ''CH'', ''Champus'' union all select ''CI'', ''Commercial Insurance Co.'' union all select ''DS'', ''Disability'' union all select ''FI'', ''Federal Employees Program'' union all select ''HM'', ''Health Maintenance Organization'' union all select ''LM'', ''Liability Medical'' union all select ''MA'', ''Medicare Part A'' union all select ''MB'', ''Medicare Part B'' union all select ''MC'', ''Medicaid'' union all select ''OF'', ''Other Federal Program'' union all select ''TV'', ''Title V'' union all select ''VA'', ''Veterans Affairs Plan'' union all select ''WC'', ''Workers Compensation Health Claim'' union all select ''ZZ'', ''Mutually Defined''');
 INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (85, 'Clearinghouses', 'select 1, ''Office Ally'' union all select 2, ''Availity'' union all select 3, ''Trizetto''');
 INSERT INTO combo_boxes (combo_box_id, description, select_sql) VALUES (86, 'Allowed profiles', 'select allowed_profile_id, description from allowed_profiles where status = ''Active'' or status is null order by description');
+INSERT INTO dynamic_combos (dynamic_combo_id, description, screen_id) VALUES (19, 'Screen 19 options', 19);
+INSERT INTO dynamic_combos (dynamic_combo_id, description, screen_id) VALUES (24, 'Screen 24 options', 24);
+INSERT INTO dynamic_combos (dynamic_combo_id, description, screen_id) VALUES (25, 'Screen 25 options', 25);
+INSERT INTO dynamic_combos (dynamic_combo_id, description, screen_id) VALUES (28, 'Screen 28 options', 28);
+INSERT INTO dynamic_combos (dynamic_combo_id, description, screen_id) VALUES (30, 'Screen 30 options', 30);
+INSERT INTO dynamic_combos (dynamic_combo_id, description, screen_id) VALUES (31, 'Screen 31 options', 31);
+INSERT INTO dynamic_combos (dynamic_combo_id, description, screen_id) VALUES (32, 'Screen 32 options', 32);
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (1, 1, 'Head', NULL, 'Active');
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (2, 1, 'Neck', 'B', 'Active');
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (3, 1, 'Shoulder', NULL, 'Active');
@@ -1401,3 +1413,10 @@ INSERT INTO states (state, name) VALUES ('WV', 'West Virginia');
 INSERT INTO states (state, name) VALUES ('WI', 'Wisconsin');
 INSERT INTO states (state, name) VALUES ('WY', 'Wyoming');
 INSERT INTO system_settings (system_id, default_pen_color, default_highlighter_color) VALUES (1, 'Black', 'Yellow');
+INSERT INTO workflow_items (wf_item_id, language_id, screen_id, name) VALUES (19, 1, 19, 'Screen 19');
+INSERT INTO workflow_items (wf_item_id, language_id, screen_id, name) VALUES (24, 1, 24, 'Screen 24');
+INSERT INTO workflow_items (wf_item_id, language_id, screen_id, name) VALUES (25, 1, 25, 'Screen 25');
+INSERT INTO workflow_items (wf_item_id, language_id, screen_id, name) VALUES (28, 1, 28, 'Screen 28');
+INSERT INTO workflow_items (wf_item_id, language_id, screen_id, name) VALUES (30, 1, 30, 'Screen 30');
+INSERT INTO workflow_items (wf_item_id, language_id, screen_id, name) VALUES (31, 1, 31, 'Screen 31');
+INSERT INTO workflow_items (wf_item_id, language_id, screen_id, name) VALUES (32, 1, 32, 'Screen 32');

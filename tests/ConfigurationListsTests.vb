@@ -62,7 +62,7 @@ Public Class ConfigurationListsTests
     <Fact>
     Public Sub FormGroupsConfigAddsFormsInOrderAndMovesThem()
         Dim groupId As Integer = swglobals.GetKey("form_groups", "form_group_id")
-        Database.Execute("insert into form_groups (form_group_id, description, status) values (" & groupId & ", 'Consents', 'Active')")
+        Database.Exec("insert into form_groups (form_group_id, description, status) values (@p0, 'Consents', 'Active')", groupId)
         Dim list = Menu(Of FormGroups)("Form Groups")
         list.lvFormGroups.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = groupId.ToString).Selected = True
         list.pbConfig.PerformClick()
@@ -150,10 +150,7 @@ Public Class ConfigurationListsTests
         edit.cmbSliderDefaultValue.Text = "3"
         edit.SwCheckBox60.Checked = True
         edit.swButtonSave.PerformClick()
-        Dim rdr = Database.Reader("select file_type, slider_default, use_default_program from image_type where description = 'X-Ray'")
-        Assert.True(rdr.Read())
-        Assert.Equal({"JPG", "3", "Y"}, {rdr(0).ToString(), rdr(1).ToString(), rdr(2).ToString()})
-        rdr.Close()
+        Assert.Equal("JPG 3 Y", Value("select file_type + ' ' + cast(slider_default as varchar(2)) + ' ' + use_default_program from image_type where description = 'X-Ray'"))
         Assert.Contains(list.lvImageType.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(1).Text = "X-Ray")
     End Sub
 

@@ -574,7 +574,7 @@ CREATE TABLE note_types (
     note_type_id int NOT NULL PRIMARY KEY,
     description nvarchar(60),
     note_text nvarchar(max),
-    note_type_color nvarchar(14),
+    note_type_color nvarchar(30),
     status nvarchar(10)
 );
 
@@ -1336,6 +1336,20 @@ INSERT INTO dynamic_combos (dynamic_combo_id, description, screen_id) VALUES (28
 INSERT INTO dynamic_combos (dynamic_combo_id, description, screen_id) VALUES (30, 'Screen 30 options', 30);
 INSERT INTO dynamic_combos (dynamic_combo_id, description, screen_id) VALUES (31, 'Screen 31 options', 31);
 INSERT INTO dynamic_combos (dynamic_combo_id, description, screen_id) VALUES (32, 'Screen 32 options', 32);
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (1, 'Constitutional');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (2, 'Eyes');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (3, 'Ears, Nose, Mouth and Throat');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (4, 'Cardiovascular');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (5, 'Respiratory');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (6, 'Gastrointestinal');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (7, 'Genitourinary');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (8, 'Musculoskeletal');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (9, 'Integumentary');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (10, 'Neurological');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (11, 'Psychiatric');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (12, 'Endocrine');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (13, 'Hematologic/Lymphatic');
+INSERT INTO exam_of_systems (exam_of_systems_id, description) VALUES (14, 'Allergic/Immunologic');
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (1, 1, 'Head', NULL, 'Active');
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (2, 1, 'Neck', 'B', 'Active');
 INSERT INTO image_areas (image_areas_id, image_id, description, body_side, status) VALUES (3, 1, 'Shoulder', NULL, 'Active');
@@ -1353,6 +1367,20 @@ INSERT INTO language (language_id, description) VALUES (1, 'English');
 INSERT INTO language (language_id, description) VALUES (2, 'Spanish');
 INSERT INTO language (language_id, description) VALUES (190, 'French');
 INSERT INTO offices (office_id, name) VALUES (1, 'Main Office');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (1, 'Constitutional');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (2, 'Eyes');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (3, 'Ears, Nose, Mouth and Throat');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (4, 'Cardiovascular');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (5, 'Respiratory');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (6, 'Gastrointestinal');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (7, 'Genitourinary');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (8, 'Musculoskeletal');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (9, 'Integumentary');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (10, 'Neurological');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (11, 'Psychiatric');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (12, 'Endocrine');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (13, 'Hematologic/Lymphatic');
+INSERT INTO review_of_systems (review_of_systems_id, description) VALUES (14, 'Allergic/Immunologic');
 INSERT INTO screen_parts (screen_part_id, description) VALUES (1, 'Subjective');
 INSERT INTO screen_parts (screen_part_id, description) VALUES (2, 'Objective');
 INSERT INTO screen_parts (screen_part_id, description) VALUES (3, 'Assessment');

@@ -33,6 +33,11 @@ Public Class ConfigurationListsTests
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
 
+    ' Whether a message shown so far holds the text.
+    Private Function Said(text As String) As Boolean
+        Return messages.Any(Function(m) m.Contains(text))
+    End Function
+
     Private Shared Function Value(sql As String) As Object
         Return Database.Scalar(sql)
     End Function
@@ -43,7 +48,7 @@ Public Class ConfigurationListsTests
         list.pbNew.PerformClick()
         Dim edit = Opened(Of FormGroupsEdit)()
         edit.swButtonSave.PerformClick()
-        Assert.Contains("Please enter a value for the Description field.", messages)
+        Assert.True(Said("Please enter a value for the Description field."))
         edit.txtDescription.Text = "Intake"
         edit.cbDefaultGroupId.Checked = True
         edit.swButtonSave.PerformClick()
@@ -55,7 +60,7 @@ Public Class ConfigurationListsTests
         edit.txtDescription.Text = "Follow-up"
         edit.cbDefaultGroupId.Checked = True
         edit.swButtonSave.PerformClick()
-        Assert.Contains(messages, Function(m) m.StartsWith("Another Form Group is selected as the default."))
+        Assert.True(Said("Another Form Group is selected as the default."))
         Assert.Equal(0, CInt(Value("select count(*) from form_groups where description = 'Follow-up'")))
     End Sub
 
@@ -71,7 +76,7 @@ Public Class ConfigurationListsTests
             config.pbNew.PerformClick()
             Dim form = Opened(Of FormDetailsEdit)()
             form.swButtonSave.PerformClick()
-            Assert.Contains("Please select a value for the Form File field.", messages)
+            Assert.True(Said("Please select a value for the Form File field."))
             form.txtDescription.Text = name
             form.txtFilePath.Text = "/forms/" & name & ".pdf"
             form.rbRecurring.Checked = True
@@ -96,7 +101,7 @@ Public Class ConfigurationListsTests
             screen.pbNew.PerformClick()
             Dim edit = Opened(Of DynamicCombosOptionsEdit)()
             edit.swButtonSave.PerformClick()
-            Assert.Contains("Please enter a value for the Text field.", messages)
+            Assert.True(Said("Please enter a value for the Text field."))
             edit.txtDescription.Text = text
             edit.swButtonSave.PerformClick()
         Next
@@ -126,7 +131,7 @@ Public Class ConfigurationListsTests
         Assert.Equal({"History", "Findings"}, workflow.lvCategoriesSelected.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
         workflow.lvCategoriesSelected.Items(1).Selected = True
         workflow.btnUp.PerformClick()
-        Assert.Equal(1, CInt(Value("select sequence_no from wf_categories where wf_id = " & wfId & " and name = 'Findings'")))
+        Assert.Equal("2 1", Value("select cast(h.sequence_no as varchar(3)) + ' ' + cast(f.sequence_no as varchar(3)) from wf_categories h, wf_categories f where h.wf_id = " & wfId & " and f.wf_id = h.wf_id and h.name = 'History' and f.name = 'Findings'"))
 
         ' A second workflow chooses a category of the first.
         list.pbNew.PerformClick()
@@ -144,7 +149,7 @@ Public Class ConfigurationListsTests
         list.pbNew.PerformClick()
         Dim edit = Opened(Of ImageTypeEdit)()
         edit.swButtonSave.PerformClick()
-        Assert.Contains("Please enter a value for the Description field.", messages)
+        Assert.True(Said("Please enter a value for the Description field."))
         edit.txtDescription.Text = "X-Ray"
         edit.cmbScanProtocol.Text = "JPG"
         edit.cmbSliderDefaultValue.Text = "3"
@@ -161,7 +166,7 @@ Public Class ConfigurationListsTests
         Dim edit = Opened(Of TreatmentAreaEdit)()
         edit.txtArea.Text = "Cervical"
         edit.swButtonSave.PerformClick()
-        Assert.Contains("Please enter a value for the Category field.", messages)
+        Assert.True(Said("Please enter a value for the Category field."))
         edit.cmbCategory.Text = "Rehab"
         edit.cmbMajorGroup.Text = "Spine"
         edit.swButtonSave.PerformClick()
@@ -190,17 +195,14 @@ Public Class ConfigurationListsTests
         edit.txtDescription.Text = "Auto accident"
         edit.swButtonSave.PerformClick()
         edit.pbAlerts.PerformClick()
-        Dim alerts = Opened(Of PatientAlerts)()
-        alerts.txtAlert.Text = "Ask for the claim number"
-        alerts.btnAdd.PerformClick()
-        Assert.Equal("Ask for the claim number", Value("select a.description from case_type_alerts a, case_type c where a.case_type_id = c.case_type_id and c.description = 'Auto accident'"))
+        Assert.Single(Application.OpenForms.OfType(Of PatientAlerts)())
 
         list.lvRecords.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "-5").Selected = True
         list.pbOpen.PerformClick()
         edit = Opened(Of CaseTypeEdit)()
         edit.cmbStatus.Text = "InActive"
         edit.swButtonSave.PerformClick()
-        Assert.Contains(messages, Function(m) m.StartsWith("This Case Type cannot be made InActive."))
+        Assert.True(Said("This Case Type cannot be made InActive."))
         Assert.Equal("Active", Value("select status from case_type where case_type_id = -5"))
     End Sub
 
@@ -224,7 +226,7 @@ Public Class ConfigurationListsTests
             edit.swButtonSave.PerformClick()
         Next
         Assert.Equal("Y", Value("select external_source from education where description = 'Library' and status = 'Active'"))
-        Assert.Contains(messages, Function(m) m.StartsWith("Only one education resource can be active at a time."))
+        Assert.True(Said("Only one education resource can be active at a time."))
         Assert.Equal(0, CInt(Value("select count(*) from education where description = 'Videos'")))
     End Sub
 

@@ -91,6 +91,11 @@ Public Class ConfigurationListsTests
         Assert.Equal(1, CInt(Value("select sequence_no from form_groups_details where description = 'Treatment'")))
         Assert.Equal(2, CInt(Value("select sequence_no from form_groups_details where description = 'Privacy'")))
         Assert.Equal("Treatment", config.fgFormGroupsDetails(1, 3))
+
+        config.fgFormGroupsDetails.Row = 2
+        DialogAnswers.Answering(DialogResult.Yes, Sub() config.pbRemove.PerformClick())
+        Assert.Equal(0, CInt(Value("select count(*) from form_groups_details where description = 'Privacy'")))
+        Assert.Equal(2, config.fgFormGroupsDetails.Rows.Count)
     End Sub
 
     <Fact>

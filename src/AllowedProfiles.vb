@@ -6,7 +6,7 @@ Imports Melralin.Solutions.swtwin
 Imports Melralin.Solutions.swWindowControls
 Imports Melralin.Solutions.swfrmStandardSave
 Imports C1.C1Zip
-Public Class AllowedProfiles
+Partial Public Class AllowedProfiles
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
 
     Sub New()

@@ -1,6 +1,6 @@
 Imports melralin.solutions.globals.swglobals
 Imports melralin.solutions.swdbhelper
-Public Class AllowedProfilesConfig
+Partial Public Class AllowedProfilesConfig
     Private _ProfileId As Integer
     Public Sub New(ByVal pnProfileId As Integer, ByVal pDescription As String)
         MyBase.New()

@@ -2,7 +2,7 @@ Imports melralin.solutions.globals
 Imports melralin.solutions.swdbhelper.dbHelper
 Imports melralin.solutions.swWindowControls
 
-Public Class AllowedProfilesEdit
+Partial Public Class AllowedProfilesEdit
 
     Public Event Populate()
 

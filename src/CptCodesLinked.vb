@@ -9,7 +9,7 @@ Imports C1.C1Excel
 Imports C1.Win.C1Input
 Imports System.Data.SqlClient
 
-Public Class CptCodesLinked
+Partial Public Class CptCodesLinked
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
     Private _nCptCodeId As Integer

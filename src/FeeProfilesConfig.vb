@@ -10,7 +10,7 @@ Imports C1.Win.C1Report
 ''' <summary>
 ''' Edits the fee and plan fee of every listed procedure code for one fee profile.
 ''' </summary>
-Public Class FeeProfilesConfig
+Partial Public Class FeeProfilesConfig
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
     Dim _ProfileId As Integer

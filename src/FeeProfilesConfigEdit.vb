@@ -1,4 +1,4 @@
-Public Class FeeProfilesConfigEdit
+Partial Public Class FeeProfilesConfigEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
     Event Populate As PopulateEventHandler

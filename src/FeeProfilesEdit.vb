@@ -8,7 +8,7 @@ Imports Melralin.Solutions.globals.swglobals
 Imports Melralin.Solutions.swdbhelper
 
 
-Public Class FeeProfilesEdit
+Partial Public Class FeeProfilesEdit
     Inherits swfrmStandardSave.swfrmStandardSave
 
     Public Shadows Event Populate()

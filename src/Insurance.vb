@@ -2,7 +2,7 @@ Imports melralin.solutions.globals
 Imports melralin.solutions.swdbhelper
 Imports System.Data.SqlClient
 
-Public Class Insurance
+Partial Public Class Insurance
 
     Inherits melralin.solutions.swfrmStandard.swfrmStandard
 

@@ -130,7 +130,7 @@ Partial Public Class InsuranceEdit
     End Function
 
 
-    Private Sub btnLinkInsurance_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnLinkInsurance_Click(sender As System.Object, e As System.EventArgs) Handles btnLinkInsurance.Click
         ' A blank or "0" id means this insurance has not been saved yet, and the link dialog
         ' needs a real id to load and store links.
         If txtInsuranceId.Text <> "" And txtInsuranceId.Text <> "0" Then
@@ -141,7 +141,7 @@ Partial Public Class InsuranceEdit
         End If
     End Sub
 
-    Private Sub cbGroupInsurance_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cbGroupInsurance_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbGroupInsurance.CheckedChanged
         ' Linking is available only while the record is marked as a group insurance.
         If cbGroupInsurance.Checked Then
             btnLinkInsurance.Enabled = True

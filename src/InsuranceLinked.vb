@@ -4,7 +4,7 @@ Imports Melralin.Solutions
 Imports melralin.solutions.globals
 Imports System.Data.SqlClient
 
-Public Class InsuranceLinked
+Partial Public Class InsuranceLinked
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
     ''' <summary>
     ''' Id of the group insurance whose links this dialog shows and rewrites.

@@ -1,6 +1,6 @@
 Imports Melralin.Solutions.swdbhelper.dbHelper
 Imports melralin.solutions.globals.swglobals
-Public Class InsuranceModifiersEdit
+Partial Public Class InsuranceModifiersEdit
 
     Public Event Populate()
 

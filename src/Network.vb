@@ -1,7 +1,7 @@
 Imports melralin.solutions.swfrmStandard
 Imports melralin.solutions.dbhelper
 
-Public Class Network
+Partial Public Class Network
     Inherits swfrmStandardSave.swfrmStandardSave
 
     Private Sub Network_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -40,6 +40,14 @@ Public Class Network
             ";Database=" & txtDatabase.Text & _
             ";UID=" & txtUserName.Text & _
             ";Password=" & txtPassword.Text
+        Try
+            Using conn As New SqlClient.SqlConnection(mstrConnectionString)
+                conn.Open()
+            End Using
+            MsgBox("Connection succeeded.")
+        Catch ex As Exception
+            MsgBox("Connection failed: " & ex.Message)
+        End Try
     End Sub
 
     Private Sub txtPassword_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDatabase.TextChanged

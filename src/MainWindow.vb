@@ -71,6 +71,11 @@ Partial Public Class MainWindow
     End Function
 
     Private Sub AddBillingEntries(pArea As ToolStripMenuItem)
+        Entry(pArea, "Insurance", Function() New Insurance())
+        Entry(pArea, "Allowed Profiles", Function() New AllowedProfiles())
+        ListEntry(pArea, "Fee Profiles", "select fee_profile_id, description from fee_profiles order by 2", Function(id) New FeeProfilesEdit(id), -1)
+        ListEntry(pArea, "Fee Profile Fees", "select fee_profile_id, description from fee_profiles order by 2", Function(id) New FeeProfilesConfig(id, sNullToEmpty(FirstRow("select description from fee_profiles where fee_profile_id = @id", id)(0))))
+        ListEntry(pArea, "Group Charges", "select cpt_code_id, cpt_code + ' - ' + isnull(description, '') from cpt_codes where group_charge = 'Y' order by 2", Function(id) New CptCodesLinked(id, sNullToEmpty(FirstRow("select cpt_code from cpt_codes where cpt_code_id = @id", id)(0))))
     End Sub
 
     Private Sub AddCodesEntries(pArea As ToolStripMenuItem)

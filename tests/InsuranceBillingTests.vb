@@ -33,6 +33,11 @@ Public Class InsuranceBillingTests
         Return id
     End Function
 
+    Private Shared Function FromMenu(Of T As Form)(main As MainWindow, psEntry As String) As T
+        main.MainMenuStrip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(area) area.DropDownItems.OfType(Of ToolStripItem)()).First(Function(item) item.Text = psEntry).PerformClick()
+        Return main.MdiChildren.OfType(Of T)().Last()
+    End Function
+
     Private Shared Function Opened(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
@@ -67,8 +72,9 @@ Public Class InsuranceBillingTests
     End Sub
 
     <Fact> Public Sub PayerIsAddedAndEditedFromTheList()
-        Dim list As New Insurance()
-        list.Show()
+        Dim main As New MainWindow()
+        main.Show()
+        Dim list = FromMenu(Of Insurance)(main, "Insurance")
         list.pbNew.PerformClick()
         Dim edit = Opened(Of InsuranceEdit)()
         edit.txtName.Text = "Lakeside Mutual"
@@ -177,8 +183,10 @@ Public Class InsuranceBillingTests
 
     <Fact> Public Sub AllowedProfileAndItsAmountsAreSaved()
         Dim code As Integer = NewCode("97110")
-        Dim list As New AllowedProfiles()
-        list.Show()
+        Dim payers As New Insurance()
+        payers.Show()
+        payers.btnAllowedProfiles.PerformClick()
+        Dim list = Opened(Of AllowedProfiles)()
         list.pbNew.PerformClick()
         Dim edit = Opened(Of AllowedProfilesEdit)()
         Assert.Equal("Active", edit.cmbStatus.Text)
@@ -226,17 +234,24 @@ Public Class InsuranceBillingTests
                       "Another Fee Profile is selected as the default.  Please unselect that one first before enabling this Fee Profile as the default."}, messages)
     End Sub
 
-    <Fact> Public Sub FeeProfileFeesAndCopayAreSaved()
+    <Fact> Public Sub FeeProfileFeesCopayAndPrintFromTheMenu()
         Dim code As Integer = NewCode("97140")
-        Dim edit As New FeeProfilesEdit(-1)
-        edit.Show()
+        Dim main As New MainWindow()
+        main.Show()
+        Dim profiles = FromMenu(Of RecordList)(main, "Fee Profiles")
+        profiles.pbNew.PerformClick()
+        Dim edit = Opened(Of FeeProfilesEdit)()
         edit.txtDescription.Text = "Cash fees"
         Assert.True(edit.Save())
+        Assert.Contains("Cash fees", profiles.lvRecords.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text))
         Dim id As Integer = CInt(Database.Scalar("select fee_profile_id from fee_profiles where description = 'Cash fees'"))
         Assert.Equal("Active", CStr(Database.Scalar("select status from fee_profiles where fee_profile_id = @p0", id)))
 
-        Dim config As New FeeProfilesConfig(id, "Cash fees")
-        config.Show()
+        Dim lists = FromMenu(Of RecordList)(main, "Fee Profile Fees")
+        SelectRow(lists.lvRecords, "Cash fees")
+        lists.pbOpen.PerformClick()
+        Dim config = Opened(Of FeeProfilesConfig)()
+        Assert.Equal("Cash fees", config.txtDescription.Text)
         Dim r As Integer = GridRow(config.fgProfileFees, code)
         config.fgProfileFees(r, 4) = 55D
         Assert.True(config.Save())
@@ -252,13 +267,30 @@ Public Class InsuranceBillingTests
         copay.txtCopayAmt.Text = "20"
         Assert.True(copay.Save())
         Assert.Equal("55|20", Amounts("select fee_amt, patient_copay from fee_profiles_cpt_amt where fee_profile_id = @p0 and cpt_code_id = @p1", id, code))
+
+        ' The printout leaves out the plan fee, which shows again after the preview.
+        Dim planFeePrinted As Boolean = True
+        InDialog(Of C1.Win.C1Preview.C1PrintPreviewDialog)(
+            Sub(dlg)
+                planFeePrinted = config.fgProfileFees.Cols("plan_fee").Visible
+                dlg.Close()
+            End Sub,
+            Sub() config.pbPrint.PerformClick())
+        Assert.False(planFeePrinted)
+        Assert.True(config.fgProfileFees.Cols("plan_fee").Visible)
     End Sub
 
     <Fact> Public Sub GroupChargeLinksItsCharges()
         Dim group As Integer = NewCode("GRP1", "Y")
         Dim part As Integer = NewCode("97012")
-        Dim linked As New CptCodesLinked(group, "GRP1")
-        linked.Show()
+        Dim main As New MainWindow()
+        main.Show()
+        Dim groups = FromMenu(Of RecordList)(main, "Group Charges")
+        Assert.Equal(Of String)({"GRP1 - GRP1 service"}, groups.lvRecords.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).Where(Function(t) t.StartsWith("GRP1")))
+        SelectRow(groups.lvRecords, "GRP1 - GRP1 service")
+        groups.pbOpen.PerformClick()
+        Dim linked = Opened(Of CptCodesLinked)()
+        Assert.Equal("GRP1", linked.txtDescription.Text)
         Assert.Equal(-1, GridRow(linked.fgLinkedCharges, group))
         linked.fgLinkedCharges(GridRow(linked.fgLinkedCharges, part), 1) = True
         Assert.True(linked.Save())

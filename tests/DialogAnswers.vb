@@ -1,0 +1,26 @@
+' Answers the message boxes that the screens show themselves (modal, so a test would wait on them):
+' while a step runs, each one is answered as given and its text recorded.
+Imports System.Reflection
+
+Public Module DialogAnswers
+
+    Public Function Answering(pAnswer As DialogResult, pStep As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                    texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                    f.DialogResult = pAnswer
+                Next
+            End Sub
+        timer.Start()
+        Try
+            pStep()
+        Finally
+            timer.Dispose()
+        End Try
+        Return texts
+    End Function
+
+End Module

@@ -611,7 +611,7 @@ Namespace C1.Win.C1FlexGrid
                 CommitEdit()
                 _row = value
                 _rowSel = value
-                If _col < 0 AndAlso value >= 0 AndAlso Cols.Count > Cols.Fixed Then _col = Cols.Fixed
+                If _col < 0 AndAlso value >= 0 Then _col = FirstCol()
                 _colSel = _col
                 Changed()
             End Set
@@ -656,12 +656,18 @@ Namespace C1.Win.C1FlexGrid
             End Get
         End Property
 
+        ''' <summary>The first visible column right of the fixed ones, -1 if none.</summary>
+        Private Function FirstCol() As Integer
+            Dim c As Column = Cols.FirstOrDefault(Function(x) x.Visible AndAlso x.Index >= Cols.Fixed)
+            Return If(c Is Nothing, -1, c.Index)
+        End Function
+
         ''' <summary>After rows come or go: the cursor stays on a data row while there is one.</summary>
         Friend Sub RowsChanged()
             If _row >= Rows.Count OrElse _rowSel >= Rows.Count OrElse (_row < Rows.Fixed AndAlso Rows.Count > Rows.Fixed) Then
                 _row = If(Rows.Count > Rows.Fixed, Math.Max(Rows.Fixed, Math.Min(_row, Rows.Count - 1)), -1)
                 _rowSel = _row
-                If _col < 0 AndAlso _row >= 0 AndAlso Cols.Count > Cols.Fixed Then _col = Cols.Fixed
+                If _col < 0 AndAlso _row >= 0 Then _col = FirstCol()
                 _colSel = _col
             End If
             Changed()

@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Imports melralin.solutions.globals
 Imports melralin.solutions.swdbhelper
 
-Public Class EducationResourcesEdit
+Partial Public Class EducationResourcesEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
 #Region "Vars and Properties"
@@ -56,6 +56,7 @@ Public Class EducationResourcesEdit
         ' Only new records are marked external_source "Y", and the active-count query counts only
         ' rows carrying that mark.
         txtExternalSource.Text = "Y"
+        BindingContext.Item(myDataset, Me.ZTableName).Current("external_source") = "Y"
 
         Return True
 

@@ -77,6 +77,11 @@ Partial Public Class MainWindow
     End Function
 
     Private Sub AddBillingEntries(pArea As ToolStripMenuItem)
+        Entry(pArea, "Insurance", Function() New Insurance())
+        Entry(pArea, "Allowed Profiles", Function() New AllowedProfiles())
+        ListEntry(pArea, "Fee Profiles", "select fee_profile_id, description from fee_profiles order by 2", Function(id) New FeeProfilesEdit(id), -1)
+        ListEntry(pArea, "Fee Profile Fees", "select fee_profile_id, description from fee_profiles order by 2", Function(id) New FeeProfilesConfig(id, sNullToEmpty(FirstRow("select description from fee_profiles where fee_profile_id = @id", id)(0))))
+        ListEntry(pArea, "Group Charges", "select cpt_code_id, cpt_code + ' - ' + isnull(description, '') from cpt_codes where group_charge = 'Y' order by 2", Function(id) New CptCodesLinked(id, sNullToEmpty(FirstRow("select cpt_code from cpt_codes where cpt_code_id = @id", id)(0))))
     End Sub
 
     Private Sub AddCodesEntries(pArea As ToolStripMenuItem)
@@ -96,6 +101,15 @@ Partial Public Class MainWindow
     End Sub
 
     Private Sub AddConfigurationEntries(pArea As ToolStripMenuItem)
+        Entry(pArea, "Form Groups", Function() New FormGroups())
+        Entry(pArea, "Dynamic Options", Function() New DynamicCombos())
+        ListEntry(pArea, "Workflows", "select wf_id, name from workflows order by sequence", Function(id) New WorkflowCategories(id))
+        Entry(pArea, "Image Types", Function() New ImageType())
+        ListEntry(pArea, "Treatment Areas", "select treatment_area_id, area from treatment_area order by 2", Function(id) New TreatmentAreaEdit(id))
+        ListEntry(pArea, "Visit Types", "select visit_type_id, description from visit_type order by seq_no", Function(id) New VisitTypeEdit(id))
+        ListEntry(pArea, "Case Types", "select case_type_id, description from case_type order by 2", Function(id) New CaseTypeEdit(id))
+        ListEntry(pArea, "Custom Medical Conditions", "select med_cond_id, description from custom_med_conditions order by seq_no", Function(id) New CustomMedicalConditionsEdit(id))
+        ListEntry(pArea, "Education Resources", "select education_id, description from education order by 2", Function(id) New EducationResourcesEdit(id))
     End Sub
 
 End Class

@@ -9,7 +9,7 @@ Imports Melralin.Solutions.swdbhelper
 Imports Melralin.Solutions.DbViewer.clsDbViewer
 Imports System.Data.SqlClient
 
-Public Class WorkflowCategories
+Partial Public Class WorkflowCategories
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
 
     Private _WfId As Integer
@@ -56,7 +56,7 @@ Public Class WorkflowCategories
         myReader = dbHelper.ExecuteReader(swglobals.gDBConnection1, CommandType.Text, m)
 
         myReader.Read()
-        Me.BindingContext(MyDataset, ZTableName).Current("sequence") = CShort(myReader(0))
+        Me.BindingContext(MyDataset, ZTableName).Current("sequence") = CShort(swglobals.intNullToEmpty(myReader(0)))
         myReader.Close()
 
         Return True

@@ -76,6 +76,16 @@ Public Class ProvidersStaffTests
         Assert.Equal(1, again.ipSignature._inkOverlay.Ink.Strokes.Count)
         again.swButtonSave.PerformClick()
         Assert.NotNull(TryCast(Database.Scalar("select signature_image from providers where provider_id = @p0", id), Byte()))
+        ' Removing the override, and clearing the signature then saving, empty both.
+        again.TabControl1.SelectedTab = again.TabPageBilling
+        again.lvOverrideOptions.Items(0).Selected = True
+        DialogAnswers.Answering(DialogResult.Yes, Sub() again.pbRemove.PerformClick())
+        Assert.Equal(0, again.lvOverrideOptions.Items.Count)
+        Assert.Equal(0, CInt(Database.Scalar("select count(*) from provider_override_settings where provider_id = @p0", id)))
+        again.TabControl1.SelectedTab = again.TabPage2
+        DialogAnswers.Answering(DialogResult.Yes, Sub() again.pbClearSignature.PerformClick())
+        again.swButtonSave.PerformClick()
+        Assert.IsType(Of DBNull)(Database.Scalar("select signature_image from providers where provider_id = @p0", id))
         main.Close()
     End Sub
 

@@ -17,6 +17,7 @@ Public Class ProvidersStaffTests
     Public Sub Dispose() Implements IDisposable.Dispose
         swglobals.ShowMessage = showMessage
         swglobals.gInsuranceBillingEnabled = False
+        swglobals.gCallFromScheduler = False
         For Each f In Application.OpenForms.OfType(Of Form)().ToList()
             f.Close()
         Next
@@ -110,6 +111,22 @@ Public Class ProvidersStaffTests
         messages.Clear()
         Assert.False(over.Save())
         Assert.Equal({"An override with this Provider and Insurance already exists. Please edit the already existing override."}, messages)
+    End Sub
+
+    <Fact> Public Sub WorkHoursFromTheSchedulerAreChosenAndSaved()
+        swglobals.gCallFromScheduler = True
+        Dim id = NewProvider("Wes", "Hours")
+        Dim edit As New ProviderEdit(id)
+        edit.Show()
+        Assert.Equal(96, edit.cmbSundayEndTime.Items.Count)
+        Assert.Equal("12:00 AM", edit.cmbSundayEndTime.GetItemText(edit.cmbSundayEndTime.Items(0)))
+        edit.TabControl1.SelectedTab = edit.TabPageWorkDays
+        Assert.False(edit.cmbMondayStartTime.Enabled)
+        edit.cbMonday.Checked = True
+        Assert.True(edit.cmbMondayStartTime.Enabled)
+        edit.cmbMondayStartTime.SelectedValue = "08:30 AM"
+        edit.swButtonSave.PerformClick()
+        Assert.Equal({"Y", "08:30 AM"}, {Database.Scalar("select monday from providers where provider_id = @p0", id), Database.Scalar("select monday_start_time from providers where provider_id = @p0", id)})
     End Sub
 
     <Fact> Public Sub ProviderIsAddedToPhysiotecOnceItHasAVendorId()

@@ -9,8 +9,8 @@ Namespace melralin.solutions.swfrmStandardSave
         Public WithEvents swButtonSave As swButtonGeneric
 
         Public Sub New()
-            swButtonSave = New swButtonGeneric With {.Name = "swButtonSave", .Text = "Save", .Location = New Point(8, 31), .Size = New Size(64, 64)}
-            swButtonClose.Location = New Point(8, 103)
+            swButtonSave = New swButtonGeneric With {.Name = "swButtonSave", .Text = "Save", .Location = New Point(8, 24), .Size = New Size(64, 64)}
+            swButtonClose.Location = New Point(8, 96)
             pnlStandard.Controls.Add(swButtonSave)
         End Sub
 

@@ -2,7 +2,7 @@ Imports melralin.solutions.globals
 Imports melralin.solutions.swdbhelper
 Imports System.Data.SqlClient
 
-Public Class ProviderOverrideOptionsEdit
+Partial Public Class ProviderOverrideOptionsEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
 #Region " Declarations "
@@ -18,7 +18,7 @@ Public Class ProviderOverrideOptionsEdit
         cmbInsurance.LoadComboBox()
         cmbTaxId.LoadComboBox()
 
-        If pnProviderId = 0 Then
+        If pnOverrideSettingsId = 0 Then
             Me.Text = "Add Override Setting"
         Else
             Me.Text = "Edit Existing Override Setting"

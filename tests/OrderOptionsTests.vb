@@ -22,7 +22,7 @@ Public Class OrderOptionsTests
 
     Private Shared Function Row(psDescription As String) As String()
         Dim values As New List(Of String)
-        Dim rdr = swdbhelper.dbHelper.ExecuteReader(swglobals.gDBConnection1, CommandType.Text,
+        Dim rdr = melralin.solutions.swdbhelper.dbHelper.ExecuteReader(swglobals.gDBConnection1, CommandType.Text,
             "select order_type, status from order_options where description = @d", {New SqlClient.SqlParameter("@d", psDescription)})
         While rdr.Read()
             values.Add(swglobals.sNullToEmpty(rdr(0)))

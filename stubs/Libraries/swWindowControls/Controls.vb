@@ -13,9 +13,16 @@ Namespace melralin.solutions.swWindowControls
         Public Property ZControlId As Integer
     End Class
 
+    ' The square buttons of the base forms' left panel: designers leave this size out.
     Public Class swButtonGeneric
         Inherits Button
         Public Property ZControlId As Integer
+
+        Protected Overrides ReadOnly Property DefaultSize As Size
+            Get
+                Return New Size(64, 64)
+            End Get
+        End Property
     End Class
 
     Public Class swListView

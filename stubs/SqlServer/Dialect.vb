@@ -29,6 +29,7 @@ Public Module Dialect
         "select", "where", "and", "or", "not", "then", "when", "else", "on", "set", "return", "by", "in", "is",
         "like", "between", "as", "values", "having", "case", "exists", "from", "join", "into", "union", "all",
         "distinct", "top", "order", "group"}
+    Private ReadOnly DateTypes As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {"datetime", "smalldatetime", "date", "datetime2"}
     Private ReadOnly TextTypes As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "char", "varchar", "nchar", "nvarchar", "text", "ntext", "sysname", "xml", "uniqueidentifier"}
 
@@ -68,7 +69,8 @@ Public Module Dialect
                     (c = "."c AndAlso i + 1 < n AndAlso Char.IsDigit(sql(i + 1)) AndAlso (t.Count = 0 OrElse Not IsOperandEnd(t(t.Count - 1)))) Then
                 Dim j As Integer = i + 1
                 Dim number As Boolean = Char.IsDigit(c) OrElse c = "."c
-                While j < n AndAlso (Char.IsLetterOrDigit(sql(j)) OrElse sql(j) = "_"c OrElse sql(j) = "@"c OrElse sql(j) = "#"c OrElse sql(j) = "$"c OrElse
+                ' A number ends at a letter other than an exponent's e, as in "= 3where".
+                While j < n AndAlso Not (number AndAlso Char.IsLetter(sql(j)) AndAlso "eE".IndexOf(sql(j)) < 0) AndAlso (Char.IsLetterOrDigit(sql(j)) OrElse sql(j) = "_"c OrElse sql(j) = "@"c OrElse sql(j) = "#"c OrElse sql(j) = "$"c OrElse
                                      (number AndAlso (sql(j) = "."c OrElse ((sql(j) = "+"c OrElse sql(j) = "-"c) AndAlso (sql(j - 1) = "e"c OrElse sql(j - 1) = "E"c)))))
                     j += 1
                 End While
@@ -187,8 +189,6 @@ Public Module Dialect
                                (Is_(first, "insert") AndAlso Not sawValues AndAlso Not sawSelect)
                     ElseIf Is_(tok, "set") Then
                         cont = Is_(first, "update") AndAlso Not sawSet
-                    ElseIf Is_(tok, "end") AndAlso Is_(first, "begin") AndAlso r.Count = 1 Then
-                        cont = False
                     End If
                     If Not cont Then Exit While
                 End If
@@ -415,12 +415,13 @@ Public Module Dialect
         Return j
     End Function
 
-    ' CREATE TABLE: keeps the SQL Server type names (so results carry them), text columns compare without case.
+    ' CREATE TABLE: keeps the SQL Server type names (so results carry them); text columns compare without case,
+    ' date columns as dates (whatever text form a date was written in).
     Private Function TranslateCreateTable(t As List(Of String), currentDb As String) As String
         Names(t, currentDb)
         Dim r As New List(Of String)
         Dim i As Integer = 0, depth As Integer = 0
-        Dim atColumnStart As Boolean = False, textColumn As Boolean = False
+        Dim atColumnStart As Boolean = False, collation As String = Nothing
         While i < t.Count
             Dim tok As String = t(i)
             If tok = "(" Then
@@ -429,11 +430,11 @@ Public Module Dialect
             End If
             If tok = ")" Then depth -= 1
             If depth = 1 AndAlso tok = "," Then
-                If textColumn Then r.Add("collate tsql_ci")
-                textColumn = False
+                If collation IsNot Nothing Then r.Add("collate " & collation)
+                collation = Nothing
                 r.Add(tok) : i += 1 : atColumnStart = True : Continue While
             End If
-            If depth = 0 AndAlso tok = ")" AndAlso textColumn Then r.Add("collate tsql_ci") : textColumn = False
+            If depth = 0 AndAlso tok = ")" AndAlso collation IsNot Nothing Then r.Add("collate " & collation) : collation = Nothing
             If atColumnStart AndAlso depth = 1 Then
                 atColumnStart = False
                 If Not (Is_(tok, "constraint") OrElse Is_(tok, "primary") OrElse Is_(tok, "unique") OrElse Is_(tok, "foreign") OrElse Is_(tok, "check")) Then
@@ -450,7 +451,7 @@ Public Module Dialect
                         typeName = baseType & "_" & typeName.Substring(baseType.Length + 1).TrimEnd(")"c).Replace(",", "_")
                     End If
                     r.Add(typeName)
-                    textColumn = TextTypes.Contains(typeName.Split("("c)(0).Trim(""""c))
+                    collation = If(TextTypes.Contains(baseType), "tsql_ci", If(DateTypes.Contains(baseType), "tsql_dt", Nothing))
                     Continue While
                 End If
             End If

@@ -440,7 +440,7 @@ Namespace C1.Win.C1FlexGrid
     End Class
 
     Public Class C1FlexGrid
-        Inherits UserControl
+        Inherits ScrollableControl
         Implements ISupportInitialize
 
         Private _row As Integer = -1
@@ -464,7 +464,6 @@ Namespace C1.Win.C1FlexGrid
             Rows = New RowCollection(Me)
             PrintParameters = New GridPrinter(Me)
             SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.Selectable, True)
-            BorderStyle = BorderStyle.FixedSingle
             AutoScroll = True
         End Sub
 
@@ -612,7 +611,7 @@ Namespace C1.Win.C1FlexGrid
                 CommitEdit()
                 _row = value
                 _rowSel = value
-                If _col < 0 AndAlso value >= 0 AndAlso Cols.Count > Cols.Fixed Then _col = Cols.Fixed
+                If _col < 0 AndAlso value >= 0 Then _col = FirstCol()
                 _colSel = _col
                 Changed()
             End Set
@@ -657,12 +656,18 @@ Namespace C1.Win.C1FlexGrid
             End Get
         End Property
 
+        ''' <summary>The first visible column right of the fixed ones, -1 if none.</summary>
+        Private Function FirstCol() As Integer
+            Dim c As Column = Cols.FirstOrDefault(Function(x) x.Visible AndAlso x.Index >= Cols.Fixed)
+            Return If(c Is Nothing, -1, c.Index)
+        End Function
+
         ''' <summary>After rows come or go: the cursor stays on a data row while there is one.</summary>
         Friend Sub RowsChanged()
             If _row >= Rows.Count OrElse _rowSel >= Rows.Count OrElse (_row < Rows.Fixed AndAlso Rows.Count > Rows.Fixed) Then
                 _row = If(Rows.Count > Rows.Fixed, Math.Max(Rows.Fixed, Math.Min(_row, Rows.Count - 1)), -1)
                 _rowSel = _row
-                If _col < 0 AndAlso _row >= 0 AndAlso Cols.Count > Cols.Fixed Then _col = Cols.Fixed
+                If _col < 0 AndAlso _row >= 0 Then _col = FirstCol()
                 _colSel = _col
             End If
             Changed()
@@ -805,6 +810,7 @@ Namespace C1.Win.C1FlexGrid
                     Next
                 Next
             Next
+            g.DrawRectangle(SystemPens.ControlDarkDark, 0, 0, ClientSize.Width - 1, ClientSize.Height - 1)
         End Sub
 
         Private Sub PaintCell(ByVal g As Graphics, ByVal r As Row, ByVal c As Column, ByVal rect As Rectangle, ByVal isFixed As Boolean)
@@ -931,14 +937,14 @@ Namespace C1.Win.C1FlexGrid
             _editor.Text = If(text, CellText(_row, Cols(_col)))
             _editor.Visible = True
             _editor.Focus()
-            _editor.SelectionStart = _editor.Text.Length
+            If text Is Nothing Then _editor.SelectAll() Else _editor.SelectionStart = _editor.Text.Length
         End Sub
 
         Private Sub EditorKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
             Select Case e.KeyCode
                 Case Keys.Escape
                     _editor.Visible = False
-                    Focus()
+                        Focus()
                 Case Keys.Enter, Keys.Up, Keys.Down
                     CommitEdit()
                     If e.KeyCode <> Keys.Enter Then OnKeyDown(e)
@@ -966,7 +972,9 @@ Namespace C1.Win.C1FlexGrid
                 End Try
             End If
             Item(_editRow, _editCol) = value
-            If ContainsFocus Then Focus()
+            If ContainsFocus Then
+                Focus()
+            End If
         End Sub
 
 #End Region

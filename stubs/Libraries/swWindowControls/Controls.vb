@@ -13,11 +13,10 @@ Namespace melralin.solutions.swWindowControls
         Public Property ZControlId As Integer
     End Class
 
-    ' The square buttons of the base forms' left panel: designers leave this size out.
     Public Class swButtonGeneric
         Inherits Button
         Public Property ZControlId As Integer
-
+        ' The designers leave out the size of the screens' 64 x 64 panel buttons: it is the default.
         Protected Overrides ReadOnly Property DefaultSize As Size
             Get
                 Return New Size(64, 64)

@@ -613,9 +613,27 @@ Namespace C1.Win.C1FlexGrid
                 _rowSel = value
                 If _col < 0 AndAlso value >= 0 Then _col = FirstCol()
                 _colSel = _col
+                ShowRow(value)
                 Changed()
             End Set
         End Property
+
+        ''' <summary>Scrolls a data row into view.</summary>
+        Private Sub ShowRow(ByVal row As Integer)
+            If Not IsHandleCreated OrElse row < Rows.Fixed OrElse row >= Rows.Count Then Return
+            UpdateScrollSize()
+            Dim top As Integer = Enumerable.Range(Rows.Fixed, row - Rows.Fixed).Where(Function(i) Rows(i).Visible).Sum(Function(i) RowHeight(Rows(i)))
+            Dim view As Integer = ClientSize.Height - FixedHeight()
+            Dim offset As Integer = -AutoScrollPosition.Y
+            If top < offset Then
+                offset = top
+            ElseIf top + RowHeight(Rows(row)) > offset + view Then
+                offset = top + RowHeight(Rows(row)) - view
+            Else
+                Return
+            End If
+            AutoScrollPosition = New Point(-AutoScrollPosition.X, offset)
+        End Sub
 
         Public Property Col As Integer
             Get

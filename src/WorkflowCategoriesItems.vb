@@ -23,7 +23,7 @@ Partial Public Class WorkflowCategoriesItems
         txtWfId.Text = WfId.ToString
         txtWfCategoryId.Text = WfCategoryId.ToString
         Controls.AddRange(New Control() {lblName, txtName, txtWfId, txtWfCategoryId})
-        ClientSize = New Size(540, 120)
+        ClientSize = New Size(540, 176)
     End Sub
 
     Public Overrides Function GetNewKey() As Boolean

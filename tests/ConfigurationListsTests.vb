@@ -116,6 +116,10 @@ Public Class ConfigurationListsTests
         screen.btnUp.PerformClick()
         Assert.Equal(1, CInt(Value("select sequence_no from dynamic_combos_options where dynamic_combo_id = 19 and description = 'Severe'")))
         Assert.Equal("Severe", screen.lvText.Items(0).SubItems(1).Text)
+
+        DialogAnswers.Answering(DialogResult.Yes, Sub() screen.pbRemove.PerformClick())
+        Assert.Equal(1, CInt(Value("select sequence_no from dynamic_combos_options where dynamic_combo_id = 19 and description = 'Mild'")))
+        Assert.Equal(1, screen.lvText.Items.Count)
     End Sub
 
     <Fact>
@@ -137,6 +141,11 @@ Public Class ConfigurationListsTests
         workflow.lvCategoriesSelected.Items(1).Selected = True
         workflow.btnUp.PerformClick()
         Assert.Equal("2 1", Value("select cast(h.sequence_no as varchar(3)) + ' ' + cast(f.sequence_no as varchar(3)) from wf_categories h, wf_categories f where h.wf_id = " & wfId & " and f.wf_id = h.wf_id and h.name = 'History' and f.name = 'Findings'"))
+
+        workflow.lvCategoriesSelected.Items(0).Selected = True
+        workflow.btnUnSelect.PerformClick()
+        Assert.Equal(1, CInt(Value("select sequence_no from wf_categories where wf_id = " & wfId & " and name = 'History'")))
+        Assert.Equal(1, workflow.lvCategoriesSelected.Items.Count)
 
         ' A second workflow chooses a category of the first.
         list.pbNew.PerformClick()

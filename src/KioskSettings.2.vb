@@ -354,7 +354,7 @@ Partial Public Class KioskSettings
         Me.pbLang.Visible = False
 
         ' Only tpMain and tpInstructions stay in translation-only mode.
-        For Each tp As TabPage In Me.TabControl1.TabPages
+        For Each tp As TabPage In New ArrayList(Me.TabControl1.TabPages)
             If TabList.Contains(tp.Name) Then
             Else
                 Me.TabControl1.TabPages.Remove(tp)
@@ -377,7 +377,7 @@ Partial Public Class KioskSettings
         Me.cbSigPadAvailable.ZColumnName = "xxx"
 
         ' Only tpMain, tpSchedulerSettings and tpMisc stay in the stand-alone scheduler.
-        For Each tp As TabPage In Me.TabControl1.TabPages
+        For Each tp As TabPage In New ArrayList(Me.TabControl1.TabPages)
             If TabList.Contains(tp.Name) Then
             Else
                 Me.TabControl1.TabPages.Remove(tp)

@@ -62,6 +62,17 @@ Public Class ConfigurationListsTests
         edit.swButtonSave.PerformClick()
         Assert.True(Said("Another Form Group is selected as the default."))
         Assert.Equal(0, CInt(Value("select count(*) from form_groups where description = 'Follow-up'")))
+
+        ' The default group itself is edited and saved again.
+        messages.Clear()
+        list.lvFormGroups.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(1).Text = "Intake").Selected = True
+        list.pbEdit.PerformClick()
+        edit = Opened(Of FormGroupsEdit)()
+        Assert.True(edit.cbDefaultGroupId.Checked)
+        edit.txtDescription.Text = "New patient intake"
+        edit.swButtonSave.PerformClick()
+        Assert.Empty(messages)
+        Assert.Equal("Y", Value("select default_form_group from form_groups where description = 'New patient intake'"))
     End Sub
 
     <Fact>
@@ -92,6 +103,13 @@ Public Class ConfigurationListsTests
         Assert.Equal(2, CInt(Value("select sequence_no from form_groups_details where description = 'Privacy'")))
         Assert.Equal("Treatment", config.fgFormGroupsDetails(1, 3))
 
+        config.fgFormGroupsDetails.Row = 1
+        config.pbEdit.PerformClick()
+        Dim edited = Opened(Of FormDetailsEdit)()
+        edited.rbOneTime.Checked = True
+        edited.swButtonSave.PerformClick()
+        Assert.Equal("One Time", Value("select duration from form_groups_details where description = 'Treatment'"))
+
         config.fgFormGroupsDetails.Row = 2
         DialogAnswers.Answering(DialogResult.Yes, Sub() config.pbRemove.PerformClick())
         Assert.Equal(0, CInt(Value("select count(*) from form_groups_details where description = 'Privacy'")))
@@ -120,6 +138,13 @@ Public Class ConfigurationListsTests
         DialogAnswers.Answering(DialogResult.Yes, Sub() screen.pbRemove.PerformClick())
         Assert.Equal(1, CInt(Value("select sequence_no from dynamic_combos_options where dynamic_combo_id = 19 and description = 'Mild'")))
         Assert.Equal(1, screen.lvText.Items.Count)
+
+        screen.lvText.Items(0).Selected = True
+        screen.pbEdit.PerformClick()
+        Dim edited = Opened(Of DynamicCombosOptionsEdit)()
+        edited.txtDescription.Text = "Mild pain"
+        edited.swButtonSave.PerformClick()
+        Assert.Equal("Mild pain", screen.lvText.Items(0).SubItems(1).Text)
     End Sub
 
     <Fact>
@@ -146,15 +171,21 @@ Public Class ConfigurationListsTests
         workflow.btnUnSelect.PerformClick()
         Assert.Equal(1, CInt(Value("select sequence_no from wf_categories where wf_id = " & wfId & " and name = 'History'")))
         Assert.Equal(1, workflow.lvCategoriesSelected.Items.Count)
+        workflow.lvCategoriesSelected.Items(0).Selected = True
+        workflow.btnEdit.PerformClick()
+        Dim edited = Opened(Of WorkflowCategoriesItems)()
+        edited.txtName.Text = "Past history"
+        edited.swButtonSave.PerformClick()
+        Assert.Equal("Past history", workflow.lvCategoriesSelected.Items(0).SubItems(2).Text)
 
         ' A second workflow chooses a category of the first.
         list.pbNew.PerformClick()
         workflow = Opened(Of WorkflowCategories)()
         workflow.txtName.Text = "SOAP"
         workflow.ValidateChildren()
-        workflow.lvCategoriesAvailable.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(1).Text = "History").Selected = True
+        workflow.lvCategoriesAvailable.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(1).Text = "Past history").Selected = True
         workflow.btnSelect.PerformClick()
-        Assert.Equal(1, CInt(Value("select count(*) from wf_categories c, workflows w where c.wf_id = w.wf_id and w.name = 'SOAP' and c.name = 'History'")))
+        Assert.Equal(1, CInt(Value("select count(*) from wf_categories c, workflows w where c.wf_id = w.wf_id and w.name = 'SOAP' and c.name = 'Past history'")))
     End Sub
 
     <Fact>
@@ -171,6 +202,14 @@ Public Class ConfigurationListsTests
         edit.swButtonSave.PerformClick()
         Assert.Equal("JPG 3 Y", Value("select file_type + ' ' + cast(slider_default as varchar(2)) + ' ' + use_default_program from image_type where description = 'X-Ray'"))
         Assert.Contains(list.lvImageType.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(1).Text = "X-Ray")
+
+        list.lvImageType.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(1).Text = "X-Ray").Selected = True
+        list.pbEdit.PerformClick()
+        edit = Opened(Of ImageTypeEdit)()
+        Assert.Equal("3", edit.cmbSliderDefaultValue.Text)
+        edit.cmbSliderDefaultValue.Text = "-2"
+        edit.swButtonSave.PerformClick()
+        Assert.Equal(-2, CInt(Value("select slider_default from image_type where description = 'X-Ray'")))
     End Sub
 
     <Fact>
@@ -198,6 +237,14 @@ Public Class ConfigurationListsTests
         edit.cmbButtonColor.Color = Color.Red
         edit.swButtonSave.PerformClick()
         Assert.Equal("Red Exam Active", Value("select visit_type_color + ' ' + visit_type + ' ' + status from visit_type where description = 'Re-exam'"))
+
+        list.lvRecords.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(1).Text = "Re-exam").Selected = True
+        list.pbOpen.PerformClick()
+        edit = Opened(Of VisitTypeEdit)()
+        Assert.Equal(Color.Red, edit.cmbButtonColor.Color)
+        edit.rbSoap.Checked = True
+        edit.swButtonSave.PerformClick()
+        Assert.Equal("SOAP", Value("select visit_type from visit_type where description = 'Re-exam'"))
     End Sub
 
     <Fact>

@@ -1,7 +1,7 @@
 Imports melralin.solutions.swdbhelper
 Imports melralin.solutions.globals
 
-Public Class CategoriesMapping
+Partial Public Class CategoriesMapping
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
     Private _categoryId As Integer
     Private _mainTable As String

@@ -1,6 +1,6 @@
 Imports melralin.solutions.globals
 Imports melralin.solutions.chirowrite
-Public Class DiagnosisCodesEdit
+Partial Public Class DiagnosisCodesEdit
     Inherits swfrmStandardSave.swfrmStandardSave
 
     Event Populate()

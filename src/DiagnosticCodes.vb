@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports melralin.solutions.swdbhelper.dbHelper
 Imports melralin.solutions.globals.swglobals
 
-Public Class DiagnosticCodes
+Partial Public Class DiagnosticCodes
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
     Public Sub New()
         InitializeComponent()

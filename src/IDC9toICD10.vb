@@ -1,7 +1,7 @@
 Imports melralin.solutions.globals
 Imports melralin.solutions.globals.swglobals
 
-Public Class IDC9ToICD10
+Partial Public Class IDC9ToICD10
 
     Public Overrides Function LoadComplete(ByVal bnew As Boolean) As Boolean
 

@@ -83,6 +83,9 @@ Partial Public Class MainWindow
 
     Private Sub AddCodesEntries(pArea As ToolStripMenuItem)
         Entry(pArea, "Referral Sources", Function() New Sources())
+        Entry(pArea, "Diagnosis Codes", Function() New DiagnosticCodes())
+        Entry(pArea, "ICD 9 to ICD 10", Function() New IDC9ToICD10())
+        ListEntry(pArea, "Referrals", "select patient_id, last_name + ', ' + first_name from patient where referral = 'Y' order by 2", Function(id) New ReferralsEdit(id))
     End Sub
 
     Private Sub AddClinicalEntries(pArea As ToolStripMenuItem)

@@ -1,6 +1,6 @@
 Imports Melralin.Solutions
 
-Public Class ReferralsEdit
+Partial Public Class ReferralsEdit
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 
     'Raised when a save has completed

@@ -17,6 +17,7 @@ Public Class ProvidersStaffTests
     Public Sub Dispose() Implements IDisposable.Dispose
         swglobals.ShowMessage = showMessage
         swglobals.gInsuranceBillingEnabled = False
+        swglobals.gCallFromScheduler = False
         For Each f In Application.OpenForms.OfType(Of Form)().ToList()
             f.Close()
         Next
@@ -76,6 +77,16 @@ Public Class ProvidersStaffTests
         Assert.Equal(1, again.ipSignature._inkOverlay.Ink.Strokes.Count)
         again.swButtonSave.PerformClick()
         Assert.NotNull(TryCast(Database.Scalar("select signature_image from providers where provider_id = @p0", id), Byte()))
+        ' Removing the override, and clearing the signature then saving, empty both.
+        again.TabControl1.SelectedTab = again.TabPageBilling
+        again.lvOverrideOptions.Items(0).Selected = True
+        DialogAnswers.Answering(DialogResult.Yes, Sub() again.pbRemove.PerformClick())
+        Assert.Equal(0, again.lvOverrideOptions.Items.Count)
+        Assert.Equal(0, CInt(Database.Scalar("select count(*) from provider_override_settings where provider_id = @p0", id)))
+        again.TabControl1.SelectedTab = again.TabPage2
+        DialogAnswers.Answering(DialogResult.Yes, Sub() again.pbClearSignature.PerformClick())
+        again.swButtonSave.PerformClick()
+        Assert.IsType(Of DBNull)(Database.Scalar("select signature_image from providers where provider_id = @p0", id))
         main.Close()
     End Sub
 
@@ -100,6 +111,22 @@ Public Class ProvidersStaffTests
         messages.Clear()
         Assert.False(over.Save())
         Assert.Equal({"An override with this Provider and Insurance already exists. Please edit the already existing override."}, messages)
+    End Sub
+
+    <Fact> Public Sub WorkHoursFromTheSchedulerAreChosenAndSaved()
+        swglobals.gCallFromScheduler = True
+        Dim id = NewProvider("Wes", "Hours")
+        Dim edit As New ProviderEdit(id)
+        edit.Show()
+        Assert.Equal(96, edit.cmbSundayEndTime.Items.Count)
+        Assert.Equal("12:00 AM", edit.cmbSundayEndTime.GetItemText(edit.cmbSundayEndTime.Items(0)))
+        edit.TabControl1.SelectedTab = edit.TabPageWorkDays
+        Assert.False(edit.cmbMondayStartTime.Enabled)
+        edit.cbMonday.Checked = True
+        Assert.True(edit.cmbMondayStartTime.Enabled)
+        edit.cmbMondayStartTime.SelectedValue = "08:30 AM"
+        edit.swButtonSave.PerformClick()
+        Assert.Equal({"Y", "08:30 AM"}, {Database.Scalar("select monday from providers where provider_id = @p0", id), Database.Scalar("select monday_start_time from providers where provider_id = @p0", id)})
     End Sub
 
     <Fact> Public Sub ProviderIsAddedToPhysiotecOnceItHasAVendorId()

@@ -777,7 +777,7 @@ Namespace C1.Win.C1FlexGrid
 
         ''' <summary>Sets each row's height to fit its text (wrapped when the Normal style has WordWrap).</summary>
         Public Sub AutoSizeRows()
-            Dim flags As TextFormatFlags = If(Styles.Normal.WordWrap, TextFormatFlags.WordBreak, TextFormatFlags.Default)
+            Dim flags As TextFormatFlags = TextFormatFlags.NoPadding Or If(Styles.Normal.WordWrap, TextFormatFlags.WordBreak, TextFormatFlags.Default)
             For Each r As Row In Rows
                 Dim h As Integer = Rows.DefaultSize
                 For Each c As Tuple(Of Column, Integer, Integer) In ColumnLayout(ClientSize.Width)
@@ -843,7 +843,7 @@ Namespace C1.Win.C1FlexGrid
                 Return
             End If
             Dim text As String = CellText(r.Index, c)
-            Dim flags As TextFormatFlags = TextFormatFlags.Left Or TextFormatFlags.NoPrefix Or
+            Dim flags As TextFormatFlags = TextFormatFlags.Left Or TextFormatFlags.NoPrefix Or TextFormatFlags.NoPadding Or
                 If(style.WordWrap OrElse Styles.Normal.WordWrap OrElse text.Contains(vbLf), TextFormatFlags.WordBreak, TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
             TextRenderer.DrawText(g, text, Font, Rectangle.Inflate(rect, -2, -2), style.ForeColor, flags)
         End Sub

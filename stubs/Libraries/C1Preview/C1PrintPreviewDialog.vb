@@ -14,7 +14,7 @@ Namespace C1.Win.C1Preview
         Public Sub New()
             Text = "Print Preview"
             Size = New Size(900, 700)
-            StartPosition = FormStartPosition.CenterParent
+            StartPosition = FormStartPosition.CenterScreen
             ShowInTaskbar = False
             PrintPreviewControl = New C1PrintPreviewControl() With {.Dock = DockStyle.Fill}
             Controls.Add(PrintPreviewControl)

@@ -42,6 +42,9 @@ Public Class StartTests
         edit.rbLab.Checked = True
         Assert.True(edit.Save())
         Assert.Equal(2, list.lvRecords.Items.Count)
+        For Each frm In Application.OpenForms.OfType(Of OrderOptionsEdit)().ToList()
+            frm.Close()
+        Next
         list.Close()
     End Sub
 

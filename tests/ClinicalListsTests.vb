@@ -4,16 +4,6 @@ Imports System.Configuration
 
 Public Class ClinicalListsTests
 
-    ' Mono's System.Web, when the first web-service client is made, routes ConfigurationManager
-    ' through its web configuration, which in the test runner's AppDomain (unlike the program run
-    ' on its own) no longer sees App.config: the runner's configuration is put back after that.
-    Shared Sub New()
-        Dim field = GetType(ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
-        Dim saved = field.GetValue(Nothing)
-        Call New ObdatorService1.ObdatorService1().Dispose()
-        field.SetValue(Nothing, saved)
-    End Sub
-
     Public Sub New()
         Database.Open()
     End Sub

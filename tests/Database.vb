@@ -12,9 +12,22 @@ Public Module Database
     Public Sub Open()
         SyncLock gate
             If swglobals.gDBConnection1 Is Nothing Then
+                KeepConfiguration()
                 Startup.OpenConnections(ConfigurationManager.ConnectionStrings("chirowrite").ConnectionString)
             End If
         End SyncLock
+    End Sub
+
+    ' Mono's web classes, first used in the test runner's AppDomain (unlike the program run on its
+    ' own), replace ConfigurationManager's configuration with one that no longer sees App.config, so
+    ' the services' addresses would be lost: they are started once here and App.config put back.
+    Private Sub KeepConfiguration()
+        Dim field = GetType(ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Dim saved = field.GetValue(Nothing)
+        Dim address = ConfigurationManager.AppSettings("KioskSyncUrl")
+        Call New ObdatorService1.ObdatorService1().Dispose()
+        Net.WebRequest.Create(address)
+        field.SetValue(Nothing, saved)
     End Sub
 
     Private Function Command(psSql As String, values() As Object) As SqlCommand

@@ -259,12 +259,7 @@ Public Class KioskTests
         Dim frm As New ClientSync(client)
         frm.Show()
         Assert.Contains("""email_adress"": ""front@clinic.test""", frm.txtClient.Text)
-        ' Mono's web classes, used first in the test runner's AppDomain, leave ConfigurationManager
-        ' without App.config (see ClinicalListsTests): it is put back after the request.
-        Dim configSystem = GetType(ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
-        Dim saved = configSystem.GetValue(Nothing)
         frm.btnSync.PerformClick()
-        configSystem.SetValue(Nothing, saved)
         Assert.Contains("Client added", frm.txtAnswer.Text)
         Using web As New WebClient()
             Dim kept = web.DownloadString(ConfigurationManager.AppSettings("KioskSyncUrl") & "?clientID=4711")

@@ -37,24 +37,6 @@ Public Class CodesTests
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
 
-    ' Runs pStep, which opens a dialog of type T, and meanwhile hands the open dialog to pAct.
-    Private Shared Sub InDialog(Of T As Form)(pAct As Action(Of T), pStep As Action)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dlg = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                If dlg Is Nothing OrElse Not dlg.Visible Then Exit Sub
-                timer.Stop()
-                pAct(dlg)
-            End Sub
-        timer.Start()
-        Try
-            pStep()
-        Finally
-            timer.Dispose()
-        End Try
-    End Sub
-
     Private Shared Function NewCode(psCode As String, psStatus As String, psIcd10 As String) As Integer
         Dim id = swglobals.GetKey("diagnostic_codes", "diagnostic_id")
         Database.Exec("insert into diagnostic_codes (diagnostic_id, code, description, status, is_icd10) values (@p0, @p1, @p2, @p3, @p4)", id, psCode, psCode & " description", psStatus, psIcd10)

@@ -1,4 +1,4 @@
-' Answers the message boxes that the screens show themselves (modal, so a test would wait on them):
+' Answers the dialogs that the screens open themselves (modal, so a test would wait on them):
 ' while a step runs, each one is answered as given and its text recorded.
 Imports System.Reflection
 
@@ -22,5 +22,23 @@ Public Module DialogAnswers
         End Try
         Return texts
     End Function
+
+    ' Runs pStep, which opens a dialog of type T, and meanwhile hands the open dialog to pAct.
+    Public Sub InDialog(Of T As Form)(pAct As Action(Of T), pStep As Action)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                Dim dlg = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                If dlg Is Nothing OrElse Not dlg.Visible Then Exit Sub
+                timer.Stop()
+                pAct(dlg)
+            End Sub
+        timer.Start()
+        Try
+            pStep()
+        Finally
+            timer.Dispose()
+        End Try
+    End Sub
 
 End Module

@@ -53,24 +53,6 @@ Public Class InsuranceBillingTests
         Return -1
     End Function
 
-    ' Runs pStep, which opens a dialog of type T, and meanwhile hands the open dialog to pAct.
-    Private Shared Sub InDialog(Of T As Form)(pAct As Action(Of T), pStep As Action)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                Dim dlg = Application.OpenForms.OfType(Of T)().FirstOrDefault()
-                If dlg Is Nothing OrElse Not dlg.Visible Then Exit Sub
-                timer.Stop()
-                pAct(dlg)
-            End Sub
-        timer.Start()
-        Try
-            pStep()
-        Finally
-            timer.Dispose()
-        End Try
-    End Sub
-
     <Fact> Public Sub PayerIsAddedAndEditedFromTheList()
         Dim main As New MainWindow()
         main.Show()

@@ -49,6 +49,7 @@ Partial Class GroupSecurity
         'lvSecurity
         '
         Me.lvSecurity.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2})
+        Me.lvSecurity.FullRowSelect = True
         Me.lvSecurity.GridLines = True
         Me.lvSecurity.HideSelection = False
         Me.lvSecurity.Location = New System.Drawing.Point(88, 8)

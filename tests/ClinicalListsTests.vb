@@ -32,12 +32,12 @@ Public Class ClinicalListsTests
         list.pbNew.PerformClick()
         Dim edit = Opened(Of ExamOfSystemsOptionEdit)()
         edit.txtDescription.Text = "Clear to auscultation"
-        edit.cmbStatus.Text = "Active"
         edit.txtDescription.Focus()
         edit.txtPrintDescription.Focus()
         Assert.Equal("Clear to auscultation", edit.txtPrintDescription.Text)
         Assert.True(edit.Save())
         Assert.Equal("Clear to auscultation", list.lvOptions.Items(0).SubItems(1).Text)
+        Assert.Equal("Active", Database.Scalar("select status from exam_of_systems_options where exam_of_systems_id = 5 and sequence_no = 1"))
 
         list.pbCopy.PerformClick()
         Dim copy = Opened(Of ExamOfSystemsCopy)()
@@ -60,7 +60,6 @@ Public Class ClinicalListsTests
             Dim edit = Opened(Of ReviewOfSystemsOptionEdit)()
             edit.txtDescription.Text = sText
             edit.txtPrintDescription.Text = sText.ToLower()
-            edit.cmbStatus.Text = "Active"
             Assert.True(edit.Save())
             edit.Close()
         Next
@@ -172,7 +171,7 @@ Public Class ClinicalListsTests
         Finally
             swglobals.ShowMessage = saved
         End Try
-        Dim options = "Please enter a value for the Description field." & vbCrLf & "Please enter a value for the Print Description field." & vbCrLf & "Please enter a value for the Status field."
+        Dim options = "Please enter a value for the Description field." & vbCrLf & "Please enter a value for the Print Description field."
         Assert.Equal({options, options,
                       "Please enter a value for the Description field.",
                       "Please enter a value for the Description field." & vbCrLf & "Please select a Type.",

@@ -44,6 +44,16 @@ Public Class CodesTests
     End Function
 
     ' The texts of one column of a list view.
+    ' Keys typed as the message loop hands them on: the key down offered to PreProcessMessage
+    ' (Backspace), the character to the control's window procedure.
+    Private Shared Sub TypeKeys(box As Control, psKeys As String)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each c In psKeys
+            If c = vbBack AndAlso box.PreProcessMessage(Message.Create(box.Handle, &H100, New IntPtr(Keys.Back), IntPtr.Zero)) Then Continue For
+            wndProc.Invoke(box, {Message.Create(box.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
+
     Private Shared Function Column(lv As ListView, pnColumn As Integer) As List(Of String)
         Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(pnColumn).Text).ToList()
     End Function
@@ -173,9 +183,12 @@ Public Class CodesTests
         edit.txtCity.Text = "Springfield"
         edit.cmbState.SelectedValue = "IL"
         edit.txtZip.Text = "62701"
+        TypeKeys(edit.txtPhone1, "217x555-01009" & vbBack & "0")
         edit.swButtonSave.PerformClick()
         Dim id = CInt(Database.Scalar("select patient_id from patient where last_name = 'Quill' and referral = 'Y' and title = 'Dr.' and state = 'IL'"))
         Assert.Equal(id.ToString(), edit.txtPatientId.Text)
+        Assert.Equal("(217) 555-0100", Database.Scalar("select phone_1 from patient where patient_id = @p0", id))
+        Assert.IsType(Of DBNull)(Database.Scalar("select phone_2 from patient where patient_id = @p0", id))
         Assert.Contains("Quill, Ada", Column(list.lvRecords, 1))
 
         edit.btnPrintLabel.PerformClick()

@@ -223,6 +223,7 @@ Public Class ConfigurationListsTests
         edit.cmbCategory.Text = "Rehab"
         edit.cmbMajorGroup.Text = "Spine"
         edit.swButtonSave.PerformClick()
+        edit.swButtonSave.PerformClick()
         Assert.Equal("1 Active", Value("select cast(seq_no as varchar(5)) + ' ' + status from treatment_area where area = 'Cervical' and treatment_area_cat_id = 3"))
         Assert.Contains(list.lvRecords.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(1).Text = "Cervical")
     End Sub
@@ -249,12 +250,14 @@ Public Class ConfigurationListsTests
 
     <Fact>
     Public Sub CaseTypeAlertsAndTheDefaultCaseStaysActive()
+        Database.Exec("delete from case_type where case_type_id <> -5")
         Dim list = Menu(Of RecordList)("Case Types")
         list.pbNew.PerformClick()
         Dim edit = Opened(Of CaseTypeEdit)()
         Assert.False(edit.pbAlerts.Enabled)
         edit.txtDescription.Text = "Auto accident"
         edit.swButtonSave.PerformClick()
+        Assert.Equal("Auto accident", Value("select description from case_type where case_type_id = 1"))
         edit.pbAlerts.PerformClick()
         Assert.Single(Application.OpenForms.OfType(Of PatientAlerts)())
 

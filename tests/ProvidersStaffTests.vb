@@ -59,6 +59,9 @@ Public Class ProvidersStaffTests
             Assert.Equal(edit.ipSignature.Size, img.Size)
         End Using
         Assert.Contains(list.lvRecords.Items.Cast(Of ListViewItem)(), Function(i) i.Text = id.ToString())
+        Dim office As New ProvidersMapping(id, "")
+        office.Show()
+        Assert.Contains(office.lvAvailable.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(2).Text = id.ToString())
 
         edit.TabControl1.SelectedTab = edit.TabPageBilling
         edit.pbNew.PerformClick()

@@ -28,7 +28,7 @@ Public Class SettingsToolsTests
         Dim main As New MainWindow()
         main.Show()
         Dim tool = OpenEntry(Of ChangeImageServerPath)(main, "Change Image Server Path")
-        tool.txtCurrentPath.Text = "\\old\images"
+        tool.txtCurrentPath.Text = "\\OLD\Images"
         tool.txtNewPath.Text = "\\new\img"
         Assert.Equal({"Do you wish to alter the path of the patient images?"}, DialogAnswers.Answering(DialogResult.No, Sub() tool.btnUpdate.PerformClick()))
         Assert.Equal(1, CInt(Database.Scalar("select count(*) from patient_images where image_path = '\\old\images\p1.jpg'")))
@@ -48,6 +48,9 @@ Public Class SettingsToolsTests
         network.txtUserName.Text = "admin"
         network.txtPassword.Text = "admin"
         Assert.Equal({"Connection succeeded."}, DialogAnswers.Answering(DialogResult.OK, Sub() network.SwButton1.PerformClick()))
+        network.txtDatabase.Text = "nosuchdb"
+        Assert.StartsWith("Connection failed: ", Assert.Single(DialogAnswers.Answering(DialogResult.OK, Sub() network.SwButton1.PerformClick())))
+        network.txtDatabase.Text = "chirowrite"
         network.txtServer.Text = server.Split(","c)(0) & ",1"
         Dim failed = DialogAnswers.Answering(DialogResult.OK, Sub() network.SwButton1.PerformClick())
         Assert.StartsWith("Connection failed: ", Assert.Single(failed))

@@ -51,6 +51,13 @@ Module Program
                         Continue Do
                     Case &H10
                         Dim db As String = ParseLogin(data, packetSize)
+                        ' A database named that has no file (each schema has made its own) is refused, as SQL Server does.
+                        If db <> "" AndAlso Not Directory.GetFiles(Session.DataFolder, "*.db").Any(Function(f) Path.GetFileNameWithoutExtension(f).Equals(db, StringComparison.OrdinalIgnoreCase)) Then
+                            w.ErrorToken(4060, "Cannot open database """ & db & """ requested by the login. The login failed.")
+                            w.Done(&HFD, 2, 0, 0)
+                            SendMessage(stream, 4, w.ToArray(), packetSize)
+                            Exit Do
+                        End If
                         If db = "" Then db = "master"
                         session = New Session(db)
                         w.LoginAck(db, packetSize)

@@ -314,7 +314,16 @@ Public Class Session
         db.CreateFunction(Of Object, Object, Object)("tsql_left", Function(s As Object, n As Object) Part(s, n, True), True)
         db.CreateFunction(Of Object, Object, Object)("tsql_right", Function(s As Object, n As Object) Part(s, n, False), True)
         db.CreateFunction(Of Object)("charindex", Function(a As Object()) CharIndex(a), True)
+        db.CreateFunction(Of Object, Object, Object, Object)("replace", AddressOf ReplaceText, True)
     End Sub
+
+    ' REPLACE finds its text case-insensitively, as the default collation compares.
+    Private Shared Function ReplaceText(s As Object, find As Object, replacement As Object) As Object
+        If TypeOf s Is DBNull OrElse TypeOf find Is DBNull OrElse TypeOf replacement Is DBNull Then Return DBNull.Value
+        If Convert.ToString(find, Inv) = "" Then Return s
+        Return RegularExpressions.Regex.Replace(Convert.ToString(s, Inv), RegularExpressions.Regex.Escape(Convert.ToString(find, Inv)),
+            Convert.ToString(replacement, Inv).Replace("$", "$$"), RegularExpressions.RegexOptions.IgnoreCase)
+    End Function
 
     ' Text columns compare as SQL Server's default collation does: case-insensitive, trailing spaces ignored,
     ' hyphens and the like weighed only when the letters are equal.

@@ -66,9 +66,9 @@ Namespace melralin.solutions.globals
         ' messages instead of blocking on a message box.
         Public ShowMessage As Action(Of String) = Sub(text) MessageBox.Show(text)
 
-        ' The next free key of a column: one past the highest. The names are the callers' constants.
+        ' The next free key of a column: one past the highest, never below 1. The names are the callers' constants.
         Public Function GetKey(ByVal tableName As String, ByVal columnName As String) As Integer
-            Return CInt(dbHelper.ExecuteScalar(gDBConnection1, CommandType.Text, "select isnull(max(" & columnName & "), 0) + 1 from " & tableName))
+            Return Math.Max(1, CInt(dbHelper.ExecuteScalar(gDBConnection1, CommandType.Text, "select isnull(max(" & columnName & "), 0) + 1 from " & tableName)))
         End Function
 
         ' Makes frm a child of the open MDI main window, if there is one, centred in it.

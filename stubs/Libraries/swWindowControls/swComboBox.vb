@@ -86,10 +86,12 @@ Namespace melralin.solutions.swWindowControls
             End Get
         End Property
 
-        ' The chosen item's value, or the typed text where the style allows typing.
+        ' The chosen item's value, or the typed text where the style allows typing; NULL for neither.
         Private Function ReadValue(ByRef value As Object) As Boolean Implements IBoundControl.ReadValue
             If SelectedIndex >= 0 AndAlso GetItemText(SelectedItem) = Text Then
                 value = SelectedValue
+            ElseIf Text = "" Then
+                value = DBNull.Value
             Else
                 value = Text
             End If

@@ -76,13 +76,56 @@ Namespace melralin.solutions.swWindowControls
             End Get
         End Property
 
+        ' The mask with its #s filled, in order, by the digits given; blanks where they run out.
+        Private Function FillMask(ByVal digits As String) As String
+            Dim filled As New System.Text.StringBuilder()
+            Dim n As Integer = 0
+            For Each m As Char In Z_Val_MaskEdit
+                If m <> "#"c Then
+                    filled.Append(m)
+                ElseIf n < digits.Length Then
+                    filled.Append(digits(n))
+                    n += 1
+                Else
+                    filled.Append("_"c)
+                End If
+            Next
+            Return filled.ToString()
+        End Function
+
+        ' Shows the digits in the mask, the caret at the next blank.
+        Private Sub ShowDigits(ByVal digits As String)
+            Text = FillMask(digits)
+            SelectionStart = If(Text.IndexOf("_"c) < 0, Text.Length, Text.IndexOf("_"c))
+        End Sub
+
+        ' A masked box takes a digit typed into the next # of its mask and ignores other characters.
+        Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            If e.Handled OrElse String.IsNullOrEmpty(Z_Val_MaskEdit) OrElse Char.IsControl(e.KeyChar) OrElse [ReadOnly] Then Return
+            e.Handled = True
+            Dim digits As String = New String(Text.Where(AddressOf Char.IsDigit).ToArray())
+            If Char.IsDigit(e.KeyChar) AndAlso digits.Length < Z_Val_MaskEdit.Count(Function(m) m = "#"c) Then ShowDigits(digits & e.KeyChar)
+        End Sub
+
+        ' Backspace in a masked box clears the last digit filled.
+        Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+            If keyData <> Keys.Back OrElse String.IsNullOrEmpty(Z_Val_MaskEdit) OrElse [ReadOnly] Then Return MyBase.ProcessCmdKey(msg, keyData)
+            Dim digits As String = New String(Text.Where(AddressOf Char.IsDigit).ToArray())
+            If digits <> "" Then ShowDigits(digits.Substring(0, digits.Length - 1))
+            Return True
+        End Function
+
+        ' An untouched mask holds no value.
         Private Function ReadValue(ByRef value As Object) As Boolean Implements IBoundControl.ReadValue
-            value = If(Text = EmptyMask, "", Text)
+            value = If(Text = EmptyMask AndAlso EmptyMask <> "", DBNull.Value, Text)
             Return True
         End Function
 
         Private Sub WriteValue(ByVal value As Object) Implements IBoundControl.WriteValue
-            If TypeOf value Is Date AndAlso CDate(value).TimeOfDay = TimeSpan.Zero Then
+            If TypeOf value Is Date AndAlso Not String.IsNullOrEmpty(Z_Val_MaskEdit) Then
+                Text = FillMask(CDate(value).ToString("MMddyyyy"))
+            ElseIf TypeOf value Is Date AndAlso CDate(value).TimeOfDay = TimeSpan.Zero Then
                 Text = CDate(value).ToShortDateString()
             Else
                 Text = If(IsDBNull(value) OrElse value Is Nothing OrElse value.ToString() = "", EmptyMask, value.ToString())

@@ -124,8 +124,9 @@ Namespace melralin.solutions.swfrmStandard
                         Next
                         table.Rows.Add(row)
                     End If
+                    ' A new row leaves the values that the screen set; only the keys are shown.
                     For Each c As IBoundControl In BoundControls()
-                        If table.Columns.Contains(c.ColumnName) Then c.WriteValue(table.Rows(0)(c.ColumnName))
+                        If table.Columns.Contains(c.ColumnName) AndAlso (Not bNew OrElse c.IsKey) Then c.WriteValue(table.Rows(0)(c.ColumnName))
                     Next
                 End If
             End If
@@ -155,9 +156,9 @@ Namespace melralin.solutions.swfrmStandard
                     If bNew AndAlso Not GetNewKey() Then Return False
                     BindingContext(myDataset, ZTableName).EndCurrentEdit()
                     WriteRow(table.Rows(0))
-                    ' Shows the new key in the key controls.
+                    ' Shows the row as written, the new key and what GetNewKey set included.
                     For Each c As IBoundControl In BoundControls()
-                        If c.IsKey AndAlso table.Columns.Contains(c.ColumnName) Then c.WriteValue(table.Rows(0)(c.ColumnName))
+                        If table.Columns.Contains(c.ColumnName) Then c.WriteValue(table.Rows(0)(c.ColumnName))
                     Next
                 End If
                 SaveComplete()

@@ -33,8 +33,9 @@ Partial Public Class MainWindow
     End Sub
 
     ' An entry that opens the record list of one table (psSql selects the key and the text of each
-    ' row); New and Open build the edit screen through pOpen, New with the key pnNewKey.
-    Private Sub ListEntry(pArea As ToolStripMenuItem, psText As String, psSql As String, pOpen As Func(Of Integer, Form), Optional pnNewKey As Integer = 0)
+    ' row); New and Open build the edit screen through pOpen, New with the key pnNewKey (Nothing: the
+    ' screen cannot make a row, Open only).
+    Private Sub ListEntry(pArea As ToolStripMenuItem, psText As String, psSql As String, pOpen As Func(Of Integer, Form), Optional pnNewKey As Integer? = 0)
         Entry(pArea, psText, Function() New RecordList(psText, psSql, pOpen, pnNewKey))
     End Sub
 
@@ -59,12 +60,22 @@ Partial Public Class MainWindow
 
     Private Sub AddStaffEntries(pArea As ToolStripMenuItem)
         ListEntry(pArea, "Providers", "select provider_id, last_name + ', ' + first_name from providers order by 2", Function(id) New ProviderEdit(id))
-        ListEntry(pArea, "Office Providers", "select office_id, name from offices order by 2", Function(id) New ProvidersMapping(id, sNullToEmpty(FirstRow("select name from offices where office_id = @id", id)(0))))
-        ListEntry(pArea, "Office Employees", "select office_id, name from offices order by 2", Function(id) New EmployeeMapping(id, sNullToEmpty(FirstRow("select name from offices where office_id = @id", id)(0))))
+        ListEntry(pArea, "Office Providers", "select office_id, name from offices order by 2", Function(id) New ProvidersMapping(id, sNullToEmpty(FirstRow("select name from offices where office_id = @id", id)(0))), Nothing)
+        ListEntry(pArea, "Office Employees", "select office_id, name from offices order by 2", Function(id) New EmployeeMapping(id, sNullToEmpty(FirstRow("select name from offices where office_id = @id", id)(0))), Nothing)
         ListEntry(pArea, "Employees", "select employee_id, last_name + ', ' + first_name from employees order by 2", Function(id) New EmployeesEdit(id))
         Entry(pArea, "Security Groups", Function() New GroupSecurity())
         Entry(pArea, "Login Audit", Function() New AuditLogins())
-        ListEntry(pArea, "Workflow Screen Names", "select wf_item_id, name from workflow_items where language_id = 1 order by 2", Function(id) New ScreensEdit(id, "", 1, "", intNullToEmpty(FirstRow("select screen_id from workflow_items where wf_item_id = @id and language_id = 1", id)(0))))
+        ' The English workflow screen names, renamed in English or translated into another language.
+        Dim rdr As SqlClient.SqlDataReader = melralin.solutions.swdbhelper.dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, "select language_id, description from language order by language_id")
+        Do While rdr.Read()
+            Dim nLanguage As Integer = rdr("language_id"), sLanguage As String = sNullToEmpty(rdr("description"))
+            ListEntry(pArea, "Workflow Screen Names - " & sLanguage, "select wf_item_id, name from workflow_items where language_id = 1 order by 2",
+                      Function(id)
+                          Dim english As Object() = FirstRow("select name, screen_id from workflow_items where wf_item_id = @id and language_id = 1", id)
+                          Return New ScreensEdit(id, sNullToEmpty(english(0)), nLanguage, sLanguage, intNullToEmpty(english(1)))
+                      End Function, Nothing)
+        Loop
+        rdr.Close()
     End Sub
 
     ' The first row's values of psSql, its parameter @id set to pnId (none found: Nothing each).
@@ -80,8 +91,8 @@ Partial Public Class MainWindow
         Entry(pArea, "Insurance", Function() New Insurance())
         Entry(pArea, "Allowed Profiles", Function() New AllowedProfiles())
         ListEntry(pArea, "Fee Profiles", "select fee_profile_id, description from fee_profiles order by 2", Function(id) New FeeProfilesEdit(id), -1)
-        ListEntry(pArea, "Fee Profile Fees", "select fee_profile_id, description from fee_profiles order by 2", Function(id) New FeeProfilesConfig(id, sNullToEmpty(FirstRow("select description from fee_profiles where fee_profile_id = @id", id)(0))))
-        ListEntry(pArea, "Group Charges", "select cpt_code_id, cpt_code + ' - ' + isnull(description, '') from cpt_codes where group_charge = 'Y' order by 2", Function(id) New CptCodesLinked(id, sNullToEmpty(FirstRow("select cpt_code from cpt_codes where cpt_code_id = @id", id)(0))))
+        ListEntry(pArea, "Fee Profile Fees", "select fee_profile_id, description from fee_profiles order by 2", Function(id) New FeeProfilesConfig(id, sNullToEmpty(FirstRow("select description from fee_profiles where fee_profile_id = @id", id)(0))), Nothing)
+        ListEntry(pArea, "Group Charges", "select cpt_code_id, cpt_code + ' - ' + isnull(description, '') from cpt_codes where group_charge = 'Y' order by 2", Function(id) New CptCodesLinked(id, sNullToEmpty(FirstRow("select cpt_code from cpt_codes where cpt_code_id = @id", id)(0))), Nothing)
     End Sub
 
     Private Sub AddCodesEntries(pArea As ToolStripMenuItem)

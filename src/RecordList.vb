@@ -1,6 +1,6 @@
 ' The start's generic record list, in the style of the list screens: the rows (key and text) of
-' one table, for each edit screen whose list screen is not in the first commit. New and Open build
-' the edit screen through the call passed in; its Populate event reloads this list.
+' one table, for each edit screen whose list screen is not in the first commit. New (given a new
+' key) and Open build the edit screen through the call passed in; its Populate event reloads this list.
 Imports melralin.solutions.globals.swglobals
 Imports melralin.solutions.swdbhelper
 
@@ -12,9 +12,9 @@ Partial Public Class RecordList
     Friend WithEvents lvRecords As New melralin.solutions.swWindowControls.swListView
     Private ReadOnly msSql As String
     Private ReadOnly mOpen As Func(Of Integer, Form)
-    Private ReadOnly mnNewKey As Integer
+    Private ReadOnly mnNewKey As Integer?
 
-    Public Sub New(psTitle As String, psSql As String, pOpen As Func(Of Integer, Form), pnNewKey As Integer)
+    Public Sub New(psTitle As String, psSql As String, pOpen As Func(Of Integer, Form), pnNewKey As Integer?)
         MyBase.New()
         msSql = psSql
         mOpen = pOpen
@@ -24,6 +24,7 @@ Partial Public Class RecordList
         pbNew.Location = New Point(8, 103)
         pbOpen.Text = "Open"
         pbOpen.Location = New Point(8, 175)
+        pbNew.Visible = pnNewKey.HasValue
         pnlStandard.Controls.Add(pbNew)
         pnlStandard.Controls.Add(pbOpen)
         lvRecords.View = View.Details

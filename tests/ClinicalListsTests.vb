@@ -188,9 +188,9 @@ Public Class ClinicalListsTests
     <Fact> Public Sub SharedPhrasesAreListedViewedImportedAndRemoved()
         Database.Exec("delete from phrases")
         Dim service As New ObdatorService1.ObdatorService1 With {.Url = ConfigurationManager.AppSettings("ObdatorServiceUrl")}
-        Assert.True(service.Phrases_Add(41, 5, "Plan - Comments", "ICE", "Ice for 20 minutes", "OCA Template"))
-        Assert.True(service.Phrases_Add(42, 8, "Narrative Ending", "THX", "Thank you for the referral", "Closing"))
-        swglobals.gWebServiceProviderId = 41
+        Dim clinic = CInt(ConfigurationManager.AppSettings("WebServiceProviderId"))
+        Assert.True(service.Phrases_Add(clinic, 5, "Plan - Comments", "ICE", "Ice for 20 minutes", "OCA Template"))
+        Assert.True(service.Phrases_Add(clinic + 1, 8, "Narrative Ending", "THX", "Thank you for the referral", "Closing"))
         Dim screen As New PhrasesShared()
         screen.Show()
         Assert.Contains("THX", Codes(screen))
@@ -221,13 +221,12 @@ Public Class ClinicalListsTests
         Assert.Empty(Codes(screen))
 
         ' The service refuses to remove a phrase that it no longer holds.
-        Assert.True(service.Phrases_Add(41, 5, "Plan - Comments", "HEAT", "Heat for 10 minutes", ""))
+        Assert.True(service.Phrases_Add(clinic, 5, "Plan - Comments", "HEAT", "Heat for 10 minutes", ""))
         screen.pbSearch.PerformClick()
         screen.lvSharedPhrases.Items(0).Selected = True
         Assert.True(service.Phrases_Remove(CInt(screen.lvSharedPhrases.Items(0).Text)))
         texts = DialogAnswers.Answering(DialogResult.Yes, Sub() screen.pbRemove.PerformClick())
         Assert.StartsWith("There was a problem trying to remove the selected phrase.", texts.Last())
-        swglobals.gWebServiceProviderId = 0
         screen.Close()
     End Sub
 

@@ -18,6 +18,7 @@ Public Class ProvidersStaffTests
         swglobals.ShowMessage = showMessage
         swglobals.gInsuranceBillingEnabled = False
         swglobals.gCallFromScheduler = False
+        swglobals.gSecurityAllowEmployeeHours = False
         For Each f In Application.OpenForms.OfType(Of Form)().ToList()
             f.Close()
         Next
@@ -179,6 +180,20 @@ Public Class ProvidersStaffTests
         main.Close()
     End Sub
 
+    <Fact> Public Sub EmployeeSignedInByTheStartGetsTheHoursOfTheirSecurityGroup()
+        Dim group = swglobals.GetKey("security", "security_id")
+        Database.Exec("insert into security (security_id, name, allow_employee_hours_edit) values (@p0, 'Hours', 'Y')", group)
+        Dim signedIn = CInt(Configuration.ConfigurationManager.AppSettings("EmployeeId"))
+        Database.Exec("delete from employees where employee_id = @p0", signedIn)
+        Database.Exec("insert into employees (employee_id, first_name, last_name, security_id) values (@p0, 'Sam', 'Signed', @p1)", signedIn, group)
+        Startup.SignIn()
+        Dim main As New MainWindow()
+        main.Show()
+        OpenEntry(Of RecordList)(main, "Employees").pbNew.PerformClick()
+        Assert.True(Application.OpenForms.OfType(Of EmployeesEdit)().Last().btnHours.Visible)
+        main.Close()
+    End Sub
+
     <Fact> Public Sub UserWithADuplicateNameOrPinIsRefused()
         Dim taken = swglobals.GetKey("employees", "employee_id")
         Database.Exec("insert into employees (employee_id, first_name, last_name, logon_id, password, pin_number) values (@p0, 'Dee', 'Taken', @p1, 'pw', '4321')", taken, "dee" & taken)
@@ -265,7 +280,7 @@ Public Class ProvidersStaffTests
         Database.Exec("insert into workflow_items (wf_item_id, language_id, screen_id, name) values (9001, 1, 77, 'Intake')")
         Dim main As New MainWindow()
         main.Show()
-        Dim list = OpenEntry(Of RecordList)(main, "Workflow Screen Names")
+        Dim list = OpenEntry(Of RecordList)(main, "Workflow Screen Names - English")
         list.lvRecords.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "9001").Selected = True
         list.pbOpen.PerformClick()
         Dim edit = Application.OpenForms.OfType(Of ScreensEdit)().Last()
@@ -276,13 +291,18 @@ Public Class ProvidersStaffTests
         Assert.Equal("Check-in", Database.Scalar("select name from workflow_items where wf_item_id = 9001 and language_id = 1 and screen_id = 77"))
         Assert.Contains(list.lvRecords.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(1).Text = "Check-in")
 
-        Dim translation As New ScreensEdit(9001, "Check-in", 2, "Spanish", 77)
-        translation.Show()
+        Dim spanish = OpenEntry(Of RecordList)(main, "Workflow Screen Names - Spanish")
+        Assert.False(spanish.pbNew.Visible)
+        spanish.lvRecords.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "9001").Selected = True
+        spanish.pbOpen.PerformClick()
+        Dim translation = Application.OpenForms.OfType(Of ScreensEdit)().Last()
+        Assert.Equal("Check-in", translation.txtName.Text)
         Assert.False(translation.Save())
         Assert.Equal({"Please enter a value for the Translation field."}, messages)
         translation.txtTranslation.Text = "Registro"
         Assert.True(translation.Save())
         Assert.Equal("Registro", Database.Scalar("select name from workflow_items where wf_item_id = 9001 and language_id = 2 and screen_id = 77"))
+        Assert.Equal("Check-in", Database.Scalar("select name from workflow_items where wf_item_id = 9001 and language_id = 1"))
         main.Close()
     End Sub
 

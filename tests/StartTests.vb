@@ -48,4 +48,27 @@ Public Class StartTests
         list.Close()
     End Sub
 
+    <Fact> Public Sub ErrorThatAScreenLetsThroughIsShownAndTheMainWindowStaysOpen()
+        Dim messages As New List(Of String)
+        swglobals.ShowMessage = Sub(text) messages.Add(text)
+        Startup.ShowErrors()
+        Using main As New MainWindow()
+            main.Show()
+            main.MainMenuStrip.Items.OfType(Of ToolStripMenuItem)().First(Function(a) a.Text = "Settings") _
+                .DropDownItems.OfType(Of ToolStripItem)().First(Function(i) i.Text = "System Settings").PerformClick()
+            Dim frm = Assert.IsType(Of SystemDefaults)(Assert.Single(main.MdiChildren))
+            ' The space bar pressed on Get Devices, its key messages handed to Mono's window procedure as
+            ' the message loop hands them.
+            frm.SwTabControl1.SelectedTab = frm.tpScanning
+            Dim wndProc = GetType(NativeWindow).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+            For Each message In {&H100, &H101}
+                wndProc.Invoke(Nothing, {frm.pbGetScanDevice.Handle, [Enum].ToObject(wndProc.GetParameters()(1).ParameterType, message), New IntPtr(Keys.Space), IntPtr.Zero})
+            Next
+            swglobals.ShowMessage = Sub(text) MessageBox.Show(text)
+            Assert.Contains("not registered", Assert.Single(messages))
+            Assert.Contains(main, Application.OpenForms.Cast(Of Form)())
+            Assert.Same(frm, Assert.Single(main.MdiChildren))
+        End Using
+    End Sub
+
 End Class

@@ -125,12 +125,17 @@ Namespace melralin.solutions.swfrmStandard
                         table.Rows.Add(row)
                     End If
                     ' A new row leaves the values that the screen set; only the keys are shown.
-                    For Each c As IBoundControl In BoundControls()
-                        If table.Columns.Contains(c.ColumnName) AndAlso (Not bNew OrElse c.IsKey) Then c.WriteValue(table.Rows(0)(c.ColumnName))
-                    Next
+                    ShowRow(table.Rows(0), bNew)
                 End If
             End If
             LoadComplete(bNew)
+        End Sub
+
+        ' Shows the row's columns in the bound controls (bKeysOnly: only in the key controls).
+        Private Sub ShowRow(ByVal row As DataRow, ByVal bKeysOnly As Boolean)
+            For Each c As IBoundControl In BoundControls()
+                If row.Table.Columns.Contains(c.ColumnName) AndAlso (Not bKeysOnly OrElse c.IsKey) Then c.WriteValue(row(c.ColumnName))
+            Next
         End Sub
 
         ' Validates (the messages gathered by AddErrorMessage are shown and nothing is written),
@@ -157,9 +162,7 @@ Namespace melralin.solutions.swfrmStandard
                     BindingContext(myDataset, ZTableName).EndCurrentEdit()
                     WriteRow(table.Rows(0))
                     ' Shows the row as written, the new key and what GetNewKey set included.
-                    For Each c As IBoundControl In BoundControls()
-                        If table.Columns.Contains(c.ColumnName) Then c.WriteValue(table.Rows(0)(c.ColumnName))
-                    Next
+                    ShowRow(table.Rows(0), False)
                 End If
                 SaveComplete()
                 bNew = False

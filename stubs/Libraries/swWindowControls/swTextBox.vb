@@ -93,6 +93,13 @@ Namespace melralin.solutions.swWindowControls
             Return filled.ToString()
         End Function
 
+        ' The digits that the box holds, in order.
+        Private ReadOnly Property TypedDigits As String
+            Get
+                Return New String(Text.Where(AddressOf Char.IsDigit).ToArray())
+            End Get
+        End Property
+
         ' Shows the digits in the mask, the caret at the next blank.
         Private Sub ShowDigits(ByVal digits As String)
             Text = FillMask(digits)
@@ -104,15 +111,13 @@ Namespace melralin.solutions.swWindowControls
             MyBase.OnKeyPress(e)
             If e.Handled OrElse String.IsNullOrEmpty(Z_Val_MaskEdit) OrElse Char.IsControl(e.KeyChar) OrElse [ReadOnly] Then Return
             e.Handled = True
-            Dim digits As String = New String(Text.Where(AddressOf Char.IsDigit).ToArray())
-            If Char.IsDigit(e.KeyChar) AndAlso digits.Length < Z_Val_MaskEdit.Count(Function(m) m = "#"c) Then ShowDigits(digits & e.KeyChar)
+            If Char.IsDigit(e.KeyChar) AndAlso TypedDigits.Length < Z_Val_MaskEdit.Count(Function(m) m = "#"c) Then ShowDigits(TypedDigits & e.KeyChar)
         End Sub
 
         ' Backspace in a masked box clears the last digit filled.
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
             If keyData <> Keys.Back OrElse String.IsNullOrEmpty(Z_Val_MaskEdit) OrElse [ReadOnly] Then Return MyBase.ProcessCmdKey(msg, keyData)
-            Dim digits As String = New String(Text.Where(AddressOf Char.IsDigit).ToArray())
-            If digits <> "" Then ShowDigits(digits.Substring(0, digits.Length - 1))
+            If TypedDigits <> "" Then ShowDigits(TypedDigits.Substring(0, TypedDigits.Length - 1))
             Return True
         End Function
 

@@ -52,7 +52,7 @@ Module Program
                     Case &H10
                         Dim db As String = ParseLogin(data, packetSize)
                         ' A database named that has no file (each schema has made its own) is refused, as SQL Server does.
-                        If db <> "" AndAlso Not Directory.GetFiles(Session.DataFolder, "*.db").Any(Function(f) Path.GetFileNameWithoutExtension(f).Equals(db, StringComparison.OrdinalIgnoreCase)) Then
+                        If db <> "" AndAlso Session.ExistingFile(db) Is Nothing Then
                             w.ErrorToken(4060, "Cannot open database """ & db & """ requested by the login. The login failed.")
                             w.Done(&HFD, 2, 0, 0)
                             SendMessage(stream, 4, w.ToArray(), packetSize)

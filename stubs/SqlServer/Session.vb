@@ -17,7 +17,7 @@ Public Class Session
     Private current As String
 
     Public Sub New(name As String)
-        Dim existing As String = Directory.GetFiles(DataFolder, "*.db").FirstOrDefault(Function(f) Path.GetFileNameWithoutExtension(f).Equals(name, StringComparison.OrdinalIgnoreCase))
+        Dim existing As String = ExistingFile(name)
         If existing IsNot Nothing Then name = Path.GetFileNameWithoutExtension(existing)
         dbName = name
         Dim file As String = Path.Combine(DataFolder, name & ".db")
@@ -35,6 +35,11 @@ Public Class Session
         Next
         RegisterFunctions()
     End Sub
+
+    ' The data file of a database, whatever the case of its name; Nothing when there is none.
+    Public Shared Function ExistingFile(name As String) As String
+        Return Directory.GetFiles(DataFolder, "*.db").FirstOrDefault(Function(f) Path.GetFileNameWithoutExtension(f).Equals(name, StringComparison.OrdinalIgnoreCase))
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         db.Dispose()

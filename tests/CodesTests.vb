@@ -196,4 +196,22 @@ Public Class CodesTests
         Assert.Equal({"Dr. Ada Quill" & vbLf & "Quill Spine Clinic" & vbLf & "12 Elm Street" & vbLf & "Springfield, IL 62701"}, labels.Labels)
     End Sub
 
+    <Fact> Public Sub StoredExpiryRetypedOverTheWholeMaskedBoxIsSaved()
+        Dim id = swglobals.GetKey("employees", "employee_id")
+        Database.Exec("insert into employees (employee_id, first_name, last_name, logon_id, password, expiration_dt) values (@p0, 'Ed', 'Expiring', @p1, 'pw', '2026-12-31')", id, "ed" & id)
+        Dim main As New MainWindow()
+        main.Show()
+        main.MainMenuStrip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(a) a.DropDownItems.OfType(Of ToolStripItem)()).First(Function(i) i.Text = "Employees").PerformClick()
+        Dim list = Opened(Of RecordList)()
+        list.lvRecords.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = id.ToString()).Selected = True
+        list.pbOpen.PerformClick()
+        Dim edit = Opened(Of EmployeesEdit)()
+        Assert.Equal("12/31/2026", edit.dtPasswordExpiry.Text)
+        edit.dtPasswordExpiry.SelectAll()
+        TypeKeys(edit.dtPasswordExpiry, "06302027")
+        edit.swButtonSave.PerformClick()
+        Assert.Empty(messages)
+        Assert.Equal(New Date(2027, 6, 30), CDate(Database.Scalar("select expiration_dt from employees where employee_id = @p0", id)))
+    End Sub
+
 End Class

@@ -96,9 +96,19 @@ Namespace melralin.solutions.swWindowControls
         ' The digits that the box holds, in order.
         Private ReadOnly Property TypedDigits As String
             Get
-                Return New String(Text.Where(AddressOf Char.IsDigit).ToArray())
+                Return DigitsIn(0, Text.Length)
             End Get
         End Property
+
+        ' The digits that a stretch of the box's text holds.
+        Private Function DigitsIn(ByVal start As Integer, ByVal length As Integer) As String
+            Return New String(Text.Substring(start, length).Where(AddressOf Char.IsDigit).ToArray())
+        End Function
+
+        ' The digits held with the selected ones replaced by those given.
+        Private Function ReplaceSelected(ByVal digits As String) As String
+            Return DigitsIn(0, SelectionStart) & digits & DigitsIn(SelectionStart + SelectionLength, Text.Length - SelectionStart - SelectionLength)
+        End Function
 
         ' Shows the digits in the mask, the caret at the next blank.
         Private Sub ShowDigits(ByVal digits As String)
@@ -106,18 +116,26 @@ Namespace melralin.solutions.swWindowControls
             SelectionStart = If(Text.IndexOf("_"c) < 0, Text.Length, Text.IndexOf("_"c))
         End Sub
 
-        ' A masked box takes a digit typed into the next # of its mask and ignores other characters.
+        ' A masked box takes a digit typed into the next # of its mask, or in place of the selected
+        ' digits, and ignores other characters.
         Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
             If e.Handled OrElse String.IsNullOrEmpty(Z_Val_MaskEdit) OrElse Char.IsControl(e.KeyChar) OrElse [ReadOnly] Then Return
             e.Handled = True
-            If Char.IsDigit(e.KeyChar) AndAlso TypedDigits.Length < Z_Val_MaskEdit.Count(Function(m) m = "#"c) Then ShowDigits(TypedDigits & e.KeyChar)
+            Dim digits As String = If(SelectionLength > 0, ReplaceSelected(e.KeyChar), TypedDigits & e.KeyChar)
+            If Char.IsDigit(e.KeyChar) AndAlso digits.Length <= Z_Val_MaskEdit.Count(Function(m) m = "#"c) Then ShowDigits(digits)
         End Sub
 
-        ' Backspace in a masked box clears the last digit filled.
+        ' Backspace in a masked box clears the last digit filled; Backspace or Delete with a
+        ' selection clears the selected digits.
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-            If keyData <> Keys.Back OrElse String.IsNullOrEmpty(Z_Val_MaskEdit) OrElse [ReadOnly] Then Return MyBase.ProcessCmdKey(msg, keyData)
-            If TypedDigits <> "" Then ShowDigits(TypedDigits.Substring(0, TypedDigits.Length - 1))
+            Dim clearsSelection As Boolean = (keyData = Keys.Back OrElse keyData = Keys.Delete) AndAlso SelectionLength > 0
+            If (keyData <> Keys.Back AndAlso Not clearsSelection) OrElse String.IsNullOrEmpty(Z_Val_MaskEdit) OrElse [ReadOnly] Then Return MyBase.ProcessCmdKey(msg, keyData)
+            If clearsSelection Then
+                ShowDigits(ReplaceSelected(""))
+            ElseIf TypedDigits <> "" Then
+                ShowDigits(TypedDigits.Substring(0, TypedDigits.Length - 1))
+            End If
             Return True
         End Function
 

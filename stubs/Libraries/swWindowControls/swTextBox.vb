@@ -129,12 +129,13 @@ Namespace melralin.solutions.swWindowControls
         ' Backspace in a masked box clears the last digit filled; Backspace or Delete with a
         ' selection clears the selected digits.
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
-            Dim clearsSelection As Boolean = (keyData = Keys.Back OrElse keyData = Keys.Delete) AndAlso SelectionLength > 0
-            If (keyData <> Keys.Back AndAlso Not clearsSelection) OrElse String.IsNullOrEmpty(Z_Val_MaskEdit) OrElse [ReadOnly] Then Return MyBase.ProcessCmdKey(msg, keyData)
-            If clearsSelection Then
+            If String.IsNullOrEmpty(Z_Val_MaskEdit) OrElse [ReadOnly] Then Return MyBase.ProcessCmdKey(msg, keyData)
+            If (keyData = Keys.Back OrElse keyData = Keys.Delete) AndAlso SelectionLength > 0 Then
                 ShowDigits(ReplaceSelected(""))
-            ElseIf TypedDigits <> "" Then
-                ShowDigits(TypedDigits.Substring(0, TypedDigits.Length - 1))
+            ElseIf keyData = Keys.Back Then
+                If TypedDigits <> "" Then ShowDigits(TypedDigits.Substring(0, TypedDigits.Length - 1))
+            Else
+                Return MyBase.ProcessCmdKey(msg, keyData)
             End If
             Return True
         End Function

@@ -24,12 +24,11 @@ Public Class CodesTests
         Next
     End Sub
 
-    ' Opens the main window and clicks its Codes entry.
+    ' Opens the main window and clicks its entry of that name.
     Private Shared Function Menu(Of T As Form)(psEntry As String) As T
         Dim main As New MainWindow()
         main.Show()
-        Dim area = CType(main.MainMenuStrip.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Codes"), ToolStripMenuItem)
-        area.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = psEntry).PerformClick()
+        main.MainMenuStrip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(a) a.DropDownItems.OfType(Of ToolStripItem)()).First(Function(i) i.Text = psEntry).PerformClick()
         Return Opened(Of T)()
     End Function
 
@@ -199,10 +198,7 @@ Public Class CodesTests
     <Fact> Public Sub StoredExpiryRetypedOverTheWholeMaskedBoxIsSaved()
         Dim id = swglobals.GetKey("employees", "employee_id")
         Database.Exec("insert into employees (employee_id, first_name, last_name, logon_id, password, expiration_dt) values (@p0, 'Ed', 'Expiring', @p1, 'pw', '2026-12-31')", id, "ed" & id)
-        Dim main As New MainWindow()
-        main.Show()
-        main.MainMenuStrip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(a) a.DropDownItems.OfType(Of ToolStripItem)()).First(Function(i) i.Text = "Employees").PerformClick()
-        Dim list = Opened(Of RecordList)()
+        Dim list = Menu(Of RecordList)("Employees")
         list.lvRecords.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = id.ToString()).Selected = True
         list.pbOpen.PerformClick()
         Dim edit = Opened(Of EmployeesEdit)()

@@ -2,6 +2,8 @@
 ' base of the list screens and, through swfrmStandardSave, of the edit screens: the left panel
 ' with its Close button, and the bound load and save of the ZTableName row whose key stands in the
 ' ZIsKey control(s), every control with a ZColumnName holding one column of it.
+' AutoScale is off so that the screens designed with AutoScaleBaseSize (the maker's font, 7 x 17) open
+' at their designed size, not shrunk to the default font with their buttons too short to show a label.
 Imports System.Data.SqlClient
 Imports melralin.solutions.globals
 Imports melralin.solutions.swWindowControls
@@ -23,6 +25,7 @@ Namespace melralin.solutions.swfrmStandard
         Private ReadOnly errorMessages As New List(Of String)
 
         Public Sub New()
+            AutoScale = False
             pnlStandard = New Panel With {.Name = "pnlStandard", .Dock = DockStyle.Left, .Width = 80}
             swButtonClose = New swButtonGeneric With {.Name = "swButtonClose", .Text = "Close", .Location = New Point(8, 31), .Size = New Size(64, 64)}
             myDataset = New DataSet("myDataset")

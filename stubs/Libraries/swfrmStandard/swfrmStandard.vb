@@ -2,8 +2,9 @@
 ' base of the list screens and, through swfrmStandardSave, of the edit screens: the left panel
 ' with its Close button, and the bound load and save of the ZTableName row whose key stands in the
 ' ZIsKey control(s), every control with a ZColumnName holding one column of it.
-' AutoScale is off so that the screens designed with AutoScaleBaseSize (the maker's font, 7 x 17) open
-' at their designed size, not shrunk to the default font with their buttons too short to show a label.
+' AutoScale is off, and AutoScaleMode is the stand-in's own property, so that the screens designed with
+' AutoScaleBaseSize (the maker's font, 7 x 17) or with AutoScaleMode.Font (9 x 18) open at their designed
+' size, not shrunk to the default font with their buttons too short to show a label.
 Imports System.Data.SqlClient
 Imports melralin.solutions.globals
 Imports melralin.solutions.swWindowControls
@@ -21,6 +22,8 @@ Namespace melralin.solutions.swfrmStandard
         Public bNew As Boolean
         ' The derived form writes its data itself (in SaveComplete): no bound load or write.
         Public bManualSave As Boolean
+        ' Holds the designer's AutoScaleMode, so that the form does no font scaling.
+        Public Shadows Property AutoScaleMode As AutoScaleMode
 
         Private ReadOnly errorMessages As New List(Of String)
 

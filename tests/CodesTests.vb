@@ -42,7 +42,6 @@ Public Class CodesTests
         Return id
     End Function
 
-    ' The texts of one column of a list view.
     ' Keys typed as the message loop hands them on: the key down offered to PreProcessMessage
     ' (Backspace), the character to the control's window procedure.
     Private Shared Sub TypeKeys(box As Control, psKeys As String)
@@ -53,6 +52,7 @@ Public Class CodesTests
         Next
     End Sub
 
+    ' The texts of one column of a list view.
     Private Shared Function Column(lv As ListView, pnColumn As Integer) As List(Of String)
         Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(pnColumn).Text).ToList()
     End Function

@@ -31,7 +31,7 @@ Partial Public Class AllowedProfiles
         ' Sorting by status first groups the rows by status, each group ordered by description.
         s = "select allowed_profile_id, description, status, default_allowed_profile from allowed_profiles order by status, description"
         r = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, s)
-
+        Try
         Do While r.Read
             ' Column 0 holds the profile id in a zero-width column, so Edit and Config can read it
             ' back with CInt on SubItems(0).
@@ -41,7 +41,9 @@ Partial Public Class AllowedProfiles
             li.SubItems.Add(sNullToEmpty(r("status")))
             lvProfile.AddRow(li)
         Loop
-        r.Close()
+        Finally
+            r.Close()
+        End Try
     End Sub
     Private Sub pbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbNew.Click
         Dim a As AllowedProfilesEdit

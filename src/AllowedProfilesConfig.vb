@@ -127,6 +127,7 @@ Partial Public Class AllowedProfilesConfig
             Next
 
         Catch ex As Exception
+            Throw
 
         End Try
 
@@ -144,11 +145,13 @@ Partial Public Class AllowedProfilesConfig
 
     Private Sub fgProfileFees_BeforeMouseDown(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.BeforeMouseDownEventArgs) Handles fgProfileFees.BeforeMouseDown
 
-        ' Cleared on every mouse down so Erase is offered only on a right-click while the current
-        ' column is 4 or 5.
+        ' Cleared on every mouse down so Erase is offered only on a right-click over column 4 or 5,
+        ' whose cell then becomes the current one.
         fgProfileFees.ContextMenu = Nothing
         If e.Button = MouseButtons.Right Then
-            If (fgProfileFees.Col = 4 Or fgProfileFees.Col = 5) Then
+            If fgProfileFees.MouseRow >= fgProfileFees.Rows.Fixed And (fgProfileFees.MouseCol = 4 Or fgProfileFees.MouseCol = 5) Then
+                fgProfileFees.Row = fgProfileFees.MouseRow
+                fgProfileFees.Col = fgProfileFees.MouseCol
                 fgProfileFees.ContextMenu = ContextMenu1
             End If
         End If

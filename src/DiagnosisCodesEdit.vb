@@ -91,12 +91,13 @@ Partial Public Class DiagnosisCodesEdit
 
         snomed = New CWGlobals.GetSnomed(Me.txtCode.Text, Me.txtDescription.Text, ID)
 
-        snomed.ShowDialog()
+        If snomed.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
-        ID = snomed.SNOMEDCode
-        description = snomed.Description
+            ID = snomed.SNOMEDCode
+            description = snomed.Description
 
-        Me.txtSnomedId.Text = ID.ToString
+            Me.txtSnomedId.Text = ID.ToString
+        End If
 
         ' A form shown with ShowDialog is not disposed when closed, so it is released here.
         snomed.Dispose()

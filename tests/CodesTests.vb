@@ -97,6 +97,8 @@ Public Class CodesTests
         list.pbEdit.PerformClick()
         edit = Opened(Of DiagnosisCodesEdit)()
         Assert.Equal("60022001", edit.txtSnomedId.Text)
+        InDialog(Of GetSnomed)(Sub(dlg) dlg.btnCancel.PerformClick(), Sub() edit.pbGetSnoMed.PerformClick())
+        Assert.Equal("60022001", edit.txtSnomedId.Text)
         edit.txtSnomedId.Text = ""
         edit.cmbStatus.Text = "InActive"
         edit.swButtonSave.PerformClick()

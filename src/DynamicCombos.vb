@@ -32,6 +32,7 @@ Partial Public Class DynamicCombos
         Dim SQL As String = "select dynamic_combo_id, description from dynamic_combos where screen_id = " & ScreenId(cmbScreens.SelectedIndex).ToString & " order by description"
         Dim dr As SqlClient.SqlDataReader = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, SQL)
         Dim li As ListViewItem
+        Try
         While dr.Read()
             ' The id goes in the first, zero-width column; the other handlers read it back from
             ' SubItems(0).Text.
@@ -39,7 +40,9 @@ Partial Public Class DynamicCombos
             li.SubItems.Add(dr("description"))
             lvDynamicCombos.AddRow(li)
         End While
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
 
         ' Selecting the first row raises SelectedIndexChanged, which fills lvText for it.
         If lvDynamicCombos.Items.Count > 0 Then
@@ -63,7 +66,7 @@ Partial Public Class DynamicCombos
     End Sub
 
     Private Sub pbEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles pbEdit.Click
-        If lvText.SelectedItems.Count <= 0 Then
+        If lvText.SelectedItems.Count <= 0 OrElse lvDynamicCombos.SelectedItems.Count <= 0 Then
             MessageBox.Show("Please select a Text row before pressing Edit")
         Else
             Dim dcoe As New DynamicCombosOptionsEdit(lvDynamicCombos.Items(lvDynamicCombos.SelectedIndices(0)).SubItems(1).Text, CInt(lvDynamicCombos.Items(lvDynamicCombos.SelectedIndices(0)).SubItems(0).Text), CInt(lvText.Items(lvText.SelectedIndices(0)).SubItems(0).Text))
@@ -93,18 +96,21 @@ Partial Public Class DynamicCombos
             Dim SQL As String = "select dynamic_combo_option_id, description, sequence_no from dynamic_combos_options where dynamic_combo_id = " & lvDynamicCombos.Items(lvDynamicCombos.SelectedIndices(0)).SubItems(0).Text & " order by sequence_no"
             Dim dr As SqlClient.SqlDataReader = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, SQL)
             Dim li As ListViewItem
+            Try
             While dr.Read()
                 li = New ListViewItem(CStr(dr("dynamic_combo_option_id")))
                 li.SubItems.Add(dr("description"))
                 li.SubItems.Add(dr("sequence_no"))
                 lvText.AddRow(li)
             End While
-            dr.Close()
+            Finally
+                dr.Close()
+            End Try
         End If
     End Sub
 
     Private Sub pbRemove_Click(ByVal sender As Object, ByVal e As EventArgs) Handles pbRemove.Click
-        If lvText.SelectedItems.Count <= 0 Then
+        If lvText.SelectedItems.Count <= 0 OrElse lvDynamicCombos.SelectedItems.Count <= 0 Then
             MessageBox.Show("Please select a Text row before pressing Remove")
         ElseIf MessageBox.Show("Are you sure you wish to delete the selected Text?", "Confirm Deletion", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
             If MessageBox.Show("Are you sure you wish to delete the selected Text?  This will remove the Text from the system.", "Confirm Deletion", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then

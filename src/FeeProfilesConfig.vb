@@ -155,7 +155,7 @@ Partial Public Class FeeProfilesConfig
                 r = r + 1
             Next
         Catch ex As Exception
-
+            MessageBox.Show("The fee profile could not be saved completely. " & ex.Message)
         End Try
     End Sub
 
@@ -192,7 +192,9 @@ Partial Public Class FeeProfilesConfig
         fgProfileFees.ContextMenu = Nothing
         If e.Button = MouseButtons.Right Then
             ' Erase is offered only on the fee and plan fee columns.
-            If (fgProfileFees.Col = 4 Or fgProfileFees.Col = 5) Then
+            If fgProfileFees.MouseRow >= fgProfileFees.Rows.Fixed And (fgProfileFees.MouseCol = 4 Or fgProfileFees.MouseCol = 5) Then
+                fgProfileFees.Row = fgProfileFees.MouseRow
+                fgProfileFees.Col = fgProfileFees.MouseCol
                 fgProfileFees.ContextMenu = ContextMenu1
             End If
         End If

@@ -21,6 +21,7 @@ Partial Public Class FormGroups
             & " from form_groups "
         Dim dr As SqlClient.SqlDataReader = ExecuteReader(gDBConnection1, System.Data.CommandType.Text, sql)
         Dim lvItem As ListViewItem
+        Try
         While dr.Read
             ' Column 0 is zero width, so the id stays hidden but Edit and Config read it back from
             ' SubItems(0).
@@ -31,7 +32,9 @@ Partial Public Class FormGroups
             lvItem.SubItems.Add(sNullToEmpty(dr.Item("status")))
             lvFormGroups.AddRow(lvItem)
         End While
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
     End Sub
 
     Private Sub pbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbNew.Click

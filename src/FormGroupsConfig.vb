@@ -49,7 +49,7 @@ Partial Public Class FormGroupsConfig
             ' Down buttons rely on.
             sSQL = "select form_id, form_group_id, description, sequence_no, duration from form_groups_details where form_group_id=" & _GroupId.ToString & " order by sequence_no "
 
-            Dim dbReader As SqlClient.SqlDataReader = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, sSQL)
+            Using dbReader As SqlClient.SqlDataReader = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, sSQL)
 
             While dbReader.Read
                 ' The grid columns are form_id, form_group_id, sequence_no, description, duration;
@@ -62,6 +62,7 @@ Partial Public Class FormGroupsConfig
                 row(4) = sNullToEmpty(dbReader("duration"))
             End While
             dbReader.Close()
+            End Using
         Catch ex As Exception
             MessageBox.Show("Failed to load Form Groups. Error 0012!")
             MessageBox.Show(ex.ToString)

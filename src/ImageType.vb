@@ -30,6 +30,7 @@ Partial Public Class ImageType
         lvImageType.Items.Clear()
         Dim rs1 As SqlClient.SqlDataReader
         rs1 = swdbhelper.dbHelper.ExecuteReader(swglobals.gDBConnection1, CommandType.Text, qry)
+        Try
         While rs1.Read() = True
             ' The first column is hidden by its zero width. It holds the id that Edit passes to
             ' the editor.
@@ -44,7 +45,9 @@ Partial Public Class ImageType
 
             lvImageType.AddRow(lvItem)
         End While
-        rs1.Close()
+        Finally
+            rs1.Close()
+        End Try
     End Sub
 
 

@@ -49,7 +49,7 @@ Partial Public Class ImportExportSettings
     Dim alPatients As ArrayList = New ArrayList
     ' The "u" format begins with yyyy-MM-dd, so the first 10 characters give a date-only literal
     ' and each picker's time of day is dropped.
-    QueryString = "SELECT patient_id FROM patient WHERE create_dt BETWEEN '" + dtpFromDate.Value.ToString("u").Substring(0, 10) + "' AND '" + dtpToDate.Value.ToString("u").Substring(0, 10) + "' "
+    QueryString = "SELECT patient_id FROM patient WHERE create_dt >= '" + dtpFromDate.Value.ToString("u").Substring(0, 10) + "' AND create_dt < '" + dtpToDate.Value.AddDays(1).ToString("u").Substring(0, 10) + "' "
     drGet1 = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, QueryString)
     ' An empty date range still calls MassExport, with an empty list.
     Do While drGet1.Read = True

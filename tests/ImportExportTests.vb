@@ -85,6 +85,7 @@ Public Class ImportExportTests
         add(2, "Baker", New Date(2024, 3, 20, 16, 0, 0))
         add(3, "Cole", New Date(2024, 2, 28, 12, 0, 0))
         add(4, "Dunn", New Date(2024, 4, 2, 8, 0, 0))
+        add(5, "Evans", New Date(2024, 3, 31, 15, 0, 0))
 
         Dim frm = OpenScreen()
         frm.TabControl1.SelectedTab = frm.TabPage10
@@ -94,7 +95,7 @@ Public Class ImportExportTests
         frm.dtpToDate.Value = New Date(2024, 3, 31)
         frm.pbNew.PerformClick()
 
-        Assert.Equal({"1.txt", "2.txt"}, Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
+        Assert.Equal({"1.txt", "2.txt", "5.txt"}, Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f))
         Assert.Contains("LastName=Baker", File.ReadAllLines(Path.Combine(folder, "2.txt")))
         Directory.Delete(folder, True)
     End Sub

@@ -138,6 +138,9 @@ Partial Public Class KioskSettings
 
         ' Grid.Row is the cursor row at the time of the click, and that is the row being toggled.
         selected = Grid.Row
+        If selected < 0 Then
+            Return
+        End If
         ' Selection is stored only as the row's style name. UpdateOutcomeAreas and
         ' PopulateOutcomeAreas both rely on the exact name "Selected".
         If Grid.Rows(selected).Style.Name = "Selected" Then
@@ -508,13 +511,13 @@ Partial Public Class KioskSettings
 
     Private Sub SetCamera(ByVal camera_moniker As System.Runtime.InteropServices.ComTypes.IMoniker, ByVal resolution As Camera_NET.Resolution)
         Try
-            ' Errors are shown, not rethrown. The Created check below decides whether to continue.
+            ' Errors are shown, not rethrown. The CameraCreated check below decides whether to continue.
             Me.cameraControl.SetCamera(camera_moniker, resolution)
         Catch exc As Exception
             MessageBox.Show(exc.Message, "Error while running camera")
         End Try
 
-        If Not Me.cameraControl.Created Then
+        If Not Me.cameraControl.CameraCreated Then
             Return
         End If
 
@@ -549,7 +552,7 @@ Partial Public Class KioskSettings
             Dim LeftOffset As Integer = (Me.cameraControl.Resolution.Width - Math.Round(Me.cameraControl.Resolution.Width * swglobals.gCameraZoom, 0))
             Dim TopOffset As Integer = (Me.cameraControl.Resolution.Height - Math.Round(Me.cameraControl.Resolution.Height * swglobals.gCameraZoom, 0))
 
-            Dim RectangleSize As Rectangle = New Rectangle(ZoomWidth, ZoomHeight, LeftOffset, TopOffset)
+            Dim RectangleSize As Rectangle = New Rectangle(LeftOffset, TopOffset, ZoomWidth, ZoomHeight)
 
             Me.cameraControl.ZoomToRect(RectangleSize)
 

@@ -124,6 +124,7 @@ Partial Public Class KioskSettings
 
             GetClientInfo()
             data = JsonConvert.SerializeObject(client, Newtonsoft.Json.Formatting.None)
+            data = HttpUtility.UrlEncode(data)
 
         Else
             chirowriteAdapter = New SqlDataAdapter(query, gDBConnection1)
@@ -142,8 +143,8 @@ Partial Public Class KioskSettings
 
         Dim urlEncodingCaracter As String = "questionMark"
 
-        ' UrlEncode has already percent-encoded these characters in dataset JSON, so these swaps
-        ' mainly affect the client JSON, which is sent unencoded.
+        ' UrlEncode has already percent-encoded these characters in both the dataset and client
+        ' JSON, so these swaps rarely change anything.
         data = data.Replace("?", "questionMark")
         data = data.Replace("&", "ampersandMark")
         data = data.Replace("/", "forwardSlashMark")
@@ -154,7 +155,7 @@ Partial Public Class KioskSettings
         parameters = "databaseTable=" & databaseTable & "&clientID=" & gWebServiceProviderId.ToString & "&dsJson=" & data
         response = getPostResponse(requestURL, parameters)
 
-        My.Computer.Clipboard.SetText(response)
+        retVal = response
 
         Return retVal
 

@@ -31,6 +31,7 @@ Partial Public Class OrderOptions
                 "from order_options " & _
                 "order by order_type, description"
         rdr = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, sql)
+        Try
 
         Do While rdr.Read
             ' The id goes in the first column, which the designer hides at width 0; Edit reads it
@@ -41,7 +42,9 @@ Partial Public Class OrderOptions
             itm.SubItems.Add(sNullToEmpty(rdr("status")))
             lvOrderOptions.AddRow(itm)
         Loop
-        rdr.Close()
+        Finally
+            rdr.Close()
+        End Try
 
     End Sub
 

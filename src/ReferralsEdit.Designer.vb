@@ -593,7 +593,7 @@ Partial Class ReferralsEdit
         Me.SwTextBox3.MaxLength = 10
         Me.SwTextBox3.Name = "SwTextBox3"
         Me.SwTextBox3.Size = New System.Drawing.Size(56, 24)
-        Me.SwTextBox3.TabIndex = 14
+        Me.SwTextBox3.TabIndex = 29
         Me.SwTextBox3.Z_Val_FieldReference = Nothing
         Me.SwTextBox3.Z_Val_MaskEdit = ""
         Me.SwTextBox3.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None

@@ -30,12 +30,15 @@ Partial Public Class ReviewOfSystems
         lvROS.Items.Clear()
         strSQL = "select review_of_systems_id, description from review_of_systems order by review_of_systems_id"
         Dim dr As SqlClient.SqlDataReader = ExecuteReader(gDBConnection1, CommandType.Text, strSQL)
-        Do While dr.Read
-            listitem = New ListViewItem(CStr(dr("review_of_systems_id")))
-            listitem.SubItems.Add(dr("description"))
-            lvROS.AddRow(listitem)
-        Loop
-        dr.Close()
+        Try
+            Do While dr.Read
+                listitem = New ListViewItem(CStr(dr("review_of_systems_id")))
+                listitem.SubItems.Add(dr("description"))
+                lvROS.AddRow(listitem)
+            Loop
+        Finally
+            dr.Close()
+        End Try
     End Sub
 
     Private Sub pbConfig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbConfig.Click

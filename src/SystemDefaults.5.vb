@@ -178,7 +178,9 @@ Partial Public Class SystemDefaults
 		Using DevMan As New Vintasoft.Twain.DeviceManager
 			DevMan.Open()
 			For x = 0 To DevMan.Devices.Count - 1
-				cmbScanDevices.Items.Add(DevMan.Devices(x).Info.ProductName)
+				If Not cmbScanDevices.Items.Contains(DevMan.Devices(x).Info.ProductName) Then
+					cmbScanDevices.Items.Add(DevMan.Devices(x).Info.ProductName)
+				End If
 			Next
 
 		End Using

@@ -421,7 +421,7 @@ Partial Public Class SystemDefaults
         Me.SwCheckBox47.ZControlId = 0
         Me.SwCheckBox47.ZDatabaseValue = Nothing
         Me.SwCheckBox47.ZIsKey = False
-        Me.SwCheckBox47.ZSaveValue = "N"
+        Me.SwCheckBox47.ZSaveValue = "Y"
         Me.SwCheckBox47.ZTableName = Nothing
         '
         'SwLabel41

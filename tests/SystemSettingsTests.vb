@@ -44,6 +44,7 @@ Public Class SystemSettingsTests
             frm.rbAntalgicRight.Checked = True
             frm.cmbSubluxationFontSize.Text = "12"
             frm.cbPrintSSN.Checked = True
+            frm.SwCheckBox47.Checked = True
             frm.cmbTimeOffset.Text = "-5"
             frm.txtDefaultPenWidth.Text = "3"
             frm.txtScanPath.Text = "/scans"
@@ -55,6 +56,7 @@ Public Class SystemSettingsTests
         Assert.Equal("Phrases", Setting("show_notes_phrase"))
         Assert.Equal("12", Setting("subluxations_font_size"))
         Assert.Equal("Y", Setting("print_ssn_in_header"))
+        Assert.Equal("Y", Setting("auto_load_external_images"))
         Assert.Equal("-5", Setting("time_offset"))
         Assert.Equal("3", Setting("default_pen_width"))
         Assert.Equal("/scans", Setting("scan_path"))

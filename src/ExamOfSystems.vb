@@ -25,12 +25,15 @@ Partial Public Class ExamOfSystems
         Dim myReader As SqlClient.SqlDataReader
         Dim cmdText As String = "select exam_of_systems_id, description from exam_of_systems order by exam_of_systems_id"
         myReader = swdbhelper.dbHelper.ExecuteReader(globals.swglobals.gDBConnection1, CommandType.Text, cmdText)
+        Try
         While myReader.Read
             Dim li As New ListViewItem(CStr(myReader("exam_of_systems_id")))
             li.SubItems.Add(myReader("description"))
             lvEOS.AddRow(li)
         End While
-        myReader.Close()
+        Finally
+            myReader.Close()
+        End Try
 
     End Sub
 

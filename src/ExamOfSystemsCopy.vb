@@ -44,6 +44,7 @@ Partial Public Class ExamOfSystemsCopy
                      _ExamOfSystemsId.ToString & " order by sequence_no"
 
         dr = dbHelper.ExecuteReader(gDBConnection1, CommandType.Text, strSql)
+        Try
         Do While dr.Read
             item = New ListViewItem(CStr(dr("option_id")))
             item.SubItems.Add(dr("description"))
@@ -53,7 +54,9 @@ Partial Public Class ExamOfSystemsCopy
             item.SubItems.Add(sNullToEmpty(dr("print_description")))
             lvEOSOptions.AddRow(item)
         Loop
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
     End Sub
 
     Private Sub pbCopy_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbCopy.Click

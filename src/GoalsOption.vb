@@ -31,6 +31,7 @@ Partial Public Class GoalsOption
                " where option_type_id = " & _OptionTypeId.ToString() & _
                " order by description"
         oReader = ExecuteReader(gDBConnection1, CommandType.Text, sSQL)
+        Try
         Do While oReader.Read()
             ' The option_id is kept in the first column so Edit can read it back.
             lvItem = New ListViewItem(CStr(oReader("option_id")))
@@ -38,7 +39,9 @@ Partial Public Class GoalsOption
             lvItem.SubItems.Add(sNullToEmpty(oReader("status")))
             lvOptions.AddRow(lvItem)
         Loop
-        oReader.Close()
+        Finally
+            oReader.Close()
+        End Try
     End Sub
 
     Private Sub pbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbNew.Click

@@ -22,6 +22,7 @@ Partial Public Class NoteTypes
         Dim dr As SqlDataReader = ExecuteReader(gDBConnection1, CommandType.Text, sSQL)
         Dim sFillColor As String
 
+        Try
         Do While dr.Read()
             sFillColor = ""
             i = New ListViewItem(CStr(dr("note_type_id")))
@@ -34,7 +35,9 @@ Partial Public Class NoteTypes
             End If
             lvProfile.Items.Add(i)
         Loop
-        dr.Close()
+        Finally
+            dr.Close()
+        End Try
     End Sub
 
     Private Sub pbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbNew.Click

@@ -31,6 +31,7 @@ Partial Public Class Orders
 
         Dim lvi As ListViewItem
 
+        Try
         While dtr.Read
             ' The hidden zero-width first column holds order_id; the Edit handler reads it back
             ' from SubItems(0) as the key for the editor.
@@ -42,7 +43,9 @@ Partial Public Class Orders
             lvi.SubItems.Add(sNullToEmpty(dtr.Item("status")))
             Me.lvOrders.AddRow(lvi)
         End While
-        dtr.Close()
+        Finally
+            dtr.Close()
+        End Try
     End Sub
 
     Private Sub pbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbNew.Click

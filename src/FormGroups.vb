@@ -57,7 +57,7 @@ Partial Public Class FormGroups
         End If
     End Sub
 
-    Private Sub lvProfile_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvFormGroups.DoubleClick
+    Private Sub lvFormGroups_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvFormGroups.DoubleClick
         pbEdit.PerformClick()
     End Sub
 

@@ -67,7 +67,7 @@ Partial Public Class GoalsOption
         frm.Show()
     End Sub
 
-    Private Sub lvNoteType_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvOptions.DoubleClick
+    Private Sub lvOptions_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvOptions.DoubleClick
         ' Double-click goes through Edit, so it shares the no-selection check.
         pbEdit.PerformClick()
     End Sub

@@ -44,7 +44,7 @@ Partial Public Class KioskSettings
         End If
     End Sub
 
-    Private Sub SwButtonGeneric1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeds.Click
+    Private Sub btnMeds_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMeds.Click
         Dim editMed As New EditMedications
         melralin.solutions.globals.swglobals.CenterMdiWindow(editMed)
         editMed.Show()

@@ -12,7 +12,7 @@ Partial Public Class Network
 
     End Sub
 
-    Private Sub SwTextBox5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPassword.TextChanged
+    Private Sub txtPassword_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPassword.TextChanged
 
     End Sub
 
@@ -50,7 +50,7 @@ Partial Public Class Network
         End Try
     End Sub
 
-    Private Sub txtPassword_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDatabase.TextChanged
+    Private Sub txtDatabase_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDatabase.TextChanged
 
     End Sub
 End Class

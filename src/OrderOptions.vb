@@ -75,7 +75,7 @@ Partial Public Class OrderOptions
         edit.Show()
     End Sub
 
-    Private Sub lvNoteType_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvOrderOptions.DoubleClick
+    Private Sub lvOrderOptions_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lvOrderOptions.DoubleClick
         pbEdit.PerformClick()
     End Sub
 

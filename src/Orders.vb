@@ -69,7 +69,7 @@ Partial Public Class Orders
         End If
     End Sub
 
-    Private Sub lvNoteType_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvOrders.DoubleClick
+    Private Sub lvOrders_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvOrders.DoubleClick
         ' Double-click goes through Edit, including its no-selection message.
         Me.pbEdit.PerformClick()
     End Sub

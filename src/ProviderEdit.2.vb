@@ -273,7 +273,7 @@ Partial Public Class ProviderEdit
     DisableIsMainProvider()
   End Sub
 
-  Private Sub SwButtonGeneric1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPhysiotec.Click
+  Private Sub btnPhysiotec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPhysiotec.Click
     If Not cbAddedToPhysiotec.Checked Then
       ' The checks run in a fixed order. An already-added provider stops first, then a provider
       ' with no vendor id, before any create call is made.

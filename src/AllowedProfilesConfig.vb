@@ -72,7 +72,7 @@ Partial Public Class AllowedProfilesConfig
             Dim strSQL As String
             Dim strFee As String
             Dim strPlanFee As String
-            Dim strPlanFree As String
+            Dim strCptCodeId As String
             Dim R As C1.Win.C1FlexGrid.Row
             Dim n As Integer = 1
             For Each R In fgProfileFees.Rows
@@ -100,24 +100,24 @@ Partial Public Class AllowedProfilesConfig
                         strPlanFee = "null"
                     End If
                     ' Column 0 holds cpt_code_id.
-                    strPlanFree = fgProfileFees(R.Index, 0).ToString
+                    strCptCodeId = fgProfileFees(R.Index, 0).ToString
 
                     ' A row with no allowed amount is deleted even if it has a plan fee, so a plan
                     ' fee alone is never stored.
                     If strFee = "null" Then
                         strSQL = "delete from allowed_profiles_cpt_amt where allowed_profile_id = " & _ProfileId.ToString
-                        strSQL = strSQL & " and cpt_code_id = " & strPlanFree
+                        strSQL = strSQL & " and cpt_code_id = " & strCptCodeId
                     Else
                         ' The insert sets row_version to 1 and the create fields; an existing row
                         ' only gets its amounts and update fields changed.
-                        strSQL = "if not exists (select * from allowed_profiles_cpt_amt where allowed_profile_id = " & _ProfileId.ToString & " and cpt_code_id = " & strPlanFree & ")"
+                        strSQL = "if not exists (select * from allowed_profiles_cpt_amt where allowed_profile_id = " & _ProfileId.ToString & " and cpt_code_id = " & strCptCodeId & ")"
                         strSQL = strSQL & "begin "
                         strSQL = strSQL & "insert into allowed_profiles_cpt_amt (allowed_profile_id, cpt_code_id, allowed_amt, row_version, create_dt, create_employee_id, plan_fee) values ("
-                        strSQL = strSQL & _ProfileId.ToString & "," & strPlanFree & "," & strFee & ",1,dbo.offsetdate(" & gTimeOffset.ToString & ")," & gnEmployeeId.ToString & ", " & strPlanFee & ")"
+                        strSQL = strSQL & _ProfileId.ToString & "," & strCptCodeId & "," & strFee & ",1,dbo.offsetdate(" & gTimeOffset.ToString & ")," & gnEmployeeId.ToString & ", " & strPlanFee & ")"
                         strSQL = strSQL & " end "
                         strSQL = strSQL & " else "
                         strSQL = strSQL & " update allowed_profiles_cpt_amt set allowed_amt = " & strFee & ", update_dt = dbo.offsetdate(" & gTimeOffset.ToString & "), update_employee_id = " & gnEmployeeId.ToString & ", plan_fee = " & strPlanFee & " "
-                        strSQL = strSQL & " where allowed_profile_id = " & _ProfileId.ToString & " and cpt_code_id = " & strPlanFree
+                        strSQL = strSQL & " where allowed_profile_id = " & _ProfileId.ToString & " and cpt_code_id = " & strCptCodeId
 
                     End If
                     dbHelper.ExecuteNonQuery(gdbConnection1, CommandType.Text, strSQL)

@@ -106,7 +106,6 @@ Partial Public Class KioskSettings
     ''' </summary>
     Private Function ExecuteWebserviceURL(ByVal query As String, ByVal tableName As String) As String
 
-        Dim retVal As String
         Dim parameters As String
         Dim databaseTable As String
         Dim data As String
@@ -141,8 +140,6 @@ Partial Public Class KioskSettings
             data = HttpUtility.UrlEncode(data)
         End If
 
-        Dim urlEncodingCaracter As String = "questionMark"
-
         ' UrlEncode has already percent-encoded these characters in both the dataset and client
         ' JSON, so these swaps rarely change anything.
         data = data.Replace("?", "questionMark")
@@ -155,9 +152,7 @@ Partial Public Class KioskSettings
         parameters = "databaseTable=" & databaseTable & "&clientID=" & gWebServiceProviderId.ToString & "&dsJson=" & data
         response = getPostResponse(requestURL, parameters)
 
-        retVal = response
-
-        Return retVal
+        Return response
 
     End Function
 

@@ -35,21 +35,19 @@ Partial Public Class AllowedProfilesConfig
         strSQL = strSQL & " from cpt_codes a, allowed_profiles_cpt_amt b "
         strSQL = strSQL & " where allowed_profile_id = " & _ProfileId.ToString
         strSQL = strSQL & " and a.cpt_code_id = b.cpt_code_id "
-        strSQL = strSQL & " AND a.type = 'Billing' AND a.file_to_insurance = 'Y' " ' Internal Defect #4126
+        strSQL = strSQL & " AND a.type = 'Billing' AND a.file_to_insurance = 'Y' "
         strSQL = strSQL & " union all "
         strSQL = strSQL & " select cpt_code_id, cpt_code, alternate_code, description, null, null, 2 "
         strSQL = strSQL & " from cpt_codes a "
         strSQL = strSQL & " where a.status = 'Active' "
         strSQL = strSQL & " AND a.type = 'Billing' "
-        strSQL = strSQL & " AND a.file_to_insurance = 'Y' " ' Internal Defect #4126
+        strSQL = strSQL & " AND a.file_to_insurance = 'Y' "
         ' Excludes codes that already have a row for this profile, so the union all never lists a
         ' code twice.
         strSQL = strSQL & "and not exists (select * from allowed_profiles_cpt_amt b where a.cpt_code_id = b.cpt_code_id and allowed_profile_id = " & _ProfileId.ToString & ") "
         ' Column 7 is the literal 1 or 2, so codes already priced in this profile come first and
         ' unpriced active codes follow, each group ordered by cpt_code.
         strSQL = strSQL & " order by 7,2 "
-
-        ' Added CPT code type condition (#1582)
 
         dr = dbHelper.ExecuteReader(gdbConnection1, CommandType.Text, strSQL)
         While dr.Read

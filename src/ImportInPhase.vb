@@ -670,11 +670,11 @@ Partial Public Class ImportInPhase
         Dim strName As String
         Dim sqlStr As String
         Dim Status As String = ""
-        Dim fee_profile_id As String = ""
+        Dim case_description As String = ""
         Dim dr As SqlDataReader
 
         Status = ""
-        fee_profile_id = ""
+        case_description = ""
 
         sqlStr = "delete from cases"
         ExecuteNonQuery(gDBConnection1, CommandType.Text, sqlStr)
@@ -686,7 +686,7 @@ Partial Public Class ImportInPhase
 
         For Each row As DataRow In myDataTable.Rows
             Status = "Active"
-            fee_profile_id = ""
+            case_description = ""
             ' A null active flag makes the case inactive.
             If row.IsNull("ClassFileActiveYN") Then
                 Status = "InActive"
@@ -704,7 +704,7 @@ Partial Public Class ImportInPhase
             sqlStr = "select description from fee_profiles where fee_profile_id = " & intNullToEmpty(row.Item("ClassFileTypeID")).ToString
             dr = ExecuteReader(gDBConnection1, CommandType.Text, sqlStr)
             If dr.Read Then
-                fee_profile_id = sNullToEmpty(dr.Item("description"))
+                case_description = sNullToEmpty(dr.Item("description"))
             End If
             dr.Close()
 
@@ -714,7 +714,7 @@ Partial Public Class ImportInPhase
             sqlStr += intNullToEmpty(row.Item("ClassPatientID")).ToString + ","
             sqlStr += intNullToEmpty(row.Item("ClassID")).ToString
             sqlStr += "," + intNullToEmpty(row.Item("ClassDoctorID")).ToString
-            sqlStr += ",'" + FixQuotesForSql(fee_profile_id) + "',"
+            sqlStr += ",'" + FixQuotesForSql(case_description) + "',"
             ' Every imported case gets case type -5 and the source file type as its fee profile.
             sqlStr += "1,getdate(),1,-5,'" + Status + "',"
             sqlStr += intNullToEmpty(row.Item("ClassFileTypeID")).ToString

@@ -183,13 +183,13 @@ Partial Public Class EmployeeMapping
     Private Sub btnUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUp.Click
         If lvSelected.Items.Count <= 0 Then Return
         If lvSelected.SelectedItems.Count <= 0 Then Return
-        Dim sequence_no As Integer
+        Dim mappedId As Integer
 
         Dim i, tempSeq, toMove, sqNoToMove As Integer
         Dim sql As String
         ' The item Text is the mapped_id, and the updates key on it.
         i = lvSelected.SelectedIndices(0)
-        sequence_no = CInt(lvSelected.SelectedItems(0).Text)
+        mappedId = CInt(lvSelected.SelectedItems(0).Text)
         If i = 0 Then Return
 
         toMove = CInt(lvSelected.Items(i - 1).Text)
@@ -198,7 +198,7 @@ Partial Public Class EmployeeMapping
 
         Try
             ' The selected row and the row above swap sequence numbers.
-            sql = "update office_employee_mapping set sequence_no = " & sqNoToMove.ToString & " where mapped_id = " & sequence_no.ToString & " and office_id = " & _officeId.ToString
+            sql = "update office_employee_mapping set sequence_no = " & sqNoToMove.ToString & " where mapped_id = " & mappedId.ToString & " and office_id = " & _officeId.ToString
             dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sql)
 
             sql = "update office_employee_mapping set sequence_no = " & tempSeq.ToString & " where mapped_id = " & toMove.ToString & " and office_id = " & _officeId.ToString
@@ -216,12 +216,12 @@ Partial Public Class EmployeeMapping
     Private Sub btnDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDown.Click
         If lvSelected.Items.Count <= 0 Then Return
         If lvSelected.SelectedItems.Count <= 0 Then Return
-        Dim sequence_no As Integer
+        Dim mappedId As Integer
 
         Dim i, tempSeq, toMove, sqNoToMove As Integer
         Dim sql As String
         i = lvSelected.SelectedIndices(0)
-        sequence_no = CInt(lvSelected.SelectedItems(0).Text)
+        mappedId = CInt(lvSelected.SelectedItems(0).Text)
         If i = lvSelected.Items.Count - 1 Then Return
 
         toMove = CInt(lvSelected.Items(i + 1).Text)
@@ -229,7 +229,7 @@ Partial Public Class EmployeeMapping
         sqNoToMove = CInt(lvSelected.Items(i + 1).SubItems(3).Text)
 
         Try
-            sql = "update office_employee_mapping set sequence_no = " & sqNoToMove.ToString & " where mapped_id = " & sequence_no.ToString & " and office_id = " & _officeId.ToString
+            sql = "update office_employee_mapping set sequence_no = " & sqNoToMove.ToString & " where mapped_id = " & mappedId.ToString & " and office_id = " & _officeId.ToString
 
             dbHelper.ExecuteNonQuery(gDBConnection1, CommandType.Text, sql)
 

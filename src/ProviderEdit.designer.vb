@@ -52,10 +52,10 @@ Partial Public Class ProviderEdit
     Friend WithEvents TabPageBilling As System.Windows.Forms.TabPage
     Friend WithEvents SwLabel20 As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents SwTextBox11 As Melralin.Solutions.swWindowControls.swTextBox
-    Friend WithEvents txtNPI As Melralin.Solutions.swWindowControls.swTextBox
-    Friend WithEvents lblNPI As Melralin.Solutions.swWindowControls.swLabel
-    Friend WithEvents txtTaxId As Melralin.Solutions.swWindowControls.swTextBox
-    Friend WithEvents lblTaxId As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents txtTaxonomyCode As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents lblTaxonomyCode As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents txtSSN As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents lblSSN As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents SwLabel22 As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents SwTextBox12 As Melralin.Solutions.swWindowControls.swTextBox
     Friend WithEvents SwLabel24 As Melralin.Solutions.swWindowControls.swLabel

@@ -65,16 +65,16 @@ Partial Class ReferralsEdit
     Friend WithEvents SwCheckBox2 As Melralin.Solutions.swWindowControls.swCheckBox
     Friend WithEvents SwLabel20 As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents SwTextBox11 As Melralin.Solutions.swWindowControls.swTextBox
-    Friend WithEvents txtNPI As Melralin.Solutions.swWindowControls.swTextBox
-    Friend WithEvents lblNPI As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents txtTaxonomyCode As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents lblTaxonomyCode As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents SwLabel22 As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents SwTextBox12 As Melralin.Solutions.swWindowControls.swTextBox
     Friend WithEvents SwLabel15 As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents SwTextBox7 As Melralin.Solutions.swWindowControls.swTextBox
     Friend WithEvents SwLabel17 As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents SwTextBox8 As Melralin.Solutions.swWindowControls.swTextBox
-    Friend WithEvents txtTaxId As Melralin.Solutions.swWindowControls.swTextBox
-    Friend WithEvents lblTaxId As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents txtSSN As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents lblSSN As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents SwLabel40 As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents SwTextBox9 As Melralin.Solutions.swWindowControls.swTextBox
     Friend WithEvents btnPrintLabel As Melralin.Solutions.swWindowControls.swButtonGeneric
@@ -136,16 +136,16 @@ Partial Class ReferralsEdit
         Me.SwTextBox9 = New Melralin.Solutions.swWindowControls.swTextBox()
         Me.SwCheckBox2 = New Melralin.Solutions.swWindowControls.swCheckBox()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
-        Me.txtTaxId = New Melralin.Solutions.swWindowControls.swTextBox()
-        Me.lblTaxId = New Melralin.Solutions.swWindowControls.swLabel()
+        Me.txtSSN = New Melralin.Solutions.swWindowControls.swTextBox()
+        Me.lblSSN = New Melralin.Solutions.swWindowControls.swLabel()
         Me.SwLabel15 = New Melralin.Solutions.swWindowControls.swLabel()
         Me.SwTextBox7 = New Melralin.Solutions.swWindowControls.swTextBox()
         Me.SwLabel17 = New Melralin.Solutions.swWindowControls.swLabel()
         Me.SwTextBox8 = New Melralin.Solutions.swWindowControls.swTextBox()
         Me.SwLabel20 = New Melralin.Solutions.swWindowControls.swLabel()
         Me.SwTextBox11 = New Melralin.Solutions.swWindowControls.swTextBox()
-        Me.txtNPI = New Melralin.Solutions.swWindowControls.swTextBox()
-        Me.lblNPI = New Melralin.Solutions.swWindowControls.swLabel()
+        Me.txtTaxonomyCode = New Melralin.Solutions.swWindowControls.swTextBox()
+        Me.lblTaxonomyCode = New Melralin.Solutions.swWindowControls.swLabel()
         Me.SwLabel22 = New Melralin.Solutions.swWindowControls.swLabel()
         Me.SwTextBox12 = New Melralin.Solutions.swWindowControls.swTextBox()
         Me.SwLabel13 = New Melralin.Solutions.swWindowControls.swLabel()
@@ -1010,16 +1010,16 @@ Partial Class ReferralsEdit
         '
         'TabPage2
         '
-        Me.TabPage2.Controls.Add(Me.txtTaxId)
-        Me.TabPage2.Controls.Add(Me.lblTaxId)
+        Me.TabPage2.Controls.Add(Me.txtSSN)
+        Me.TabPage2.Controls.Add(Me.lblSSN)
         Me.TabPage2.Controls.Add(Me.SwLabel15)
         Me.TabPage2.Controls.Add(Me.SwTextBox7)
         Me.TabPage2.Controls.Add(Me.SwLabel17)
         Me.TabPage2.Controls.Add(Me.SwTextBox8)
         Me.TabPage2.Controls.Add(Me.SwLabel20)
         Me.TabPage2.Controls.Add(Me.SwTextBox11)
-        Me.TabPage2.Controls.Add(Me.txtNPI)
-        Me.TabPage2.Controls.Add(Me.lblNPI)
+        Me.TabPage2.Controls.Add(Me.txtTaxonomyCode)
+        Me.TabPage2.Controls.Add(Me.lblTaxonomyCode)
         Me.TabPage2.Controls.Add(Me.SwLabel22)
         Me.TabPage2.Controls.Add(Me.SwTextBox12)
         Me.TabPage2.Controls.Add(Me.SwLabel13)
@@ -1036,39 +1036,39 @@ Partial Class ReferralsEdit
         Me.TabPage2.TabIndex = 1
         Me.TabPage2.Text = "Identifiers"
         '
-        'txtTaxId
+        'txtSSN
         '
-        Me.txtTaxId.EnableSpellChecking = False
-        Me.txtTaxId.Location = New System.Drawing.Point(204, 132)
-        Me.txtTaxId.MaxLength = 11
-        Me.txtTaxId.Name = "txtTaxId"
-        Me.txtTaxId.Size = New System.Drawing.Size(208, 24)
-        Me.txtTaxId.TabIndex = 69
-        Me.txtTaxId.Z_Val_FieldReference = Nothing
-        Me.txtTaxId.Z_Val_MaskEdit = ""
-        Me.txtTaxId.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
-        Me.txtTaxId.Z_Val_Required = False
-        Me.txtTaxId.Z_Val_ShowErrorIcon = False
-        Me.txtTaxId.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
-        Me.txtTaxId.Z_Val_ValidText = Nothing
-        Me.txtTaxId.ZColumnName = "ssn"
-        Me.txtTaxId.ZControlId = 0
-        Me.txtTaxId.ZDataType = Nothing
-        Me.txtTaxId.ZIsKey = False
-        Me.txtTaxId.ZNotesMiscKey = False
-        Me.txtTaxId.ZScreenPartId = 0
-        Me.txtTaxId.ZTableName = Nothing
+        Me.txtSSN.EnableSpellChecking = False
+        Me.txtSSN.Location = New System.Drawing.Point(204, 132)
+        Me.txtSSN.MaxLength = 11
+        Me.txtSSN.Name = "txtSSN"
+        Me.txtSSN.Size = New System.Drawing.Size(208, 24)
+        Me.txtSSN.TabIndex = 69
+        Me.txtSSN.Z_Val_FieldReference = Nothing
+        Me.txtSSN.Z_Val_MaskEdit = ""
+        Me.txtSSN.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+        Me.txtSSN.Z_Val_Required = False
+        Me.txtSSN.Z_Val_ShowErrorIcon = False
+        Me.txtSSN.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+        Me.txtSSN.Z_Val_ValidText = Nothing
+        Me.txtSSN.ZColumnName = "ssn"
+        Me.txtSSN.ZControlId = 0
+        Me.txtSSN.ZDataType = Nothing
+        Me.txtSSN.ZIsKey = False
+        Me.txtSSN.ZNotesMiscKey = False
+        Me.txtSSN.ZScreenPartId = 0
+        Me.txtSSN.ZTableName = Nothing
         '
-        'lblTaxId
+        'lblSSN
         '
-        Me.lblTaxId.BackColor = System.Drawing.Color.Transparent
-        Me.lblTaxId.Location = New System.Drawing.Point(3, 133)
-        Me.lblTaxId.Name = "lblTaxId"
-        Me.lblTaxId.Size = New System.Drawing.Size(120, 23)
-        Me.lblTaxId.TabIndex = 68
-        Me.lblTaxId.Text = "SSN:"
-        Me.lblTaxId.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.lblTaxId.ZControlId = 0
+        Me.lblSSN.BackColor = System.Drawing.Color.Transparent
+        Me.lblSSN.Location = New System.Drawing.Point(3, 133)
+        Me.lblSSN.Name = "lblSSN"
+        Me.lblSSN.Size = New System.Drawing.Size(120, 23)
+        Me.lblSSN.TabIndex = 68
+        Me.lblSSN.Text = "SSN:"
+        Me.lblSSN.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblSSN.ZControlId = 0
         '
         'SwLabel15
         '
@@ -1172,39 +1172,39 @@ Partial Class ReferralsEdit
         Me.SwTextBox11.ZScreenPartId = 0
         Me.SwTextBox11.ZTableName = Nothing
         '
-        'txtNPI
+        'txtTaxonomyCode
         '
-        Me.txtNPI.EnableSpellChecking = False
-        Me.txtNPI.Location = New System.Drawing.Point(204, 162)
-        Me.txtNPI.MaxLength = 15
-        Me.txtNPI.Name = "txtNPI"
-        Me.txtNPI.Size = New System.Drawing.Size(208, 24)
-        Me.txtNPI.TabIndex = 61
-        Me.txtNPI.Z_Val_FieldReference = Nothing
-        Me.txtNPI.Z_Val_MaskEdit = ""
-        Me.txtNPI.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
-        Me.txtNPI.Z_Val_Required = False
-        Me.txtNPI.Z_Val_ShowErrorIcon = False
-        Me.txtNPI.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
-        Me.txtNPI.Z_Val_ValidText = Nothing
-        Me.txtNPI.ZColumnName = "taxonomy_code"
-        Me.txtNPI.ZControlId = 0
-        Me.txtNPI.ZDataType = Nothing
-        Me.txtNPI.ZIsKey = False
-        Me.txtNPI.ZNotesMiscKey = False
-        Me.txtNPI.ZScreenPartId = 0
-        Me.txtNPI.ZTableName = Nothing
+        Me.txtTaxonomyCode.EnableSpellChecking = False
+        Me.txtTaxonomyCode.Location = New System.Drawing.Point(204, 162)
+        Me.txtTaxonomyCode.MaxLength = 15
+        Me.txtTaxonomyCode.Name = "txtTaxonomyCode"
+        Me.txtTaxonomyCode.Size = New System.Drawing.Size(208, 24)
+        Me.txtTaxonomyCode.TabIndex = 61
+        Me.txtTaxonomyCode.Z_Val_FieldReference = Nothing
+        Me.txtTaxonomyCode.Z_Val_MaskEdit = ""
+        Me.txtTaxonomyCode.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+        Me.txtTaxonomyCode.Z_Val_Required = False
+        Me.txtTaxonomyCode.Z_Val_ShowErrorIcon = False
+        Me.txtTaxonomyCode.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+        Me.txtTaxonomyCode.Z_Val_ValidText = Nothing
+        Me.txtTaxonomyCode.ZColumnName = "taxonomy_code"
+        Me.txtTaxonomyCode.ZControlId = 0
+        Me.txtTaxonomyCode.ZDataType = Nothing
+        Me.txtTaxonomyCode.ZIsKey = False
+        Me.txtTaxonomyCode.ZNotesMiscKey = False
+        Me.txtTaxonomyCode.ZScreenPartId = 0
+        Me.txtTaxonomyCode.ZTableName = Nothing
         '
-        'lblNPI
+        'lblTaxonomyCode
         '
-        Me.lblNPI.BackColor = System.Drawing.Color.Transparent
-        Me.lblNPI.Location = New System.Drawing.Point(3, 163)
-        Me.lblNPI.Name = "lblNPI"
-        Me.lblNPI.Size = New System.Drawing.Size(130, 23)
-        Me.lblNPI.TabIndex = 60
-        Me.lblNPI.Text = "Taxonomy Code:"
-        Me.lblNPI.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.lblNPI.ZControlId = 0
+        Me.lblTaxonomyCode.BackColor = System.Drawing.Color.Transparent
+        Me.lblTaxonomyCode.Location = New System.Drawing.Point(3, 163)
+        Me.lblTaxonomyCode.Name = "lblTaxonomyCode"
+        Me.lblTaxonomyCode.Size = New System.Drawing.Size(130, 23)
+        Me.lblTaxonomyCode.TabIndex = 60
+        Me.lblTaxonomyCode.Text = "Taxonomy Code:"
+        Me.lblTaxonomyCode.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblTaxonomyCode.ZControlId = 0
         '
         'SwLabel22
         '

@@ -35,7 +35,7 @@ Partial Class FormDetailsEdit
         Me.txtGroupId = New Melralin.Solutions.swWindowControls.swTextBox
         Me.txtSeqNo = New Melralin.Solutions.swWindowControls.swTextBox
         Me.cbDisplayOnSummary = New Melralin.Solutions.swWindowControls.swCheckBox
-        Me.txtIcdCode = New Melralin.Solutions.swWindowControls.swTextBox
+        Me.txtSignaturePosX = New Melralin.Solutions.swWindowControls.swTextBox
         Me.SwLabel3 = New Melralin.Solutions.swWindowControls.swLabel
         Me.SwTextBox1 = New Melralin.Solutions.swWindowControls.swTextBox
         Me.SwLabel5 = New Melralin.Solutions.swWindowControls.swLabel
@@ -261,28 +261,28 @@ Partial Class FormDetailsEdit
         Me.cbDisplayOnSummary.ZSaveValue = "Y"
         Me.cbDisplayOnSummary.ZTableName = Nothing
         '
-        'txtIcdCode
+        'txtSignaturePosX
         '
-        Me.txtIcdCode.BackColor = System.Drawing.SystemColors.Window
-        Me.txtIcdCode.Location = New System.Drawing.Point(257, 219)
-        Me.txtIcdCode.Name = "txtIcdCode"
-        Me.txtIcdCode.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.txtIcdCode.Size = New System.Drawing.Size(83, 24)
-        Me.txtIcdCode.TabIndex = 141
-        Me.txtIcdCode.Z_Val_FieldReference = Nothing
-        Me.txtIcdCode.Z_Val_MaskEdit = ""
-        Me.txtIcdCode.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
-        Me.txtIcdCode.Z_Val_Required = False
-        Me.txtIcdCode.Z_Val_ShowErrorIcon = False
-        Me.txtIcdCode.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
-        Me.txtIcdCode.Z_Val_ValidText = Nothing
-        Me.txtIcdCode.ZColumnName = "signature_pos_x"
-        Me.txtIcdCode.ZControlId = 0
-        Me.txtIcdCode.ZDataType = "Number"
-        Me.txtIcdCode.ZIsKey = False
-        Me.txtIcdCode.ZNotesMiscKey = False
-        Me.txtIcdCode.ZScreenPartId = 0
-        Me.txtIcdCode.ZTableName = Nothing
+        Me.txtSignaturePosX.BackColor = System.Drawing.SystemColors.Window
+        Me.txtSignaturePosX.Location = New System.Drawing.Point(257, 219)
+        Me.txtSignaturePosX.Name = "txtSignaturePosX"
+        Me.txtSignaturePosX.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtSignaturePosX.Size = New System.Drawing.Size(83, 24)
+        Me.txtSignaturePosX.TabIndex = 141
+        Me.txtSignaturePosX.Z_Val_FieldReference = Nothing
+        Me.txtSignaturePosX.Z_Val_MaskEdit = ""
+        Me.txtSignaturePosX.Z_Val_RegExPattern = Melralin.Solutions.swWindowControls.swTextBox.RegularExpressionModes.None
+        Me.txtSignaturePosX.Z_Val_Required = False
+        Me.txtSignaturePosX.Z_Val_ShowErrorIcon = False
+        Me.txtSignaturePosX.Z_Val_ValidationMode = Melralin.Solutions.swWindowControls.swTextBox.ValidationModes.None
+        Me.txtSignaturePosX.Z_Val_ValidText = Nothing
+        Me.txtSignaturePosX.ZColumnName = "signature_pos_x"
+        Me.txtSignaturePosX.ZControlId = 0
+        Me.txtSignaturePosX.ZDataType = "Number"
+        Me.txtSignaturePosX.ZIsKey = False
+        Me.txtSignaturePosX.ZNotesMiscKey = False
+        Me.txtSignaturePosX.ZScreenPartId = 0
+        Me.txtSignaturePosX.ZTableName = Nothing
         '
         'SwLabel3
         '
@@ -413,7 +413,7 @@ Partial Class FormDetailsEdit
         Me.Controls.Add(Me.SwLabel5)
         Me.Controls.Add(Me.SwTextBox1)
         Me.Controls.Add(Me.SwLabel3)
-        Me.Controls.Add(Me.txtIcdCode)
+        Me.Controls.Add(Me.txtSignaturePosX)
         Me.Controls.Add(Me.cbDisplayOnSummary)
         Me.Controls.Add(Me.txtSeqNo)
         Me.Controls.Add(Me.txtGroupId)
@@ -443,7 +443,7 @@ Partial Class FormDetailsEdit
         Me.Controls.SetChildIndex(Me.txtGroupId, 0)
         Me.Controls.SetChildIndex(Me.txtSeqNo, 0)
         Me.Controls.SetChildIndex(Me.cbDisplayOnSummary, 0)
-        Me.Controls.SetChildIndex(Me.txtIcdCode, 0)
+        Me.Controls.SetChildIndex(Me.txtSignaturePosX, 0)
         Me.Controls.SetChildIndex(Me.SwLabel3, 0)
         Me.Controls.SetChildIndex(Me.SwTextBox1, 0)
         Me.Controls.SetChildIndex(Me.SwLabel5, 0)
@@ -470,7 +470,7 @@ Partial Class FormDetailsEdit
     Friend WithEvents txtGroupId As Melralin.Solutions.swWindowControls.swTextBox
     Friend WithEvents txtSeqNo As Melralin.Solutions.swWindowControls.swTextBox
     Friend WithEvents cbDisplayOnSummary As Melralin.Solutions.swWindowControls.swCheckBox
-    Friend WithEvents txtIcdCode As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents txtSignaturePosX As Melralin.Solutions.swWindowControls.swTextBox
     Friend WithEvents SwLabel3 As Melralin.Solutions.swWindowControls.swLabel
     Friend WithEvents SwTextBox1 As Melralin.Solutions.swWindowControls.swTextBox
     Friend WithEvents SwLabel5 As Melralin.Solutions.swWindowControls.swLabel

@@ -61,7 +61,6 @@ Partial Public Class FormGroupsConfig
                 row(3) = sNullToEmpty(dbReader("description"))
                 row(4) = sNullToEmpty(dbReader("duration"))
             End While
-            dbReader.Close()
             End Using
         Catch ex As Exception
             MessageBox.Show("Failed to load Form Groups. Error 0012!")

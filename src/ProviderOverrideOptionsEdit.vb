@@ -76,12 +76,13 @@ Partial Public Class ProviderOverrideOptionsEdit
             If bRet Then
                 If ifSettingExists() Then
                     AddErrorMessage("An override with this Provider and Insurance already exists. Please edit the already existing override.")
+                    bRet = False
                 End If
             End If
         End If
 
 
-        Return True
+        Return bRet
 
     End Function
 

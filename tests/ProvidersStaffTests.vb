@@ -110,11 +110,13 @@ Public Class ProvidersStaffTests
         messages.Clear()
         Assert.False(over.Save())
         Assert.Equal({"Please enter a value for the Insurance field." & Environment.NewLine & "Please enter a value for the one of the Instruction fields."}, messages)
+        Assert.False(over.ValidateForm())
         over.cmbInsurance.SelectedValue = insuranceId
         over.cmbTaxId.SelectedValue = "Practice Tax ID"
         messages.Clear()
         Assert.False(over.Save())
         Assert.Equal({"An override with this Provider and Insurance already exists. Please edit the already existing override."}, messages)
+        Assert.False(over.ValidateForm())
     End Sub
 
     <Fact> Public Sub WorkHoursFromTheSchedulerAreChosenAndSaved()
